@@ -1,0 +1,50 @@
+Partial Class DialogCustomers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPageDetails As System.Windows.Forms.TabPage
+    Friend WithEvents CityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PostCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StreetTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxNameAddress As System.Windows.Forms.GroupBox
+    Friend WithEvents CountryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents FamilyNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GivenNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxAnrede As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxTitle As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTaxID As System.Windows.Forms.TextBox
+    Friend WithEvents TaxNumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NoTaxCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneBusinessTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Email2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Email1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneMobileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhonePrivateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxConditions As System.Windows.Forms.GroupBox
+    Friend WithEvents NoReminderCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DiscountPercentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HomepageTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabelHomepage As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelEMailPrivate As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelEMailBusiness As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBoxDeliveryAddress As System.Windows.Forms.GroupBox
+    Friend WithEvents DeliveryPhoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DeliveryCityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DeliveryStreetTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Text1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxUserFields As System.Windows.Forms.GroupBox
+    Friend WithEvents UserDate1DateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents UserText1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Date1DateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TabPageInvoices As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents LinkLabelPicture As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBoxFilter As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxReport As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupComboBoxFilter As System.Windows.Forms.ComboBox
+    Friend WithEvents ButtonFilter As System.Windows.Forms.Button
+    Friend WithEvents ButtonClearFilter As System.Windows.Forms.Button
+    Friend WithEvents ButtonReport As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxSort As System.Windows.Forms.ComboBox
+    Friend WithEvents ContextMenuStripPicBox As System.Windows.Forms.ContextMenuStrip
+End Class

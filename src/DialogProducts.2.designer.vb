@@ -1,0 +1,4 @@
+Partial Class DialogProducts
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class FORM_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonAccountServer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProcessAccountServer As System.Diagnostics.Process
+    Friend WithEvents ProcessRDLDesigner As System.Diagnostics.Process
+    Friend WithEvents LabelMyBusiness As System.Windows.Forms.Label
+    Friend WithEvents LinkLabelWWW As System.Windows.Forms.LinkLabel
+    Friend WithEvents MenuProgramSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InternetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InternetToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VATNumberValidationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowcaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartShowcaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItemShowcase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonShowcase As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TaxRatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OleDbCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbConnection1 As OleDb.OleDbConnection
+    Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StoreDataSetCompanyIN As MyBusiness.StoreDataSetCompanyIN
+    Friend WithEvents CompanyTableAdapter As MyBusiness.StoreDataSetCompanyINTableAdapters.CompanyTableAdapter
+    Friend WithEvents TableAdapterManager As MyBusiness.StoreDataSetCompanyINTableAdapters.TableAdapterManager
+    Friend WithEvents InvoiceNumberSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusLabelInvoiceNumber As ToolStripStatusLabel
+    Friend WithEvents StatusLabelWait As ToolStripStatusLabel
+    Friend WithEvents IssuedInvoicesListToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ButtonInvoiceList As ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents SearchCustomerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AllInvoicesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ShowByInvoiceDateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReportFormatToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents A4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LetterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents WarehouseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InvoicesByPeriodAndStatusToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents BankCodesIBANToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents ESignatureSoftwareToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MenuItemDigiSigner As ToolStripMenuItem
+    Friend WithEvents MenuItemOther As ToolStripMenuItem
+    Friend WithEvents MenuItemNone As ToolStripMenuItem
+    Friend WithEvents SignatureToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ESignatureSoftwareToolStripMenuItem1 As ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class FORM_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DigiSignerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AloahaPDFSignatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OleDbCommandInvoices As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbConnectionInvoices As System.Data.OleDb.OleDbConnection
+    Friend WithEvents LinkLabelDB As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBoxInvoices As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxSigner As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabelSigner As System.Windows.Forms.LinkLabel
+    Friend WithEvents LabelTotalInvoices As System.Windows.Forms.Label
+    Friend WithEvents LabelPeriod As System.Windows.Forms.Label
+    Friend WithEvents OleDbCommandStore As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbConnectionStore As System.Data.OleDb.OleDbConnection
+    Friend WithEvents PanelSignerInstalled As System.Windows.Forms.Panel
+    Friend WithEvents SignDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AsignPDFATrustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeliveryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WriteDeliveryNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IssuedDeliveryNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataSet_Store_DelNoteCompany As MyBusiness.DataSet_Store_DelNoteCompany
+    Friend WithEvents DelNoteCompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DelNoteCompanyTableAdapter As MyBusiness.DataSet_Store_DelNoteCompanyTableAdapters.DelNoteCompanyTableAdapter
+    Friend WithEvents TableAdapterManagerStoreDelNote As MyBusiness.DataSet_Store_DelNoteCompanyTableAdapters.TableAdapterManager
+    Friend WithEvents SettingsToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonLieferschein As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ButtonFiles As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatabasePeriodToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanyDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HeaderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SenderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FooterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelTotalLieferscheine As System.Windows.Forms.Label
+    Friend WithEvents LabelPeriodLS As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxDatabase As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxLS As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabelLS As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelInvoices As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelNewInvoice As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabelNewLS As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBoxCustomers As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabelCustomers As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBoxArticles As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabelArticles As System.Windows.Forms.LinkLabel
+    Friend WithEvents LabelTotalCust As System.Windows.Forms.Label
+    Friend WithEvents LabelTotalArticles As System.Windows.Forms.Label
+End Class

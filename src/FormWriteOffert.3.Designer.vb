@@ -1,0 +1,57 @@
+Partial Class FormWriteOffert
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonDeleteCustomer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowCustomerListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HideCustomerListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ButtonOffertCustomer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GroupBoxCustomerList As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonNewCustomer As System.Windows.Forms.Button
+    Friend WithEvents ButtonClear As System.Windows.Forms.Button
+    Friend WithEvents ButtonTakeOver As System.Windows.Forms.Button
+    Friend WithEvents CustomersDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBoxPayment As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelDeadline As System.Windows.Forms.Label
+    Friend WithEvents LabelPayable As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDeadline As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDueDate As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxDeadline As System.Windows.Forms.CheckBox
+    Friend WithEvents ListBoxPayment As System.Windows.Forms.ListBox
+    Friend WithEvents PayDaysNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDaysPayable As System.Windows.Forms.Label
+    Friend WithEvents StandardText As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBoxText6 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxText3 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAdd3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete3 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxText2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonDelete2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAdd2 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxText1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonDelete1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAdd1 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxText5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxText4 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonDelete6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAdd6 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAdd4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonAdd5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete5 As System.Windows.Forms.Button
+    Friend WithEvents DataSet_Store_OffertDetails As MyBusiness.DataSet_Store_OffertDetails
+    Friend WithEvents OffertDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OffertDetailsTableAdapter As MyBusiness.DataSet_Store_OffertDetailsTableAdapters.OffertDetailsTableAdapter
+    Friend WithEvents OffertTableAdapterManager As MyBusiness.DataSet_Store_OffertDetailsTableAdapters.TableAdapterManager
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsGeneralLedger
+    Partial Class queryGeneralLedgerDataTable
+
+    End Class
+
+End Class
