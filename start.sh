@@ -1,0 +1,16 @@
+#!/usr/bin/env bash
+# Starts MyBusiness: builds it when a source is newer than the program, prepares its data folder,
+# then runs it with Mono on $DISPLAY, or under xvfb-run where there is no display.
+set -euo pipefail
+here=$(cd "$(dirname "$0")" && pwd)
+exe="$here/src/bin/Release/net48/MyBusiness.exe"
+if [ ! -f "$exe" ] || [ -n "$(find "$here/src" "$here/stubs" -path "$here/src/bin" -prune -o -path "$here/src/obj" -prune \
+      -o -type f -newer "$exe" -print -quit)" ]; then
+  dotnet build "$here/src/MyBusiness.vbproj" -c Release -nologo -v q
+fi
+export PATH="$here/stubs/bin:$PATH" MONO_IOMAP=all
+if [ -n "${DISPLAY:-}" ]; then
+  exec mono "$exe" "$@"
+else
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe" "$@"
+fi
