@@ -8,6 +8,10 @@ if [ ! -f "$exe" ] || [ -n "$(find "$here/src" "$here/stubs" -path "$here/src/bi
       -o -type f -newer "$exe" -print -quit)" ]; then
   dotnet build "$here/src/MyBusiness.vbproj" -c Release -nologo -v q
 fi
+# The data folder of the settings' defaults, with Store.mdb made from src/Store.sql where it is missing.
+data=/var/tmp/MyBusiness/BusinessServerData
+mkdir -p "$data"/{Images,PDFInvoices,PDFDelivery,PDFOffer,Reports}
+[ -f "$data/Store.mdb" ] || sqlite3 -bail "$data/Store.mdb" < "$here/src/Store.sql" || { rm -f "$data/Store.mdb"; exit 1; }
 export PATH="$here/stubs/bin:$PATH" MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then
   exec mono "$exe" "$@"

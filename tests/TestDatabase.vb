@@ -1,0 +1,41 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+' The tests share My.Settings (DBPath among them), and Mono's settings are not safe to load from
+' two threads at once: tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Databases for the tests, made as the start script makes them: a fresh Store.mdb from
+''' src/Store.sql (copied beside the tests) in a new folder that My.Settings.DBPath then names.
+''' </summary>
+Public Module TestDatabase
+
+    ''' <summary>Makes the fresh Store.mdb in a new temp folder, points DBPath there and returns the folder.</summary>
+    Public Function NewStore() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "MyBusiness.Tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Store.sql"))
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        Global.MyBusiness.My.MySettings.Default.DBPath = folder
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' An open connection of the program's own OleDbConnection (the stand-in) to the Store that
+    ''' getConnStore names. Tests see System.Data's OleDb too, so it comes typed as DbConnection.
+    ''' </summary>
+    Public Function OpenStore() As Common.DbConnection
+        Dim program As Reflection.Assembly = GetType(Global.MyBusiness.ModuleDBConn).Assembly
+        Dim connection As Common.DbConnection = DirectCast(Activator.CreateInstance(
+            program.GetType("System.Data.OleDb.OleDbConnection"), Global.MyBusiness.ModuleDBConn.getConnStore()), Common.DbConnection)
+        connection.Open()
+        Return connection
+    End Function
+
+End Module
