@@ -9,6 +9,8 @@ if [ ! -f "$exe" ] || [ -n "$(find "$here/src" "$here/stubs" -path "$here/src/bi
   dotnet build "$here/src/MyBusiness.vbproj" -c Release -nologo -v q
 fi
 export PATH="$here/stubs/bin:$PATH" MONO_IOMAP=all
+# The settings that hold program paths point at /var/tmp/MyBusiness/bin: this checkout's stand-ins.
+mkdir -p /var/tmp/MyBusiness && ln -sfn "$here/stubs/bin" /var/tmp/MyBusiness/bin
 if [ -n "${DISPLAY:-}" ]; then
   exec mono "$exe" "$@"
 else

@@ -84,7 +84,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/var/tmp/MyBusiness/bin/AccountServer.exe")>  _
         Public ReadOnly Property AccountServerProgramPath() As String
             Get
                 Return CType(Me("AccountServerProgramPath"),String)
@@ -141,7 +141,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/var/tmp/MyBusiness/bin/PDFSignator.exe")>  _
         Public Property AloahaSignerStartPath() As String
             Get
                 Return CType(Me("AloahaSignerStartPath"),String)
@@ -177,7 +177,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/var/tmp/MyBusiness/bin/asignPDF.exe")>  _
         Public Property asignPDFStartPath() As String
             Get
                 Return CType(Me("asignPDFStartPath"),String)
@@ -189,7 +189,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
         Public ReadOnly Property ASUseConfigSettingsPath() As Boolean
             Get
                 Return CType(Me("ASUseConfigSettingsPath"),Boolean)
@@ -741,7 +741,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/var/tmp/MyBusiness/bin/DigiSigner.exe")>  _
         Public Property DigiSignerStartPath() As String
             Get
                 Return CType(Me("DigiSignerStartPath"),String)
@@ -1695,7 +1695,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/var/tmp/MyBusiness/bin/OtherSigner.exe")>  _
         Public Property OtherSigningSoftwareStartPath() As String
             Get
                 Return CType(Me("OtherSigningSoftwareStartPath"),String)
