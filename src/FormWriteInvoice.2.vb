@@ -3,7 +3,7 @@ Partial Public Class FormWriteInvoice
 
 
     'EVENT FORM_LOAD
-    Private Sub FormWriteInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormWriteInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             Dim pt As New Point(0, 0)
@@ -363,7 +363,7 @@ Partial Public Class FormWriteInvoice
     End Sub
 
 
-    Private Sub InvoiceDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InvoiceDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceDetailsBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the pending cell and row edits into the dataset. Without them
         ' the last edit would not be saved by UpdateAll.
         Me.Validate()
@@ -376,7 +376,7 @@ Partial Public Class FormWriteInvoice
     ''' The new line is saved and the table refilled so that values the database assigns appear in
     ''' the grid. MoveLast selects the last row of the refilled list.
     ''' </summary>
-    Private Sub ButtonNewEmptyLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNewEmptyLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewEmptyLine.Click
 
         Try
             Me.InvoiceDetailsBindingSource.AddNew()
@@ -401,7 +401,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
 
         Try
             ' This removes the row from the dataset only. Nothing is written to the database until
@@ -416,7 +416,7 @@ Partial Public Class FormWriteInvoice
     ''' <summary>
     ''' The wait cursor is not reset in this method.
     ''' </summary>
-    Private Sub ButtonNewArticle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNewArticle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewArticle.Click
         Me.Cursor = Cursors.WaitCursor
 
         Try
@@ -446,7 +446,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellClick
 
         Try
             ' Column 9 is the VAT column. A cell with no value throws on ToString and the Catch
@@ -466,7 +466,7 @@ Partial Public Class FormWriteInvoice
     ''' <summary>
     ''' The wait cursor set here is not reset in this method.
     ''' </summary>
-    Private Sub InvoiceDetailsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellDoubleClick
         Me.Cursor = Cursors.WaitCursor
 
         'Aufruf Produktliste
@@ -478,7 +478,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellEndEdit
 
         Try
             ' Columns 0, 5, 6 and 9 trigger a recalculation. These are fixed indexes, so

@@ -92,7 +92,7 @@ Partial Public Class FormWriteInvoice
 
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellEnter
         ' Only a TaxPercent cell shows the rate combo and records its row and column for
         ' ComboBoxVATPercent_SelectedIndexChanged.
         Dim CurrentCell As DataGridViewCell = InvoiceDetailsDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
@@ -105,7 +105,7 @@ Partial Public Class FormWriteInvoice
         End If
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellLeave
         Try
             If Me.InvoiceDetailsDataGridView.CurrentCell.ColumnIndex = 9 Then
                 CalculateValues()
@@ -114,7 +114,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoiceDetailsDataGridView.CellValidated
         Dim CurrentCell As DataGridViewCell = InvoiceDetailsDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
 
         ' Hides the combo again once the TaxPercent cell has validated.
@@ -125,7 +125,7 @@ Partial Public Class FormWriteInvoice
 
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub InvoiceDetailsDataGridView_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles InvoiceDetailsDataGridView.CellValidating
         ' Only credit note mode requires negative prices.
         If My.Settings.GutschriftSchreiben Then
             If InvoiceDetailsDataGridView.CurrentCell.ColumnIndex = 5 Then
@@ -180,7 +180,7 @@ Partial Public Class FormWriteInvoice
         End If
     End Sub
 
-    Private Sub InvoiceDetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub InvoiceDetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles InvoiceDetailsDataGridView.DataError
         Try
             InvoiceDetailsDataGridView.CurrentCell = InvoiceDetailsDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
             Throw New Exception("Invalid Data!")
@@ -189,7 +189,7 @@ Partial Public Class FormWriteInvoice
 
     End Sub
 
-    Private Sub ButtonInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInvoice.Click
         ' Runs before saving, so prices negated here are written by UpdateAll.
         FinalGutschriftCheck()
         Cursor = Cursors.WaitCursor
@@ -307,11 +307,76 @@ Partial Public Class FormWriteInvoice
 
     End Sub
 
-    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()
     End Sub
 
-    Private Sub ComboBoxVATPercent_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormWriteInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' This runs only when closing was not cancelled in FormClosing.
+        DialogNewInvoiceNumber.Close()
+        FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
+        FORM_MAIN.StatusLabelInvoiceNumber.Text = ""
+        ' The next invoice starts without copying a delivery note or offer again.
+        FORM_MAIN.LieferscheinVerrechnen = False
+        FORM_MAIN.OffertVerrechnen = False
+        'Rechnungssperre freigeben
+        FORM_MAIN.InvoiceFreigeben()
+    End Sub
+
+    Private Sub FormWriteInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            'Standardtexte speichern
+            Me.Validate()
+            Me.IntroductionBindingSource.EndEdit()
+            Me.Extratext1BindingSource.EndEdit()
+            Me.Bodytext1BindingSource.EndEdit()
+            Me.Bodytext2BindingSource.EndEdit()
+            Me.Bodytext3BindingSource.EndEdit()
+            Me.Bodytext4BindingSource.EndEdit()
+            Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
+            Me.TableAdapterManager3.UpdateAll(Me.StoreDataSetIntroduction)
+            Me.TableAdapterManager4.UpdateAll(Me.StoreDataSetExtratext)
+        Catch ex As Exception
+        End Try
+
+        Try
+            'Aktuelle Groesse des Fensters in den Settings abspeichern
+            My.Settings.WriteInvoiceHeight = Me.Height
+            My.Settings.WriteInvoiceWidth = Me.Width
+        Catch ex As Exception
+        End Try
+
+        'Taschenrechner schliessen
+        Try
+            ProcessCalculator.Kill()
+        Catch ex As Exception
+        End Try
+
+        'Abbruch wenn Datagrid leer ist
+        If InvoiceDetailsDataGridView.Rows.Count = 0 Then Return
+
+        ' Yes deletes the lines, No keeps them for the next invoice, Cancel keeps the window open.
+        Select Case MessageBox.Show(rm.GetString("String146"), "BusinessManager", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            Case DialogResult.Yes
+                DeleteInvoiceDetailsData()
+            Case DialogResult.No
+                Try
+                    Me.Validate()
+                    Me.InvoiceDetailsBindingSource.EndEdit()
+                    Me.TableAdapterManager.UpdateAll(Me.StoreDataSetInvoiceDetails)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
+            Case DialogResult.Cancel
+                e.Cancel = True
+                Return
+        End Select
+
+        'Lagerstand beim Schliessen verringern
+        If My.Settings.ReduceStockWhen = "2" Then LagerstandVerringern()
+    End Sub
+
+    Private Sub ComboBoxVATPercent_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxVATPercent.Leave
         Try
             Dim teste As String = ComboBoxVATPercent.Text.ToString
             Dim found As Boolean = False
@@ -355,7 +420,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ComboBoxVATPercent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxVATPercent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxVATPercent.SelectedIndexChanged
 
         Try
 
@@ -400,7 +465,7 @@ Partial Public Class FormWriteInvoice
     ''' <summary>
     ''' Any add, delete or edit in the bound list refreshes the item count and the total.
     ''' </summary>
-    Private Sub InvoiceDetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+    Private Sub InvoiceDetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles InvoiceDetailsBindingSource.ListChanged
         Try
             LabelPositionenRefresh()
         Catch ex As Exception

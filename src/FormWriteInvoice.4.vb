@@ -30,7 +30,7 @@ Partial Public Class FormWriteInvoice
 		Return Format(TotalAmountNet, "N2")
 	End Function
 
-	Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
 		' Process.Kill throws if no process is running, and that case is ignored. The Finally
 		' block still starts the calculator, so only one instance from ProcessCalculator stays
 		' open.
@@ -46,7 +46,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub ButtonInvoiceCustomer_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ButtonInvoiceCustomer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonInvoiceCustomer.Click
 		' Customer details must be copied to FORM_MAIN before the preview opens, because the
 		' preview reads them from there.
 		FinalGutschriftCheck()
@@ -149,7 +149,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub ButtonDeleteCustomer_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ButtonDeleteCustomer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonDeleteCustomer.Click
 		DeleteCustomerDetails()
 	End Sub
 
@@ -164,7 +164,7 @@ Partial Public Class FormWriteInvoice
 		ComboBoxSearch.AutoCompleteCustomSource = autoCompleteCollectionCustomer
 	End Sub
 
-	Private Sub ButtonAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccept.Click
 		TakeOverCustomer()
 	End Sub
 
@@ -173,13 +173,14 @@ Partial Public Class FormWriteInvoice
 	''' a match, so if several rows match, the last one wins.
 	''' </summary>
 	Private Sub TakeOverCustomer()
+		' The search text is read before DeleteCustomerDetails empties the search box.
+		Dim CustComp As String = String.Empty
+		CustComp = Trim(ComboBoxSearch.Text)
 		' Clears the form first so fields from the previous customer do not remain when the new
 		' row leaves them empty.
 		DeleteCustomerDetails()
 		Dim CompanyName As String = String.Empty
 		Dim CustNum As String = String.Empty
-		Dim CustComp As String = String.Empty
-		CustComp = Trim(ComboBoxSearch.Text)
 		Dim CustGivenName As String = String.Empty
 		Dim CustFamilyName As String = String.Empty
 		Dim CustStreet As String = String.Empty
@@ -285,7 +286,7 @@ Partial Public Class FormWriteInvoice
 		End Select
 	End Sub
 
-	Private Sub LabelSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub LabelSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelSearch.Click
 		ComboBoxSearch.Focus()
 		ComboBoxSearch.Text = String.Empty
 	End Sub
@@ -294,84 +295,84 @@ Partial Public Class FormWriteInvoice
 	''' Enter moves through customer no, company, salutation, title, family name, given name,
 	''' street, postcode, city, country and tax ID, then back to customer no.
 	''' </summary>
-	Private Sub TextBoxCustomerNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxCustomerNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCustomerNo.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxCompany.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCompany.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				ComboBoxAnrede.Focus()
 		End Select
 	End Sub
 
-	Private Sub ComboBoxAnrede_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub ComboBoxAnrede_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBoxAnrede.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxTitle.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxTitle_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxTitle_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxTitle.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				FamilyNameTextBox.Focus()
 		End Select
 	End Sub
 
-	Private Sub GivenNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub GivenNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GivenNameTextBox.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxStreet.Focus()
 		End Select
 	End Sub
 
-	Private Sub FamilyNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub FamilyNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FamilyNameTextBox.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				GivenNameTextBox.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxStreet_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxStreet_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxStreet.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxPostcode.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxPostcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxPostcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPostcode.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxCity.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxCity_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxCity_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCity.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxCountry.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxCountry_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxCountry_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCountry.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxTaxID.Focus()
 		End Select
 	End Sub
 
-	Private Sub TextBoxTaxID_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub TextBoxTaxID_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxTaxID.KeyDown
 		Select Case e.KeyCode
 			Case Keys.Enter
 				TextBoxCustomerNo.Focus()
 		End Select
 	End Sub
 
-	Private Sub CustomersDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+	Private Sub CustomersDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellClick
 		Try
 			' Binding.Add throws once a "Value" binding already exists, so only the first click
 			' adds it and later clicks end in the catch.
@@ -387,7 +388,7 @@ Partial Public Class FormWriteInvoice
 		PayDaysNumericUpDown.Refresh()
 	End Sub
 
-	Private Sub CustomersDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+	Private Sub CustomersDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellDoubleClick
 		DeleteCustomerDetails()
 		Try
 			TakeOverCustomerFromDGV()
@@ -395,7 +396,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub ButtonTakeOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonTakeOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTakeOver.Click
 		DeleteCustomerDetails()
 		Try
 			TakeOverCustomerFromDGV()
@@ -501,14 +502,14 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub CheckBoxCompany_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub CheckBoxCompany_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxCompany.CheckedChanged
 		Try
 			SetPrivateOrCompany()
 		Catch ex As Exception
 		End Try
 	End Sub
 
-	Private Sub TabControl1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub TabControl1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TabControl1.KeyPress
 		' Chr(39) is the apostrophe. After the message, the keystroke is marked handled so it
 		' never reaches the control.
 		If e.KeyChar = Chr(39) Then
@@ -522,7 +523,7 @@ Partial Public Class FormWriteInvoice
 	''' Tab index 1 holds the payment settings. The deadline check runs after the payment check, so
 	''' a checked deadline re-enables the fields that payment index 0 disabled.
 	''' </summary>
-	Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 		Try
 			If TabControl1.SelectedIndex = 1 Then
 				CustomersDataGridView.ClearSelection()
@@ -547,17 +548,17 @@ Partial Public Class FormWriteInvoice
 	End Sub
 
 
-	Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
 		DeleteCustomerDetails()
 	End Sub
 
-	Private Sub HideCustomerListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub HideCustomerListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideCustomerListToolStripMenuItem.Click
 		My.Settings.ShowCustomerList = False
 		GroupBoxCustomerList.Visible = False
 		ShowCustomerListToolStripMenuItem.Checked = False
 	End Sub
 
-	Private Sub ShowCustomerListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ShowCustomerListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowCustomerListToolStripMenuItem.Click
 		My.Settings.ShowCustomerList = True
 		GroupBoxCustomerList.Visible = True
 		HideCustomerListToolStripMenuItem.Checked = False
@@ -567,7 +568,7 @@ Partial Public Class FormWriteInvoice
 	''' Adds a standard text and writes all StandardText changes to the database right away. EndEdit
 	''' commits the pending new row before UpdateAll.
 	''' </summary>
-	Private Sub ButtonAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd1.Click
 		Try
 			Bodytext1BindingSource.AddNew()
 		Catch ex As Exception
@@ -585,7 +586,7 @@ Partial Public Class FormWriteInvoice
 	''' Removes the current standard text and saves straight away, so the deletion cannot be undone
 	''' from this form.
 	''' </summary>
-	Private Sub ButtonLoeschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub ButtonLoeschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete1.Click
 		Try
 			Bodytext1BindingSource.RemoveCurrent()
 		Catch ex As Exception
@@ -599,7 +600,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd2.Click
 		Try
 			Bodytext2BindingSource.AddNew()
 		Catch ex As Exception
@@ -613,7 +614,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete2.Click
 		Try
 			Bodytext2BindingSource.RemoveCurrent()
 		Catch ex As Exception
@@ -627,7 +628,7 @@ Partial Public Class FormWriteInvoice
 		End Try
 	End Sub
 
-	Private Sub CheckBoxIntro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub CheckBoxIntro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxIntro.CheckedChanged
 		Select Case CheckBoxIntro.Checked
 			Case True
 				GroupBoxIntroduction.Enabled = True

@@ -6,7 +6,7 @@ Partial Public Class FormWriteInvoice
 
 #Region "CheckBox Changedt"
 
-    Private Sub CheckBoxText1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxText1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxText1.CheckedChanged
         ' The text block's group box and grid follow the check box: enabled and shown only while
         ' it is checked.
         Select Case CheckBoxText1.Checked
@@ -19,7 +19,7 @@ Partial Public Class FormWriteInvoice
         End Select
     End Sub
 
-    Private Sub CheckBoxText2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxText2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxText2.CheckedChanged
         Select Case CheckBoxText2.Checked
             Case False
                 GroupBox2.Enabled = False
@@ -30,7 +30,7 @@ Partial Public Class FormWriteInvoice
         End Select
     End Sub
 
-    Private Sub CheckBoxText3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxText3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxText3.CheckedChanged
         Select Case CheckBoxText3.Checked
             Case False
                 GroupBox3.Enabled = False
@@ -41,7 +41,7 @@ Partial Public Class FormWriteInvoice
         End Select
     End Sub
 
-    Private Sub CheckBoxText4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxText4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxText4.CheckedChanged
         Select Case CheckBoxText4.Checked
             Case False
                 GroupBox4.Enabled = False
@@ -56,7 +56,7 @@ Partial Public Class FormWriteInvoice
 
 #Region "Add/Delete Buttons"
 
-    Private Sub ButtonAdd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAdd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd3.Click
         Try
             ' AddNew on a list that cannot add throws; the error is ignored and the save below
             ' still runs.
@@ -74,7 +74,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonAdd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAdd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd4.Click
         Try
             Bodytext4BindingSource.AddNew()
         Catch ex As Exception
@@ -88,7 +88,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonDelete3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDelete3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete3.Click
         Try
             ' RemoveCurrent throws when the list is empty; that is ignored and the save still
             ' runs.
@@ -104,7 +104,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonDelete4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDelete4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete4.Click
         Try
             Bodytext4BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -118,7 +118,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonAddIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAddIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddIntro.Click
         Try
             IntroductionBindingSource.AddNew()
         Catch ex As Exception
@@ -132,7 +132,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonDeleteIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteIntro.Click
         Try
             IntroductionBindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -146,7 +146,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonAddExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAddExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddExtra1.Click
         Try
             Extratext1BindingSource.AddNew()
         Catch ex As Exception
@@ -160,7 +160,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub ButtonDeleteExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteExtra1.Click
         Try
             Extratext1BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -178,7 +178,7 @@ Partial Public Class FormWriteInvoice
 
 #Region "Sonstiges"
 
-    Private Sub CheckBoxTotalAmount_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxTotalAmount_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxTotalAmount.CheckedChanged
         Select Case CheckBoxTotalAmount.Checked
             Case False
                 GroupBoxTotal.Enabled = False
@@ -189,7 +189,7 @@ Partial Public Class FormWriteInvoice
         End Select
     End Sub
 
-    Private Sub ListBoxPayment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBoxPayment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxPayment.SelectedIndexChanged
         ' Index 0 is always the cash entry that FillListBoxPayment adds first; only cash hides the
         ' payment days and reminder.
         Select Case ListBoxPayment.SelectedIndex
@@ -206,7 +206,7 @@ Partial Public Class FormWriteInvoice
         End Select
     End Sub
 
-    Private Sub ButtonInvoicePreview_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonInvoicePreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonInvoicePreview.Click
 
         ' The credit-note check runs before the customer details are set and the preview is built.
         FinalGutschriftCheck()
@@ -243,7 +243,7 @@ Partial Public Class FormWriteInvoice
         Next
     End Sub
 
-    Private Sub CheckBoxDeadline_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxDeadline_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxDeadline.Click
         ' A deadline replaces the payment-method choice, so the list is locked until it is clicked
         ' again.
         ListBoxPayment.SelectionMode = SelectionMode.None
@@ -253,7 +253,7 @@ Partial Public Class FormWriteInvoice
         LabelDeadline.Enabled = True
     End Sub
 
-    Private Sub ListBoxPayment_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ListBoxPayment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxPayment.Click
         ' Clicking the list switches back from the deadline mode and unlocks selection.
         CheckBoxDeadline.Checked = False
         TextBoxDeadline.Enabled = False
@@ -291,7 +291,7 @@ Partial Public Class FormWriteInvoice
         LabelDaysPayable.Enabled = True
     End Sub
 
-    Private Sub PayDaysNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PayDaysNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayDaysNumericUpDown.ValueChanged
         Dim PayDays As Integer
         Try
             PayDays = Convert.ToInt32(PayDaysNumericUpDown.Value)
@@ -304,7 +304,7 @@ Partial Public Class FormWriteInvoice
         End Try
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Swallows every typed character so the box cannot be edited from the keyboard.
         e.Handled = True
     End Sub

@@ -1,7 +1,7 @@
 Partial Public Class FormWriteInvoice
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewCustomer.Click
         ' The flag is set before the name check, so it stays True even when the check below exits
         ' early.
         FormWriteInvoiceButtonNewCustomerClicked = True
@@ -63,7 +63,7 @@ Partial Public Class FormWriteInvoice
         DialogCustomers.TextBoxUID.Text = TextBoxUID.Text
         DialogCustomers.TextBoxTaxID.Text = TextBoxTaxID.Text
     End Sub
-    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
         Try
             DialogAddressSettings.Dispose()
         Catch ex As Exception
@@ -76,7 +76,7 @@ Partial Public Class FormWriteInvoice
 
         End Try
     End Sub
-    Private Sub LabelTitle_Click(sender As Object, e As EventArgs)
+    Private Sub LabelTitle_Click(sender As Object, e As EventArgs) Handles LabelTitle.Click
         Try
             DialogAddressSettings.Dispose()
         Catch ex As Exception
@@ -88,7 +88,7 @@ Partial Public Class FormWriteInvoice
 
         End Try
     End Sub
-    Private Sub LabelLastName_Click(sender As Object, e As EventArgs)
+    Private Sub LabelLastName_Click(sender As Object, e As EventArgs) Handles LabelLastName.Click
         Try
             DialogAddressSettings.Dispose()
         Catch ex As Exception
@@ -100,7 +100,7 @@ Partial Public Class FormWriteInvoice
 
         End Try
     End Sub
-    Private Sub ButtonMemo_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonMemo_Click(sender As Object, e As EventArgs) Handles ButtonMemo.Click
         Try
             ' Unlike the settings dialog, this one is not disposed before showing.
             DialogInvoiceMemo.ShowDialog()

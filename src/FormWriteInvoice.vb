@@ -257,10 +257,10 @@ Partial Public Class FormWriteInvoice
     Friend WithEvents ColumnStockReducedDate As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' Dim at class level makes this field private to the form. It is Nothing until assigned, so
-    ''' any lookup through it needs it set first.
+    ''' Dim at class level makes this field private to the form. It reads the program's messages
+    ''' (WinFormStrings), as in the offer editor.
     ''' </summary>
-    Dim rm As System.Resources.ResourceManager
+    Dim rm As System.Resources.ResourceManager = New System.Resources.ResourceManager("MyBusiness.WinFormStrings", System.Reflection.Assembly.GetExecutingAssembly)
     Public DatumPrefix As String 'Rechnungsnummer
     Public InvoiceMemoText As String
     ''' <summary>

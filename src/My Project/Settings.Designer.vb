@@ -2623,13 +2623,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("740")>  _
-        Public ReadOnly Property WriteInvoiceHeight() As Integer
+        Public Property WriteInvoiceHeight() As Integer
             Get
                 Return CType(Me("WriteInvoiceHeight"),Integer)
             End Get
+            Set
+                Me("WriteInvoiceHeight") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2644,13 +2647,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("1024")>  _
-        Public ReadOnly Property WriteInvoiceWidth() As Integer
+        Public Property WriteInvoiceWidth() As Integer
             Get
                 Return CType(Me("WriteInvoiceWidth"),Integer)
             End Get
+            Set
+                Me("WriteInvoiceWidth") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
