@@ -1,0 +1,147 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' The invoice editor's joined handlers, driven as a user drives them, against a Store made from
+''' src/Store.sql. Message boxes are answered from a Timer.
+''' </summary>
+Public Class FormWriteInvoiceTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = TestDatabase.NewStore()
+    Private ReadOnly form As FormWriteInvoice
+    Private ReadOnly main As FORM_MAIN = Global.MyBusiness.My.MyProject.Forms.FORM_MAIN
+
+    Public Sub New()
+        main.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
+        main.LieferscheinVerrechnen = False
+        main.OffertVerrechnen = False
+        Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = False
+        form = New FormWriteInvoice()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not form.IsDisposed Then form.Dispose()
+    End Sub
+
+    Private Function Sql(ByVal text As String) As Object
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = text
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Sub Show()
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Answers each message box that opens: the first with the given result, later ones with OK.</summary>
+    Private Function Answer(ByVal first As DialogResult) As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.GetType().Name = "MessageBoxForm" Then
+                                           open.DialogResult = first
+                                           first = DialogResult.OK
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    <Fact>
+    Public Sub LoadShowsTheLinesAndTheCreditNoteCaptions()
+        Sql("INSERT INTO InvoiceDetails (Quantity, PriceNet, TotalPriceGross) VALUES (2, 5, 12)")
+        Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = True
+        Show()
+        Dim rm As New Resources.ResourceManager("MyBusiness.WinFormStrings", GetType(FormWriteInvoice).Assembly)
+        Assert.Equal(rm.GetString("String101"), form.ButtonInvoice.Text)
+        Assert.Equal("1 " & rm.GetString("String24"), form.LabelPositionen.Text)
+        Assert.Equal(12.0, form.TotalAmount)
+    End Sub
+
+    <Fact>
+    Public Sub ANewLineIsSavedAndEditingItsPriceWorksOutItsTotals()
+        Show()
+        form.ButtonNewEmptyLine.PerformClick()
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
+        Dim grid As DataGridView = form.InvoiceDetailsDataGridView
+        grid.Rows(0).Cells("Quantity").Value = 3
+        grid.Rows(0).Cells("DiscountRate").Value = 15
+        grid.Rows(0).Cells("TaxPercent").Value = 20
+        grid.CurrentCell = grid.Rows(0).Cells("Price")
+        grid.BeginEdit(False)
+        grid.EditingControl.Text = "10"
+        grid.EndEdit()
+        Assert.Equal(25.5, CDbl(grid.Rows(0).Cells("TotalPriceNet").Value))
+        Assert.Equal(30.6, CDbl(grid.Rows(0).Cells("TotalPriceGross").Value))
+    End Sub
+
+    <Fact>
+    Public Sub AcceptTakesTheCustomerNamedInTheSearchBox()
+        Sql("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14)")
+        Show()
+        form.ComboBoxSearch.Text = "Miller Ltd"
+        form.ButtonAccept.PerformClick()
+        Assert.Equal("12", form.TextBoxCustomerNo.Text)
+        Assert.Equal("Miller Ltd", form.TextBoxCompany.Text)
+        Assert.True(form.CheckBoxCompany.Checked)
+        Assert.Equal(14D, form.PayDaysNumericUpDown.Value)
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstTextGroupAddsATextToTheStore()
+        Show()
+        form.TabControl1.SelectedTab = form.StandardText
+        form.CheckBoxText1.Checked = True
+        Application.DoEvents()
+        form.ButtonAdd1.PerformClick()
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM Bodytext1"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAndDeletingTheLinesEmptiesThemAndReleasesTheLock()
+        Sql("INSERT INTO InvoiceDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Sql("UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'InvoiceInProgress'")
+        Show()
+        main.LieferscheinVerrechnen = True
+        form.Width = 900
+        Using Answer(DialogResult.Yes)
+            form.ButtonClose.PerformClick()
+        End Using
+        Assert.True(form.IsDisposed)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM Settings WHERE SettingName = 'InvoiceInProgress' AND WertBoolean = 1"))
+        Assert.Equal(900, Global.MyBusiness.My.MySettings.Default.WriteInvoiceWidth)
+        Assert.False(main.LieferscheinVerrechnen)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAndKeepingTheLinesReducesTheStockWhenSetToReduceOnClose()
+        Sql("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql("INSERT INTO InvoiceDetails (Quantity, ProductNo, PriceNet) VALUES (3, 4, 5)")
+        Using period As New SqliteConnection("Data Source=" & Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"))
+            period.Open()
+            Using command As SqliteCommand = period.CreateCommand()
+                command.CommandText = "CREATE TABLE AllOffertDetails (PDFOffertID VARCHAR(50), ProductNo INTEGER, Invoiced BIT, StockReduced BIT, StockReducedDate DATETIME)"
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        Global.MyBusiness.My.MySettings.Default.ReduceStockWhen = "2"
+        Global.MyBusiness.My.MySettings.Default.ReduceStockIndividually = False
+        Show()
+        Using Answer(DialogResult.No)
+            form.Close()
+        End Using
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(7.0, Sql("SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+End Class
