@@ -304,22 +304,28 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Barzahlung")>  _
-        Public ReadOnly Property CashPaymentTextDE() As String
+        Public Property CashPaymentTextDE() As String
             Get
                 Return CType(Me("CashPaymentTextDE"),String)
             End Get
+            Set
+                Me("CashPaymentTextDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Cash payment")>  _
-        Public ReadOnly Property CashPaymentTextEN() As String
+        Public Property CashPaymentTextEN() As String
             Get
                 Return CType(Me("CashPaymentTextEN"),String)
             End Get
+            Set
+                Me("CashPaymentTextEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2011,22 +2017,28 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Rechnung")>  _
-        Public ReadOnly Property REPrefixDE() As String
+        Public Property REPrefixDE() As String
             Get
                 Return CType(Me("REPrefixDE"),String)
             End Get
+            Set
+                Me("REPrefixDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Invoice")>  _
-        Public ReadOnly Property REPrefixEN() As String
+        Public Property REPrefixEN() As String
             Get
                 Return CType(Me("REPrefixEN"),String)
             End Get
+            Set
+                Me("REPrefixEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
