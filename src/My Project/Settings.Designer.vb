@@ -1243,40 +1243,52 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public ReadOnly Property LSAmountsVisible() As Boolean
+        Public Property LSAmountsVisible() As Boolean
             Get
                 Return CType(Me("LSAmountsVisible"),Boolean)
             End Get
+            Set
+                Me("LSAmountsVisible") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property LSCompUserVisible() As Boolean
+        Public Property LSCompUserVisible() As Boolean
             Get
                 Return CType(Me("LSCompUserVisible"),Boolean)
             End Get
+            Set
+                Me("LSCompUserVisible") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Lieferschein")>  _
-        Public ReadOnly Property LSPrefixDE() As String
+        Public Property LSPrefixDE() As String
             Get
                 Return CType(Me("LSPrefixDE"),String)
             End Get
+            Set
+                Me("LSPrefixDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Delivery note")>  _
-        Public ReadOnly Property LSPrefixEN() As String
+        Public Property LSPrefixEN() As String
             Get
                 Return CType(Me("LSPrefixEN"),String)
             End Get
+            Set
+                Me("LSPrefixEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1399,13 +1411,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property LSWeightVisible() As Boolean
+        Public Property LSWeightVisible() As Boolean
             Get
                 Return CType(Me("LSWeightVisible"),Boolean)
             End Get
+            Set
+                Me("LSWeightVisible") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1663,22 +1678,28 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Angebot")>  _
-        Public ReadOnly Property OFPrefixDE() As String
+        Public Property OFPrefixDE() As String
             Get
                 Return CType(Me("OFPrefixDE"),String)
             End Get
+            Set
+                Me("OFPrefixDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Offer")>  _
-        Public ReadOnly Property OFPrefixEN() As String
+        Public Property OFPrefixEN() As String
             Get
                 Return CType(Me("OFPrefixEN"),String)
             End Get
+            Set
+                Me("OFPrefixEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
