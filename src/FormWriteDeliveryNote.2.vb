@@ -296,6 +296,22 @@ Partial Public Class FormWriteDeliveryNote
     End Sub
 
     ''' <summary>
+    ''' Empties the working table DelNoteDetails in the store (no WHERE clause), as
+    ''' FormWriteInvoice.DeleteInvoiceDetailsData does for InvoiceDetails.
+    ''' </summary>
+    Private Sub DeleteLieferscheinDetailsData()
+        Try
+            If OleDbConnection1.State = ConnectionState.Closed Then
+                OleDbConnection1.Open()
+            End If
+            OleDbCommand1.CommandText = "DELETE FROM DelNoteDetails"
+            OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Copies the lines of one quote from the invoice database into DelNoteDetails, using the Jet
     ''' IN clause to read the other .mdb file.
     ''' </summary>

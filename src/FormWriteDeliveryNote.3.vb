@@ -122,7 +122,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' </summary>
     Private Sub DisplayTotalPriceGross()
         'DataSet beziehen:
-        Dim getdeliverynotedataset As StoreDataSet = DataSet_Store_DelNoteDetails
+        Dim getdeliverynotedataset As DataSet = DataSet_Store_DelNoteDetails
         Dim getdeliverynoteTable As DataTable = getdeliverynotedataset.Tables("DelNoteDetails")
         'Neue Zeile erzeugen:
         Dim getdeliverynoterow As DataRow = getdeliverynoteTable.NewRow
