@@ -6,7 +6,7 @@
 Public Class DialogLieferscheinSettings
 
     Private ReadOnly DelNoteCompanyTableAdapter As New DataSet_Store_DelNoteCompanyTableAdapters.DelNoteCompanyTableAdapter
-    Private ReadOnly DelNoteCompanyTable As New DataSet_Store_DelNoteCompany.DelNoteCompanyDataTable
+    Private ReadOnly DelNoteCompanyData As New DataSet_Store_DelNoteCompany
     ''' <summary>
     ''' Stays Nothing until Load has found or added the row, so RefreshPreview does nothing while
     ''' InitializeComponent sets the controls.
@@ -16,17 +16,17 @@ Public Class DialogLieferscheinSettings
     Private Sub DialogLieferscheinSettings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DelNoteCompanyTableAdapter.Connection.ConnectionString = getConnStore()
         Try
-            DelNoteCompanyTableAdapter.Fill(DelNoteCompanyTable)
+            DelNoteCompanyTableAdapter.Fill(DelNoteCompanyData.DelNoteCompany)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        For Each r As DataSet_Store_DelNoteCompany.DelNoteCompanyRow In DelNoteCompanyTable.Rows
+        For Each r As DataSet_Store_DelNoteCompany.DelNoteCompanyRow In DelNoteCompanyData.DelNoteCompany.Rows
             If Not r.IsCompanyIDNull AndAlso r.CompanyID = My.Settings.MyCompanyNo Then row = r
         Next
         If row Is Nothing Then
-            row = DelNoteCompanyTable.NewDelNoteCompanyRow()
+            row = DelNoteCompanyData.DelNoteCompany.NewDelNoteCompanyRow()
             row.CompanyID = My.Settings.MyCompanyNo
-            DelNoteCompanyTable.AddDelNoteCompanyRow(row)
+            DelNoteCompanyData.DelNoteCompany.AddDelNoteCompanyRow(row)
         End If
 
         TextBoxWordDE.Text = My.Settings.LSPrefixDE
@@ -111,7 +111,7 @@ Public Class DialogLieferscheinSettings
         row.DNDigits = CShort(DNDigitsNumericUpDown.Value)
         row.DNNumber = Format(last, New String("0"c, row.DNDigits))
         Try
-            DelNoteCompanyTableAdapter.Update(DelNoteCompanyTable)
+            DelNoteCompanyTableAdapter.Update(DelNoteCompanyData)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub

@@ -6,7 +6,7 @@
 Public Class DialogOffertSettings
 
     Private ReadOnly OffertCompanyTableAdapter As New DataSet_Store_OffertCompanyTableAdapters.OffertCompanyTableAdapter
-    Private ReadOnly OffertCompanyTable As New DataSet_Store_OffertCompany.OffertCompanyDataTable
+    Private ReadOnly OffertCompanyData As New DataSet_Store_OffertCompany
     ''' <summary>
     ''' Stays Nothing until Load has found or added the row, so RefreshPreview does nothing while
     ''' InitializeComponent sets the controls.
@@ -16,17 +16,17 @@ Public Class DialogOffertSettings
     Private Sub DialogOffertSettings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         OffertCompanyTableAdapter.Connection.ConnectionString = getConnStore()
         Try
-            OffertCompanyTableAdapter.Fill(OffertCompanyTable)
+            OffertCompanyTableAdapter.Fill(OffertCompanyData.OffertCompany)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        For Each r As DataSet_Store_OffertCompany.OffertCompanyRow In OffertCompanyTable.Rows
+        For Each r As DataSet_Store_OffertCompany.OffertCompanyRow In OffertCompanyData.OffertCompany.Rows
             If Not r.IsCompanyIDNull AndAlso r.CompanyID = My.Settings.MyCompanyNo Then row = r
         Next
         If row Is Nothing Then
-            row = OffertCompanyTable.NewOffertCompanyRow()
+            row = OffertCompanyData.OffertCompany.NewOffertCompanyRow()
             row.CompanyID = My.Settings.MyCompanyNo
-            OffertCompanyTable.AddOffertCompanyRow(row)
+            OffertCompanyData.OffertCompany.AddOffertCompanyRow(row)
         End If
 
         TextBoxWordDE.Text = My.Settings.OFPrefixDE
@@ -85,7 +85,7 @@ Public Class DialogOffertSettings
         row.OFDigits = CShort(OFDigitsNumericUpDown.Value)
         row.OFNumber = Format(last, New String("0"c, row.OFDigits))
         Try
-            OffertCompanyTableAdapter.Update(OffertCompanyTable)
+            OffertCompanyTableAdapter.Update(OffertCompanyData)
         Catch ex As Exception
             MsgBox(ex.Message)
             Exit Sub
