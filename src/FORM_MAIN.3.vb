@@ -293,6 +293,25 @@ Partial Public Class FORM_MAIN
         End If
     End Function
     ''' <summary>
+    ''' Stores this user's start-up password where StartUpPasswordRequired and LoginFormStart look
+    ''' for it: encrypted, in a SecurityBM value named My.User.Name. An empty answer removes it.
+    ''' </summary>
+    Private Sub PasswordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasswordToolStripMenuItem.Click
+        ToolStrip1.Refresh()
+        Dim Password As String = InputBox("Start-up password for " & My.User.Name & ":" & vbLf & vbLf & "Leave empty for no password.", "BusinessManager")
+        Try
+            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Pelnorix\SecurityBM")
+            If Password = String.Empty Then
+                key.DeleteValue(My.User.Name, False)
+            Else
+                key.SetValue(My.User.Name, Encrypt(Password))
+            End If
+            key.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    ''' <summary>
     ''' A missing key or a failed read yields "5379", so a fresh profile runs the setup branch. Both
     ''' that branch and any unexpected value end in InstInitAus, which writes "7341", so setup runs
     ''' at most once per profile.
@@ -489,6 +508,20 @@ Partial Public Class FORM_MAIN
         End Try
     End Sub
 
+    Private Sub ButtonBackup_Click(sender As Object, e As EventArgs) Handles ButtonBackup.Click
+        ToolStrip1.Refresh()
+        Try
+            DialogBackup.Dispose()
+        Catch ex As Exception
+
+        End Try
+        Try
+            DialogBackup.ShowDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub SupplierToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupplierToolStripMenuItem.Click
         ToolStrip1.Refresh()
         StatusLabelWait.Text = rm.GetString("String20")
@@ -531,6 +564,47 @@ Partial Public Class FORM_MAIN
         End Try
         Try
             DialogSupplierSettings.ShowDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub SettingsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem1.Click
+        ToolStrip1.Refresh()
+        Try
+            DialogCustomersSettings.Dispose()
+        Catch ex As Exception
+        End Try
+        Try
+            DialogCustomersSettings.ShowDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub MenuProgramSettings_Click(sender As Object, e As EventArgs) Handles MenuProgramSettings.Click
+        ToolStrip1.Refresh()
+        Try
+            DialogProgramSettings.Dispose()
+        Catch ex As Exception
+        End Try
+        Try
+            DialogProgramSettings.ShowDialog()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Internet > Settings opens the program settings on their Internet tab (browser choice,
+    ''' search page, home page).
+    ''' </summary>
+    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
+        ToolStrip1.Refresh()
+        Try
+            DialogProgramSettings.Dispose()
+        Catch ex As Exception
+        End Try
+        Try
+            DialogProgramSettings.TabControlColumns.SelectedTab = DialogProgramSettings.Internet
+            DialogProgramSettings.ShowDialog()
         Catch ex As Exception
 
         End Try

@@ -56,7 +56,7 @@ Partial Public Class FORM_MAIN
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub ButtonInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInvoice.Click
+    Private Sub ButtonInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInvoice.Click, WriteInvoiceToolStripMenuItem.Click
         Try
             ' The dialog is disposed so that each click starts a new number entry instead of
             ' reusing the last one's contents.

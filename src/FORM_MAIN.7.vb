@@ -128,6 +128,41 @@ Partial Public Class FORM_MAIN
 
     End Sub
 
+    Private Sub VATNumberValidationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VATNumberValidationToolStripMenuItem.Click
+        ToolStrip1.Refresh()
+
+        Dim url As String = ""
+        Select Case My.Settings.Language
+            Case "de"
+                url = My.Settings.VATValidationDE
+            Case Else
+                url = My.Settings.VATValidationEN
+        End Select
+
+        Try
+            StartInternet(url)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub InternetToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles InternetToolStripMenuItem1.Click
+        ToolStrip1.Refresh()
+        Try
+            StartInternet(My.Settings.MyDefaultHomepage)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub LinkLabelWWW_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelWWW.LinkClicked
+        Try
+            StartInternet(My.Settings.MyHomepage)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub MenuItemDigiSigner_Click(sender As Object, e As EventArgs) Handles MenuItemDigiSigner.Click
         ToolStrip1.Refresh()
         LabelMyBusiness.Refresh()

@@ -612,6 +612,20 @@ Partial Public Class FORM_MAIN
   End Sub
 #End Region
 
+#Region "EnterProductKeyToolStripMenuItem_Click"
+  Private Sub EnterProductKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterProductKeyToolStripMenuItem.Click
+    ToolStrip1.Refresh()
+    Try
+      DialogLicense.Dispose()
+    Catch ex As Exception
+    End Try
+    Try
+      DialogLicense.ShowDialog()
+    Catch ex As Exception
+    End Try
+  End Sub
+#End Region
+
 #Region "ContactToolStripMenuItem_Click"
   Private Sub ContactToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactToolStripMenuItem.Click
     'Update toolstrip

@@ -2577,6 +2577,24 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://evatr.bff-online.de/eVatR/")>  _
+        Public ReadOnly Property VATValidationDE() As String
+            Get
+                Return CType(Me("VATValidationDE"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://ec.europa.eu/taxation_customs/vies/")>  _
+        Public ReadOnly Property VATValidationEN() As String
+            Get
+                Return CType(Me("VATValidationEN"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("https://www.xe.com/de/currencyconverter/")>  _
         Public ReadOnly Property WaehrungsrechnerDE() As String
             Get
