@@ -181,6 +181,51 @@ Partial Public Class DialogProducts
             Me.OleDbConnection1.Close()
         End Try
     End Sub
+
+    Private Sub RemoveImage2()
+        Try
+            If Me.OleDbConnection1.State = ConnectionState.Closed Then
+                Me.OleDbConnection1.Open()
+            End If
+            Using UpdateCommand As New OleDbCommand("UPDATE Products SET Image2 = ? WHERE [No] = ?", Me.OleDbConnection1)
+                UpdateCommand.Parameters.AddWithValue("@Image2", String.Empty)
+                UpdateCommand.Parameters.AddWithValue("@No", NoTextBox.Text)
+                UpdateCommand.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+        Finally
+            Me.OleDbConnection1.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The picture box's menu works on the picture its radio button shows.
+    ''' </summary>
+    Private Sub ChangePictureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePictureToolStripMenuItem.Click
+        If RadioButtonImg2.Checked Then
+            ChangeImage2()
+        Else
+            ChangeImage1()
+        End If
+    End Sub
+
+    Private Sub RemovePictureToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemovePictureToolStripMenuItem1.Click
+        Dim Column As String = "Image1"
+        If RadioButtonImg2.Checked Then
+            RemoveImage2()
+            Column = "Image2"
+        Else
+            RemoveImage1()
+        End If
+        PictureBoxLarge.Image = Nothing
+        Try
+            ' The grid row keeps the same value as the database, so a later save does not bring the
+            ' picture back.
+            ProductsDataGridView.CurrentRow.Cells(Column).Value = String.Empty
+        Catch ex As Exception
+        End Try
+        ShowPreviewImages()
+    End Sub
 	
 #End Region
 
@@ -649,7 +694,7 @@ Partial Public Class DialogProducts
 #End Region
 
 #Region "WarehouseTextBox_KeyDown"
-    Private Sub WarehouseTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub WarehouseTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WarehouseComboBox.KeyDown
         If e.KeyCode = Keys.Enter Then
             StockMaxTextBox.Focus()
         End If

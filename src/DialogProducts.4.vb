@@ -188,16 +188,16 @@ Partial Public Class DialogProducts
 
         For Each r As DataGridViewRow In ProductsDataGridView.Rows
             Try
-                ' Each grid row's first cell is compared as exact text with the typed number. The
+                ' Each grid row's number cell is compared as exact text with the typed number. The
                 ' row being edited is skipped so it never matches itself. A row with an empty
-                ' first cell throws on ToString and is skipped by the catch.
-                If NoTextBox.Text.ToString = r.Cells(0).Value.ToString _
+                ' number cell throws on ToString and is skipped by the catch.
+                If NoTextBox.Text.ToString = r.Cells("ArticleNumber").Value.ToString _
                     And Not r Is ProductsDataGridView.CurrentRow Then
                     MessageBox.Show(FORM_MAIN.rm.GetString("String10") + vbLf + _
                         FORM_MAIN.rm.GetString("String11"), "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     ' On a duplicate, the current row's number is cleared and ShowMaxNumber is
                     ' called. Validation is also cancelled, so focus stays in the number box.
-                    ProductsDataGridView.CurrentRow.Cells(0).Value = DBNull.Value
+                    ProductsDataGridView.CurrentRow.Cells("ArticleNumber").Value = DBNull.Value
                     ShowMaxNumber()
                     e.Cancel = True
                 End If
@@ -601,6 +601,17 @@ Partial Public Class DialogProducts
         If e.KeyCode = Keys.Enter Then
             EMailTextBox.Focus()
         End If
+    End Sub
+
+    Private Sub EMailTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EMailTextBox.KeyDown
+        ' Enter in the last supplier field goes back to the supplier number.
+        If e.KeyCode = Keys.Enter Then
+            SupplierNoTextBox.Focus()
+        End If
+    End Sub
+
+    Private Sub EMailTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles EMailTextBox.LostFocus
+        EMailTextBox.Text = EMailTextBox.Text.Trim
     End Sub
 
     Private Sub SupplierNameComboBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SupplierNameComboBox.KeyDown

@@ -26,6 +26,166 @@ Partial Public Class DialogProducts
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A product chosen in the list can be taken over into the open invoice, delivery note or
+    ''' offer.
+    ''' </summary>
+    Private Sub ProductsDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsDataGridView.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        ButtonInvoice.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' A click on a thumbnail shows the product's first picture large (CellMouseEnter shows a hand
+    ''' there).
+    ''' </summary>
+    Private Sub ProductsDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsDataGridView.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> ImagePreview.Index Then Exit Sub
+        ShowImage1()
+        ShowZoomImage()
+    End Sub
+
+    ''' <summary>
+    ''' With an invoice, delivery note or offer open the product goes into it, else the product's
+    ''' card opens.
+    ''' </summary>
+    Private Sub ProductsDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        If ButtonInvoice.Visible Then
+            ButtonInvoice_Click(sender, e)
+        Else
+            TabControlItems.SelectedIndex = 1
+        End If
+    End Sub
+
+#End Region
+
+#Region "Search and filter"
+
+    ''' <summary>
+    ''' Marks every cell that holds the search text, as DialogCustomers.SearchDescription does, and
+    ''' scrolls to the first row with a match.
+    ''' </summary>
+    Private Sub ButtonSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSearch.Click
+        If TextBoxSearch.Text = String.Empty Then Exit Sub
+        Dim FirstRow As Int32 = -1
+        ProductsDataGridView.SelectionMode = DataGridViewSelectionMode.CellSelect
+        ProductsDataGridView.MultiSelect = True
+        ProductsDataGridView.ClearSelection()
+        For Each row As DataGridViewRow In ProductsDataGridView.Rows
+            For Each cell As DataGridViewCell In row.Cells
+                If cell.ColumnIndex <> ImagePreview.Index AndAlso Convert.ToString(cell.Value).IndexOf(TextBoxSearch.Text, StringComparison.CurrentCultureIgnoreCase) >= 0 Then
+                    cell.Selected = True
+                    If FirstRow = -1 Then FirstRow = row.Index
+                End If
+            Next
+        Next
+        If FirstRow > -1 Then ProductsDataGridView.FirstDisplayedScrollingRowIndex = FirstRow
+    End Sub
+
+    Private Sub TextBoxSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxSearch.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            ButtonSearch.PerformClick()
+        ElseIf e.KeyCode = Keys.Escape Then
+            e.SuppressKeyPress = True
+            ButtonClear.PerformClick()
+        End If
+    End Sub
+
+    Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
+        TextBoxSearch.Text = String.Empty
+        TextBoxSearch.Focus()
+        ProductsDataGridView.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        ProductsDataGridView.MultiSelect = False
+        ProductsDataGridView.ClearSelection()
+    End Sub
+
+    ''' <summary>
+    ''' Shows only the products of the group chosen in GroupComboBoxFilter; an empty group shows
+    ''' all.
+    ''' </summary>
+    Private Sub ButtonFilter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonFilter.Click
+        If GroupComboBoxFilter.Text = String.Empty Then
+            ProductsBindingSource.Filter = Nothing
+        Else
+            ProductsBindingSource.Filter = "[Group]='" & GroupComboBoxFilter.Text.Replace("'", "''") & "'"
+        End If
+        ' The grid's rows are made anew, so their thumbnails are put in again.
+        ShowPreviewImages()
+    End Sub
+
+    Private Sub ButtonClearFilter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonClearFilter.Click
+        GroupComboBoxFilter.Text = String.Empty
+        GroupComboBoxFilter.Focus()
+        ProductsBindingSource.Filter = Nothing
+        ShowPreviewImages()
+    End Sub
+
+    Private Sub GroupComboBoxFilter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GroupComboBoxFilter.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            ButtonFilter.PerformClick()
+        ElseIf e.KeyCode = Keys.Escape Then
+            e.SuppressKeyPress = True
+            ButtonClearFilter.PerformClick()
+        End If
+    End Sub
+
+#End Region
+
+#Region "Reports"
+
+    ''' <summary>
+    ''' The product list as a report; FormReportProducts resets the cursor when it shows.
+    ''' </summary>
+    Private Sub ButtonReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReport.Click
+        Me.Cursor = Cursors.WaitCursor
+        FORM_MAIN.StatusLabelWait.Text = rm.GetString("String20")
+        FORM_MAIN.StatusLabelWait.Visible = True
+        FORM_MAIN.StatusStrip1.Refresh()
+        Try
+            FormReportProducts.Dispose()
+        Catch ex As Exception
+
+        End Try
+        Try
+            FormReportProducts.Show()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Prints the current product's card: FormZoomPicture prints its picture with number, name,
+    ''' description, prices and tax rate read from this form.
+    ''' </summary>
+    Private Sub ButtonPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+        Try
+            FormZoomPicture.PictureBox1.Image = PictureBoxLarge.Image
+            FormZoomPicture.Show()
+            FormZoomPicture.ButtonPreview.PerformClick()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' DialogSupplier marks this product's supplier when it loads.
+    ''' </summary>
+    Private Sub ButtonShowSupplier_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonShowSupplier.Click
+        Try
+            DialogSupplier.Dispose()
+        Catch ex As Exception
+
+        End Try
+        Try
+            DialogSupplier.Show()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Showing Productitems"
@@ -148,6 +308,10 @@ Partial Public Class DialogProducts
     ''' and down buttons.
     ''' </summary>
     Private Sub StockTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StockTextBox.TextChanged
+        ProgressBarRefresh()
+    End Sub
+
+    Private Sub StockMinMaxTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StockMaxTextBox.LostFocus, StockMinTextBox.LostFocus
         ProgressBarRefresh()
     End Sub
 #End Region

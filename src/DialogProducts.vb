@@ -9,9 +9,10 @@ Partial Class DialogProducts
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Dim at class level declares a private field; it stays Nothing until it is assigned.
+    ''' The program's messages (WinFormStrings), as DialogCustomers reads them.
     ''' </summary>
-    Dim rm As System.Resources.ResourceManager
+    Dim rm As New System.Resources.ResourceManager("MyBusiness.WinFormStrings", _
+     System.Reflection.Assembly.GetExecutingAssembly())
     ''' <summary>
     ''' A Boolean field starts as False until it is set.
     ''' </summary>
