@@ -692,6 +692,13 @@ Partial Public Class DialogCustomers
                     OleDbConnectionStore.Close()
                 End Try
 
+                ' The bound row takes the name too, so saving the customer later does not write
+                ' the old picture back.
+                Try
+                    CType(CustomersBindingSource.Current, DataRowView)("Image") = fNewName
+                Catch ex As Exception
+
+                End Try
 
             End If
 
@@ -848,6 +855,12 @@ Partial Public Class DialogCustomers
 
                 OleDbCommandStore.Parameters.Clear()
                 OleDbConnectionStore.Close()
+
+            End Try
+
+            Try
+                CType(CustomersBindingSource.Current, DataRowView)("Image") = Chr(34)
+            Catch ex As Exception
 
             End Try
 

@@ -35,9 +35,9 @@ Partial Public Class DialogCustomers
                 ' The setting may hold the English or the German name. Any other value falls back
                 ' to customer-number order.
                 Select Case sortvalue
-                    Case "Customer", "Kunde"
+                    Case "Sort by Customer", "Customer", "Kunde"
                         Me.CustomersTableAdapter.FillByCompanyName(Me.StoreDataSetCustomers.Customers)
-                    Case "Number", "Nummer"
+                    Case "Sort by Number", "Number", "Nummer"
                         Me.CustomersTableAdapter.FillByCustomerNo(Me.StoreDataSetCustomers.Customers)
                     Case Else
                         Me.CustomersTableAdapter.FillByCustomerNo(Me.StoreDataSetCustomers.Customers)

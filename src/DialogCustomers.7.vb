@@ -269,7 +269,7 @@ Partial Public Class DialogCustomers
     ''' This saves on every loss of focus. Save errors are already shown inside
     ''' SaveDeliveryNotesDataGridViewChanges.
     ''' </summary>
-    Private Sub DeliveryNotesDataGridView_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeliveryNotesDataGridView_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeliveryNotesDataGridView.LostFocus
         Try
             SaveDeliveryNotesDataGridViewChanges()
         Catch ex As Exception
