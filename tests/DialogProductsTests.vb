@@ -1,0 +1,158 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' The product dialog's joined handlers, driven as a user drives them, against a Store made from
+''' src/Store.sql with three products. Message boxes are answered from a Timer.
+''' </summary>
+Public Class DialogProductsTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = TestDatabase.NewStore()
+    Private ReadOnly forms As Global.MyBusiness.My.MyProject.MyForms = Global.MyBusiness.My.MyProject.Forms
+    Private ReadOnly form As DialogProducts
+
+    Public Sub New()
+        ' Mono's Binding throws into the message loop where .NET reports a binding error and goes
+        ' on (a CheckState bound to a Boolean column, an empty date in a DateTimePicker); the
+        ' tests go on as a user's Continue in Mono's error box does.
+        AddHandler Application.ThreadException, AddressOf BindingError
+        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units, Image2) VALUES (1, 'Tools', 'Drill', 80, 20, 'pc', 'drill.jpg')")
+        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (2, 'Tools', 'Hammer', 12, 20, 'pc')")
+        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (3, 'Colours', 'White paint', 30, 20, 'l')")
+        With Global.MyBusiness.My.MySettings.Default
+            .SortProductsBy = "Number"
+            .DisplayProductsSearchFirst = True
+            .ShowThumbnailImages = False
+        End With
+        form = forms.DialogProducts
+    End Sub
+
+    Private Sub BindingError(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, AddressOf BindingError
+        If Not form.IsDisposed Then form.Dispose()
+    End Sub
+
+    Private Function Sql(ByVal text As String) As Object
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = text
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Sub Show()
+        form.Show()
+        Application.DoEvents()
+        ' Mono's DataGridView misses the rows that Load fills into its list; the list is given to
+        ' it again, as it shows them on .NET.
+        form.ProductsDataGridView.DataSource = Nothing
+        form.ProductsDataGridView.DataSource = form.ProductsBindingSource
+    End Sub
+
+    ''' <summary>Answers each message box that opens with OK.</summary>
+    Private Function AnswerOK() As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.GetType().Name = "MessageBoxForm" Then
+                                           open.DialogResult = DialogResult.OK
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Private Sub RaiseGridEvent(ByVal name As String, ByVal row As Integer)
+        GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
+            form.ProductsDataGridView, {New DataGridViewCellEventArgs(1, row)})
+    End Sub
+
+    <Fact>
+    Public Sub SearchMarksTheMatchingCellsAndClearEndsIt()
+        Show()
+        form.TextBoxSearch.Text = "PAINT"
+        form.ButtonSearch.PerformClick()
+        Dim marked As DataGridViewSelectedCellCollection = form.ProductsDataGridView.SelectedCells
+        Assert.Equal(1, marked.Count)
+        Assert.Equal("White paint", marked(0).Value)
+        form.ButtonClear.PerformClick()
+        Assert.Equal("", form.TextBoxSearch.Text)
+        Assert.Equal(0, form.ProductsDataGridView.SelectedCells.Count)
+        Assert.Equal(DataGridViewSelectionMode.FullRowSelect, form.ProductsDataGridView.SelectionMode)
+    End Sub
+
+    <Fact>
+    Public Sub TheGroupFilterShowsOneGroupAndClearingItShowsAll()
+        Show()
+        form.GroupComboBoxFilter.Text = "Tools"
+        form.ButtonFilter.PerformClick()
+        Assert.Equal(2, form.ProductsBindingSource.Count)
+        form.ButtonClearFilter.PerformClick()
+        Assert.Equal(3, form.ProductsBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ADoubleClickedProductGoesIntoTheOpenInvoice()
+        Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = False
+        forms.FORM_MAIN.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
+        Dim invoice As FormWriteInvoice = forms.FormWriteInvoice
+        Try
+            invoice.Show()
+            invoice.ButtonNewEmptyLine.PerformClick()
+            Show()
+            Assert.True(form.ButtonInvoice.Visible)
+            RaiseGridEvent("OnCellClick", 0)
+            Assert.True(form.ButtonInvoice.Enabled)
+            RaiseGridEvent("OnCellDoubleClick", 0)
+            Dim line As DataGridViewRow = invoice.InvoiceDetailsDataGridView.CurrentRow
+            Assert.Equal("Drill", line.Cells("Description").Value)
+            Assert.Equal(80.0, CDbl(line.Cells("Price").Value))
+            Assert.False(form.Visible)
+        Finally
+            invoice.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RemovingTheSecondPictureClearsItInTheStore()
+        Show()
+        form.TabControlItems.SelectedTab = form.TabPageItems
+        form.RadioButtonImg2.PerformClick()
+        form.RemovePictureToolStripMenuItem1.PerformClick()
+        Assert.Equal("", form.ProductsDataGridView.CurrentRow.Cells("Image2").Value)
+        form.Close()
+        Assert.Equal("", Sql("SELECT Image2 FROM Products WHERE [No] = 1"))
+    End Sub
+
+    ''' <summary>A new product given another product's number gets the next free number instead.</summary>
+    <Fact>
+    Public Sub ANumberAlreadyTakenIsReplacedByTheNextFreeOne()
+        Show()
+        form.ButtonNewItem.PerformClick()
+        form.NoTextBox.Text = "2"
+        Using AnswerOK()
+            ' Leaving the box validates it (Mono does not validate on a change of the active control).
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
+                form.NoTextBox, {New System.ComponentModel.CancelEventArgs()})
+        End Using
+        Assert.Equal("4", form.NoTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheReportButtonShowsTheProductList()
+        Show()
+        form.ButtonReport.PerformClick()
+        Assert.True(forms.FormReportProducts.Visible)
+        forms.FormReportProducts.Close()
+    End Sub
+
+End Class
