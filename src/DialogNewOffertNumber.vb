@@ -44,6 +44,7 @@ Public Class DialogNewOffertNumber
         End Try
 
         Try
+            FormWriteOffert.Text = FORM_MAIN.prmOffertNumber
             FormWriteOffert.ShowDialog()
         Catch ex As Exception
 

@@ -182,7 +182,7 @@ Public Class FormReportDeliveryNote
         Try
             Dim tableVAT As DataTable
             Dim rowVAT As DataRow
-            tableVAT = FormWriteInvoice.StoreDataSetVAT.Tables("VAT")
+            tableVAT = FormWriteDeliveryNote.StoreDataSetVAT.Tables("VAT")
             For Each rowVAT In tableVAT.Rows
                 i = i + 1
                 Select Case i
@@ -798,7 +798,6 @@ Public Class FormReportDeliveryNote
         'insert delivery note into DeliveryNotes table
         Try
             Try
-                Try
                     Select Case FORM_MAIN.LSOfferteInvoicedYN
                         Case "Y"
                             Dim strSQLInsert As String
@@ -896,9 +895,6 @@ Public Class FormReportDeliveryNote
                             AddTextParameter(strInvoiceMemoText)
                             OleDbCommandInvoices.ExecuteNonQuery()
                     End Select
-                Catch exInsert As Exception
-                    MsgBox(exInsert.Message)
-                End Try
 
             Catch Excep As Exception
                 'update the DeliveryNotes table

@@ -371,6 +371,16 @@ Public Class FormReportOffert
             End If
         End If
 
+        ' Terms of payment from the offer's payment controls: the deadline with its due date, else
+        ' the chosen method, where entry 0 is cash.
+        If FormWriteOffert.CheckBoxDeadline.Checked Then
+            FORM_MAIN.prmTermsOfPayment = My.Settings.DeadlineText & " " & FORM_MAIN.prmDueDate
+        ElseIf FormWriteOffert.ListBoxPayment.SelectedIndex = 0 Then
+            FORM_MAIN.prmTermsOfPayment = If(My.Settings.Language = "de", My.Settings.CashPaymentTextDE, My.Settings.CashPaymentTextEN)
+        ElseIf FormWriteOffert.ListBoxPayment.SelectedIndex > 0 Then
+            FORM_MAIN.prmTermsOfPayment = FormWriteOffert.ListBoxPayment.SelectedItem.ToString
+        End If
+
         ' VB arrays are sized by upper bound, so 35 gives 36 slots, 0 to 35. Each name must exist
         ' in the loaded report. If one call fails, none of the parameters are applied.
         Dim parameters(35) As Microsoft.Reporting.WinForms.ReportParameter

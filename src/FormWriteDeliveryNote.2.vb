@@ -9,7 +9,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' Order matters: connection strings are set before any Fill, and a quote's lines are copied
     ''' into DelNoteDetails before that table is filled, so the grid shows the copied lines.
     ''' </summary>
-    Private Sub FormWriteDeliveryNote_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormWriteDeliveryNote_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 #Region "Form Layout"
         Try
             Dim lDefault As New System.Drawing.Point(0, 0)
@@ -340,11 +340,73 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()
     End Sub
 
-    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormWriteDeliveryNote_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' This runs only when closing was not cancelled in FormClosing.
+        DialogNewDeliveryNumber.Close()
+        FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
+        FORM_MAIN.StatusLabelInvoiceNumber.Text = ""
+        ' The next delivery note starts empty rather than copying this offer again.
+        FORM_MAIN.OffertIntoLieferschein = False
+        FORM_MAIN.DeliveryNoteFreigeben()
+    End Sub
+
+    Private Sub FormWriteDeliveryNote_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            Me.Validate()
+            Me.DelNoteIntroductionBindingSource.EndEdit()
+            Me.DelNoteBodytext1BindingSource.EndEdit()
+            Me.DelNoteBodytext2BindingSource.EndEdit()
+            Me.DelNoteBodytext3BindingSource.EndEdit()
+            Me.DelNoteBodytext4BindingSource.EndEdit()
+            Me.DelNoteBodytext5BindingSource.EndEdit()
+            Me.TableAdapterManagerDelNoteIntroduction.UpdateAll(Me.DataSet_Store_DelNoteIntroduction)
+            Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+        Catch ex As Exception
+        End Try
+
+        Try
+            My.Settings.WriteDeliveryNoteHeight = Me.Height
+            My.Settings.WriteDeliveryNoteWidth = Me.Width
+        Catch ex As Exception
+        End Try
+
+        Try
+            ProcessCalculator.Kill()
+        Catch ex As Exception
+        End Try
+
+        If Me.DelNoteDetailsBindingSource.Count = 0 Then Return
+
+        ' Yes deletes the lines, No keeps them for the next delivery note, Cancel keeps the window
+        ' open.
+        Select Case MessageBox.Show(rm.GetString("String146"), "BusinessManager", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            Case DialogResult.Yes
+                Try
+                    Me.DeleteLieferscheinDetailsData()
+                Catch ex As Exception
+                End Try
+            Case DialogResult.No
+                Try
+                    Me.Validate()
+                    Me.DelNoteDetailsBindingSource.EndEdit()
+                    Me.TableAdapterManagerNotePositions.UpdateAll(Me.DataSet_Store_DelNoteDetails)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
+            Case DialogResult.Cancel
+                e.Cancel = True
+                Return
+        End Select
+
+        ' "2" reduces the stock when the delivery note is closed; "1" does it when it is saved.
+        If My.Settings.LSReduceStockWhen = "2" Then Me.LagerstandVerringern()
+    End Sub
+
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
         Try
             ' Kill throws when no process is running. The Catch swallows it and Finally starts the
             ' calculator in either case.
@@ -358,21 +420,21 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub DelNoteDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DelNoteDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelNoteDetailsBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the cell being edited, so UpdateAll writes it too.
         Me.Validate()
         Me.DelNoteDetailsBindingSource.EndEdit()
         Me.TableAdapterManagerNotePositions.UpdateAll(Me.DataSet_Store_DelNoteDetails)
     End Sub
 
-    Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
         Try
             Me.DelNoteDetailsBindingSource.RemoveCurrent()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub ButtonNewEmptyLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNewEmptyLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewEmptyLine.Click
         'neue Zeile neuer Artikel zu liste
         Try
             ' The new row is saved at once and the table is filled again so the row gets its
@@ -397,7 +459,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ButtonNewArticle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNewArticle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewArticle.Click
         ' The wait cursor is not reset in this method.
         Me.Cursor = Cursors.WaitCursor
 
@@ -431,7 +493,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonDeliveryNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeliveryNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeliveryNote.Click
         Me.Cursor = Cursors.WaitCursor
         ' The cursor and the status label are not reset in this method.
         FORM_MAIN.StatusLabelWait.Text = rm.GetString("String20")
@@ -467,7 +529,7 @@ Partial Public Class FormWriteDeliveryNote
     End Sub
 
 
-    Private Sub DelNoteDetailsDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellClick
 
         Try
             ' Column 15 is fixed by position, so adding or moving grid columns changes which
@@ -485,7 +547,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub DelNoteDetailsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellDoubleClick
         ' The wait cursor is not reset here, and a double-click on any cell opens the picker.
         Me.Cursor = Cursors.WaitCursor
         'Antragstellung zu Artikelpositionen

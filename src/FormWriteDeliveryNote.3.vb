@@ -14,7 +14,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' indexes, so reordering grid columns changes which edits trigger it. Each check has its own
     ''' Try, so a missing current cell is ignored instead of ending the handler.
     ''' </summary>
-    Private Sub DelNoteDetailsDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellEndEdit
         Try
             If DelNoteDetailsDataGridView.CurrentCell.ColumnIndex = 4 Then
                 CalculateValues()
@@ -160,7 +160,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' The VAT combo box is shown only while the tax-rate cell is entered. The row and column are
     ''' kept so the combo box can write back to that exact cell later.
     ''' </summary>
-    Private Sub DelNoteDetailsDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellEnter
         With DelNoteDetailsDataGridView
             Dim cell As DataGridViewCell = .Rows(e.RowIndex).Cells(e.ColumnIndex)
             If cell.OwningColumn.Name = "ColumnTaxRate" Then
@@ -176,7 +176,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Column 15 also recalculates on leave, in case the cell is left without an edit being ended.
     ''' </summary>
-    Private Sub DelNoteDetailsDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellLeave
         Try
             If DelNoteDetailsDataGridView.CurrentCell.ColumnIndex = 15 Then
                 CalculateValues()
@@ -188,7 +188,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Hides the VAT combo box again once the tax-rate cell has passed validation.
     ''' </summary>
-    Private Sub DelNoteDetailsDataGridView_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DelNoteDetailsDataGridView_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DelNoteDetailsDataGridView.CellValidated
         With DelNoteDetailsDataGridView
             Dim cell As DataGridViewCell = .Rows(e.RowIndex).Cells(e.ColumnIndex)
             If cell.OwningColumn.Name = "ColumnTaxRate" Then
@@ -202,7 +202,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' Puts the current cell back on the cell that failed to convert. The exception raised here is
     ''' caught right away and goes no further.
     ''' </summary>
-    Private Sub DelNoteDetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DelNoteDetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DelNoteDetailsDataGridView.DataError
 
         Try
             ', Edit-Modus fällt weg, keine Datenpruefung moeglich, Data bleiben im Grid:
@@ -219,7 +219,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' Checks the typed rate against the VAT table when the combo box loses focus. On no match, a
     ''' message is shown and focus is pulled back.
     ''' </summary>
-    Private Sub ComboBoxVATPercent_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxVATPercent_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxVATPercent.Leave
         Try
             Dim getVAT As String = ComboBoxVATPercent.Text.ToString
             Dim found As Boolean = False
@@ -262,7 +262,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ComboBoxVATPercent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxVATPercent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxVATPercent.SelectedIndexChanged
 
         Try
             ' Targets the cell saved in CellEnter, not whatever cell is current now.
@@ -277,7 +277,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ButtonTakeOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonTakeOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTakeOver.Click
         ' Fields are cleared first, so a customer that is not found leaves the form empty rather
         ' than holding the previous customer.
         DeleteCustomerDetails()
@@ -429,7 +429,7 @@ Partial Public Class FormWriteDeliveryNote
         End Select
     End Sub
 
-    Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
         DeleteCustomerDetails()
     End Sub
 
@@ -542,11 +542,11 @@ Partial Public Class FormWriteDeliveryNote
         ComboBoxSearch.AutoCompleteCustomSource = KeyColl
     End Sub
 
-    Private Sub ButtonAccept_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonAccept_Click_1(sender As Object, e As EventArgs) Handles ButtonAccept.Click
         TakeOverCustomer()
     End Sub
 
-    Private Sub ButtonDeleteCustomer_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonDeleteCustomer_Click_1(sender As Object, e As EventArgs) Handles ButtonDeleteCustomer.Click
         DeleteCustomerDetails()
     End Sub
 #End Region

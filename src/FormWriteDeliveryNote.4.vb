@@ -106,7 +106,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub CustomersDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub CustomersDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellClick
         Try
             ' If no row is current, the exception is swallowed and the search text stays
             ' unchanged.
@@ -117,7 +117,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub CustomersDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub CustomersDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellDoubleClick
         ' Fields are cleared first so that a failed takeover leaves none of the previous
         ' customer's data behind.
         DeleteCustomerDetails()
@@ -129,7 +129,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
         Try
             ' Disposing the default instance makes the next access create a fresh dialog, so
             ' settings are reloaded each time it opens.
@@ -145,16 +145,16 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ShowCustomerListToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowCustomerListToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ShowCustomerListToolStripMenuItem.Click
         ' The choice is stored in the settings. Each menu item unchecks the other one.
-        My.Settings.ShowCustomerList = True
+        My.Settings.ShowLSCustomerList = True
         GroupBoxCustomerList.Visible = True
         HideCustomerListToolStripMenuItem.Checked = False
 
     End Sub
 
-    Private Sub HideCustomerListToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        My.Settings.ShowCustomerList = False
+    Private Sub HideCustomerListToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HideCustomerListToolStripMenuItem.Click
+        My.Settings.ShowLSCustomerList = False
         GroupBoxCustomerList.Visible = False
         ShowCustomerListToolStripMenuItem.Checked = False
 
@@ -164,7 +164,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' SetCustomerDetails runs outside the Try, so its errors propagate while preview errors are
     ''' swallowed. The wait cursor and status label are not reset here.
     ''' </summary>
-    Private Sub ButtonInvoiceCustomer_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonInvoiceCustomer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonDeliveryCustomer.Click
         Me.Cursor = Cursors.WaitCursor
         FORM_MAIN.StatusLabelWait.Text = rm.GetString("String20")
         FORM_MAIN.StatusLabelWait.Visible = True
@@ -178,7 +178,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ButtonNewCustomer_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonNewCustomer_Click(sender As Object, e As EventArgs) Handles ButtonNewCustomer.Click
         ' The flag is set before the check below, so it stays set even when the method exits
         ' early.
         FormWriteDelNoteButtonNewCustomerClicked = True
@@ -251,7 +251,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub CheckBoxCompany_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CheckBoxCompany_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxCompany.CheckedChanged
         Try
             Call SetPrivateOrCompany()
         Catch ex As Exception
@@ -503,7 +503,7 @@ Partial Public Class FormWriteDeliveryNote
         getDatStr = "#" & dat.ToString("d", New CultureInfo("en-US")) & "#"
     End Function
 
-    Private Sub ButtonAddText1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText1.Click
 
         Try
             ' The new text block is committed and saved at once, so an empty row is written to the
@@ -522,7 +522,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ButtonDeleteText1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonDeleteText1_Click(sender As Object, e As EventArgs) Handles ButtonDeleteText1.Click
         Try
             Me.DelNoteIntroductionBindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -530,7 +530,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
         Try
             Validate()
-            Me.DelNoteDetailsBindingSource.EndEdit()
+            Me.DelNoteIntroductionBindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteIntroduction.UpdateAll(Me.DataSet_Store_DelNoteIntroduction)
         Catch ex As Exception
 
@@ -538,7 +538,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxIntroduction.CheckedChanged
         ' When unchecked, the introduction group is disabled and its grid hidden.
         Select Case CheckBoxIntroduction.Checked
             Case = False
@@ -553,7 +553,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Same sequence as ButtonInvoiceCustomer_Click.
     ''' </summary>
-    Private Sub ButtonDeliveryPreview_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonDeliveryPreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonDeliveryPreview.Click
         Me.Cursor = Cursors.WaitCursor
         FORM_MAIN.StatusLabelWait.Text = rm.GetString("String20")
         FORM_MAIN.StatusLabelWait.Visible = True
@@ -567,7 +567,7 @@ Partial Public Class FormWriteDeliveryNote
 
     End Sub
 
-    Private Sub ButtonAddText2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText2.Click
 
         Try
             ' As with the introduction texts, the new body text row is saved immediately.
@@ -585,7 +585,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonAddText3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText3.Click
 
         Try
             Me.DelNoteBodytext2BindingSource.AddNew()
@@ -602,7 +602,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonAddText4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText4.Click
 
         Try
             Me.DelNoteBodytext3BindingSource.AddNew()
@@ -618,7 +618,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonAddText5_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText5.Click
 
         Try
             Me.DelNoteBodytext4BindingSource.AddNew()
@@ -634,7 +634,7 @@ Partial Public Class FormWriteDeliveryNote
         End Try
     End Sub
 
-    Private Sub ButtonAddText6_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonAddText6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonAddText6.Click
 
         Try
             Me.DelNoteBodytext5BindingSource.AddNew()

@@ -7,7 +7,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' row of DelNoteBodytext1BindingSource and saves at once. With no current row the removal
     ''' throws, is ignored, and the save still runs.
     ''' </summary>
-    Private Sub ButtonDeleteText2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteText2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteText2.Click
         Try
             DelNoteBodytext1BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -29,7 +29,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Same remove-and-save steps for DelNoteBodytext2BindingSource.
     ''' </summary>
-    Private Sub ButtonDeleteText3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteText3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteText3.Click
         Try
             DelNoteBodytext2BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -46,7 +46,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Same remove-and-save steps for DelNoteBodytext3BindingSource.
     ''' </summary>
-    Private Sub ButtonDeleteText4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteText4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteText4.Click
         Try
             DelNoteBodytext3BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -63,7 +63,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Same remove-and-save steps for DelNoteBodytext4BindingSource.
     ''' </summary>
-    Private Sub ButtonDeleteText5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteText5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteText5.Click
         Try
             DelNoteBodytext4BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -80,7 +80,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Same remove-and-save steps for DelNoteBodytext5BindingSource.
     ''' </summary>
-    Private Sub ButtonDeleteText6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDeleteText6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteText6.Click
         Try
             DelNoteBodytext5BindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -191,7 +191,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' Each refresh has its own Try, so a failure in the count does not keep the total from
     ''' updating.
     ''' </summary>
-    Private Sub DelNoteDetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+    Private Sub DelNoteDetailsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DelNoteDetailsBindingSource.ListChanged
         Try
             LabelPositionenRefresh()
         Catch ex As Exception
@@ -295,57 +295,57 @@ Partial Public Class FormWriteDeliveryNote
     ''' Enter moves through the customer fields in a fixed ring, with the tax ID leading back to the
     ''' customer number.
     ''' </summary>
-    Private Sub TextBoxCustomerNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxCustomerNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCustomerNo.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxCompany.Focus()
         End If
     End Sub
-    Private Sub TextBoxCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCompany.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             ComboBoxAnrede.Focus()
         End If
     End Sub
-    Private Sub ComboBoxAnrede_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBoxAnrede_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBoxAnrede.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxTitle.Focus()
         End If
     End Sub
-    Private Sub TextBoxTitle_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxTitle_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxTitle.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             FamilyNameTextBox.Focus()
         End If
     End Sub
-    Private Sub FamilyNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FamilyNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FamilyNameTextBox.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             GivenNameTextBox.Focus()
         End If
     End Sub
-    Private Sub GivenNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub GivenNameTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GivenNameTextBox.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxStreet.Focus()
         End If
     End Sub
-    Private Sub TextBoxStreet_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxStreet_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxStreet.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxPostcode.Focus()
         End If
     End Sub
-    Private Sub TextBoxPostcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxPostcode_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPostcode.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxCity.Focus()
         End If
     End Sub
-    Private Sub TextBoxCity_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxCity_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCity.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxCountry.Focus()
         End If
     End Sub
-    Private Sub TextBoxCountry_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxCountry_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCountry.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxTaxID.Focus()
         End If
     End Sub
-    Private Sub TextBoxTaxID_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxTaxID_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxTaxID.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             TextBoxCustomerNo.Focus()
         End If
@@ -389,7 +389,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' A typed apostrophe is answered with an information message and marked handled so the
     ''' character is not processed further.
     ''' </summary>
-    Private Sub TabControlMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TabControlMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TabControlMain.KeyPress
         If e.KeyChar = "'" Then
             MsgBox(rm.GetString("String142"), MsgBoxStyle.Information, "BusinessManager")
             e.Handled = True

@@ -228,7 +228,8 @@ Partial Public Class FormWriteDeliveryNote
     ''' <summary>
     ''' Dim at class level declares a Private field, the same as the explicit Private fields below.
     ''' </summary>
-    Dim rm As Resources.ResourceManager
+    Dim rm As Resources.ResourceManager = _
+    New Resources.ResourceManager("MyBusiness.WinFormStrings", System.Reflection.Assembly.GetExecutingAssembly)
     ''' <summary>
     ''' Public String fields start as Nothing until this form or another one assigns them.
     ''' </summary>

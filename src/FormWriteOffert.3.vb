@@ -309,6 +309,15 @@ Partial Public Class FormWriteOffert
         ' erstellt einen Datumsprefix zum ersten Laden des Fenster
         Me.DatumPrefix = (Today.Year.ToString + Today.Month.ToString + Today.Day.ToString)
 
+        ' Payment methods, pay days and due date, as on the invoice.
+        Me.FillListBoxPayment()
+        Try
+            Me.ListBoxPayment.SelectedIndex = 0
+            Me.PayDaysNumericUpDown.Value = My.Settings.PayDays
+        Catch ex As Exception
+        End Try
+        Me.CalculateNewDueDate()
+
         ' setzt die Beschriftung der Textfelder je nach Sprachauswahl in den Einstellungen 
         Select Case My.Settings.Language
             ' Only these exact spellings match; "De" or "En" falls through to the English labels.

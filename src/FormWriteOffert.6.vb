@@ -236,6 +236,107 @@ Partial Public Class FormWriteOffert
         End Try
     End Sub
 
+    Private Sub OffertDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffertDetailsBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.OffertDetailsBindingSource.EndEdit()
+        Me.OffertTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertDetails)
+    End Sub
+
+    Private Sub OffertDetailsDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OffertDetailsDataGridView.CellClick
+        Try
+            ' The VAT combo takes the rate of the clicked TaxPercent cell; an empty cell shows 0.
+            If OffertDetailsDataGridView.CurrentCell.OwningColumn.Name = "TaxPercent" Then
+                ComboBoxVATPercent.Text = OffertDetailsDataGridView.CurrentCell.Value.ToString
+                If ComboBoxVATPercent.Text = "" Then ComboBoxVATPercent.Text = "0"
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub OffertDetailsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OffertDetailsDataGridView.CellDoubleClick
+        ' The picker fills the current line (DialogProducts.GetOffertData).
+        Try
+            DialogProducts.Show()
+            DialogProducts.TabControlItems.SelectedIndex = 0
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub OffertDetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles OffertDetailsDataGridView.DataError
+        ' A value that does not fit the column stays in its cell, which stays current, instead of
+        ' the grid's error dialog.
+        Try
+            OffertDetailsDataGridView.CurrentCell = OffertDetailsDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Zahlung"
+
+    ''' <summary>
+    ''' Entry 0 is always cash; the payment methods of the store (PayMethods.MethodL1) follow it.
+    ''' </summary>
+    Private Sub FillListBoxPayment()
+        ListBoxPayment.Items.Clear()
+        ListBoxPayment.Items.Add(If(My.Settings.Language = "de", "BARZAHLUNG", "CASH PAYMENT"))
+        Try
+            Dim adapter As New StoreDataSetPayMethodsTableAdapters.PayMethodsTableAdapter
+            Dim table As New StoreDataSetPayMethods.PayMethodsDataTable
+            adapter.Connection.ConnectionString = getConnStore()
+            adapter.Fill(table)
+            For Each row As DataRow In table.Rows
+                If row("MethodL1").ToString <> "" Then ListBoxPayment.Items.Add(row("MethodL1").ToString)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ListBoxPayment_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxPayment.SelectedIndexChanged
+        SetPayDaysEnabled(ListBoxPayment.SelectedIndex <> 0)
+    End Sub
+
+    Private Sub ListBoxPayment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxPayment.Click
+        ' Clicking the list leaves the deadline mode; cash or no choice has no pay days.
+        CheckBoxDeadline.Checked = False
+        TextBoxDeadline.Enabled = False
+        LabelDueDate.Enabled = False
+        LabelDeadline.Enabled = False
+        ListBoxPayment.SelectionMode = SelectionMode.One
+        SetPayDaysEnabled(ListBoxPayment.SelectedIndex > 0)
+    End Sub
+
+    Private Sub CheckBoxDeadline_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxDeadline.Click
+        ' A deadline replaces the payment method, so the list is locked until it is clicked again.
+        ListBoxPayment.SelectionMode = SelectionMode.None
+        SetPayDaysEnabled(True)
+        TextBoxDeadline.Enabled = True
+        LabelDueDate.Enabled = True
+        LabelDeadline.Enabled = True
+    End Sub
+
+    Private Sub SetPayDaysEnabled(ByVal enabled As Boolean)
+        PayDaysNumericUpDown.Enabled = enabled
+        LabelPayable.Enabled = enabled
+        LabelDaysPayable.Enabled = enabled
+    End Sub
+
+    Private Sub PayDaysNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PayDaysNumericUpDown.ValueChanged
+        CalculateNewDueDate()
+    End Sub
+
+    ''' <summary>
+    ''' The due date is the offer date plus the pay days; the offer report prints it.
+    ''' </summary>
+    Private Sub CalculateNewDueDate()
+        Try
+            FORM_MAIN.prmDueDate = FORM_MAIN.prmOffertDate.AddDays(Convert.ToInt32(PayDaysNumericUpDown.Value))
+            LabelDueDate.Text = FORM_MAIN.prmDueDate.ToShortDateString
+        Catch ex As Exception
+        End Try
+    End Sub
+
 #End Region
 
 End Class

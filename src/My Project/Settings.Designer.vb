@@ -2161,13 +2161,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public ReadOnly Property ShowLSCustomerList() As Boolean
+        Public Property ShowLSCustomerList() As Boolean
             Get
                 Return CType(Me("ShowLSCustomerList"),Boolean)
             End Get
+            Set
+                Me("ShowLSCustomerList") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2593,13 +2596,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("740")>  _
-        Public ReadOnly Property WriteDeliveryNoteHeight() As Integer
+        Public Property WriteDeliveryNoteHeight() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteHeight"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteHeight") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2614,13 +2620,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("1024")>  _
-        Public ReadOnly Property WriteDeliveryNoteWidth() As Integer
+        Public Property WriteDeliveryNoteWidth() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteWidth"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteWidth") = value
+            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
