@@ -383,7 +383,7 @@ Partial Public Class FormWriteDeliveryNote
 
         ' Yes deletes the lines, No keeps them for the next delivery note, Cancel keeps the window
         ' open.
-        Select Case MessageBox.Show(rm.GetString("String146"), "BusinessManager", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        Select Case MessageBox.Show(rm.GetString("String147"), "BusinessManager", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Case DialogResult.Yes
                 Try
                     Me.DeleteLieferscheinDetailsData()

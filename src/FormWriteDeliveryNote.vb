@@ -231,10 +231,11 @@ Partial Public Class FormWriteDeliveryNote
     Dim rm As Resources.ResourceManager = _
     New Resources.ResourceManager("MyBusiness.WinFormStrings", System.Reflection.Assembly.GetExecutingAssembly)
     ''' <summary>
-    ''' Public String fields start as Nothing until this form or another one assigns them.
+    ''' DatumPrefix starts as Nothing until Load assigns it. LSMemoText starts empty, as the report
+    ''' trims it when saving, and DialogLSMemo replaces it.
     ''' </summary>
     Public DatumPrefix As String
-    Public LSMemoText As String
+    Public LSMemoText As String = String.Empty
     ''' <summary>
     ''' TotalAmount and TotalAmountNet are Double, which stores values in binary: 0.1 + 0.2 gives
     ''' 0.30000000000000004, so round to two places before comparing or showing a sum.

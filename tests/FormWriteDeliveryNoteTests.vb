@@ -1,0 +1,176 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Message boxes opened while a test runs are answered from a Timer, in the order given; boxes
+''' beyond the list get OK.
+''' </summary>
+Friend Module MessageBoxAnswers
+    Public Function Answer(ParamArray results() As DialogResult) As Timer
+        Dim pending As New Queue(Of DialogResult)(results)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.GetType().Name = "MessageBoxForm" Then
+                                           open.DialogResult = If(pending.Count > 0, pending.Dequeue(), DialogResult.OK)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    ''' <summary>Runs a statement or query on an SQLite file of the test's folder.</summary>
+    Public Function Sql(ByVal file As String, ByVal text As String) As Object
+        Using connection As New SqliteConnection("Data Source=" & file)
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = text
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Module
+
+''' <summary>
+''' The delivery-note editor's joined handlers and its close, and the delivery-note report's save,
+''' against a Store made from src/Store.sql.
+''' </summary>
+Public Class FormWriteDeliveryNoteTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = TestDatabase.NewStore()
+    Private ReadOnly form As FormWriteDeliveryNote = Global.MyBusiness.My.MyProject.Forms.FormWriteDeliveryNote
+    Private ReadOnly main As FORM_MAIN = Global.MyBusiness.My.MyProject.Forms.FORM_MAIN
+    Private ReadOnly settings As Global.MyBusiness.My.MySettings = Global.MyBusiness.My.MySettings.Default
+
+    Public Sub New()
+        main.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
+        main.OffertIntoLieferschein = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.MyBusiness.My.MyProject.Forms.FormWriteDeliveryNote = Nothing
+    End Sub
+
+    Private Function Store(ByVal text As String) As Object
+        Return Sql(Path.Combine(folder, "Store.mdb"), text)
+    End Function
+
+    Private Function Period(ByVal text As String) As Object
+        Return Sql(Path.Combine(folder, settings.SelectedInvoiceDBName & ".mdb"), text)
+    End Function
+
+    Private Sub Show(ByVal editor As Form)
+        editor.Show()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub ANewLineIsSavedAndEditingItsQuantityWorksOutItsTotals()
+        Show(form)
+        form.ButtonNewEmptyLine.PerformClick()
+        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
+        Dim grid As DataGridView = form.DelNoteDetailsDataGridView
+        grid.Rows(0).Cells("ColumnPriceNet").Value = 10
+        grid.Rows(0).Cells("ColumnUnitWeight").Value = 2
+        grid.Rows(0).Cells("ColumnTaxRate").Value = 20
+        grid.CurrentCell = grid.Rows(0).Cells("ColumnQuantity")
+        grid.BeginEdit(False)
+        grid.EditingControl.Text = "3"
+        grid.EndEdit()
+        Assert.Equal(30.0, CDbl(grid.Rows(0).Cells("ColumnTotalPriceNet").Value))
+        Assert.Equal(6.0, CDbl(grid.Rows(0).Cells("ColumnTotalWeight").Value))
+        Assert.Equal(36.0, CDbl(grid.Rows(0).Cells("ColumnTotalPriceGross").Value))
+        Dim rm As New Resources.ResourceManager("MyBusiness.WinFormStrings", GetType(FormWriteDeliveryNote).Assembly)
+        Assert.Equal("1 " & rm.GetString("String24"), form.LabelPositionen.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AcceptTakesTheCustomerNamedInTheSearchBoxWithItsShippingAddress()
+        Store("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, DeliveryStreet, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 'Dock 4', 14)")
+        Show(form)
+        form.ComboBoxSearch.Text = "Miller Ltd"
+        form.ButtonAccept.PerformClick()
+        Assert.Equal("12", form.TextBoxCustomerNo.Text)
+        Assert.Equal("Miller Ltd", form.TextBoxCompany.Text)
+        Assert.Equal("Dock 4", form.TextBoxShippingStreet.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AnIntroductionTextIsAddedToTheStore()
+        Show(form)
+        form.TabControlMain.SelectedTab = form.StandardText
+        form.CheckBoxIntroduction.Checked = True
+        Application.DoEvents()
+        form.ButtonAddText1.PerformClick()
+        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteIntroduction"))
+    End Sub
+
+    <Fact>
+    Public Sub HidingTheCustomerListIsRememberedForTheNextDeliveryNote()
+        settings.ShowLSCustomerList = True
+        Show(form)
+        form.HideCustomerListToolStripMenuItem.PerformClick()
+        form.Dispose()
+        Dim nextNote As New FormWriteDeliveryNote()
+        Show(nextNote)
+        Assert.True(nextNote.HideCustomerListToolStripMenuItem.Checked)
+        nextNote.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAndDeletingTheLinesEmptiesThemAndReleasesTheLock()
+        Store("INSERT INTO DelNoteDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Store("UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'DeliveryNoteInProgress'")
+        Show(form)
+        form.Width = 900
+        Using Answer(DialogResult.Yes)
+            form.ButtonClose.PerformClick()
+        End Using
+        Assert.True(form.IsDisposed)
+        Assert.Equal(0L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
+        Assert.Equal(900, settings.WriteDeliveryNoteWidth)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAndKeepingTheLinesReducesTheStockWhenSetToReduceOnClose()
+        Store("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Store("INSERT INTO DelNoteDetails (Quantity, ProductNo, Description) VALUES (3, 4, 'Bolt')")
+        settings.LSReduceStockWhen = "2"
+        Show(form)
+        Using Answer(DialogResult.No, DialogResult.Yes)
+            form.Close()
+        End Using
+        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal(7.0, Store("SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub SavingTheSameDeliveryNoteAgainUpdatesItsRow()
+        Period("CREATE TABLE DeliveryNotes (AutoID INTEGER, strDeliveryNoteNo VARCHAR(50), DeliveryNoteDate DATETIME, CustomerName VARCHAR(50), intCustomerNo INTEGER, PDFDeliveryNoteID VARCHAR(50) PRIMARY KEY, TotalNet DOUBLE, TotalGross DOUBLE, IssuedByCompUser VARCHAR(50), strMemoM VARCHAR(5), strMemoText VARCHAR(255), Invoiced VARCHAR(5))")
+        settings.PDFLieferscheinPath = folder
+        Store("INSERT INTO DelNoteDetails (Quantity, PriceNet, TaxRate, TotalPriceNet, TotalPriceGross) VALUES (1, 5, 20, 5, 6)")
+        main.strDNNumber = "0007"
+        main.strLieferscheinTransDate = "#1/2/2025#"
+        main.prmCompanyName = "Miller Ltd"
+        main.LSOfferteInvoicedYN = ""
+        Show(form)
+        Using Answer()
+            For Each gross As Double In {6.0, 12.0}
+                Store("UPDATE DelNoteDetails SET TotalPriceNet = " & gross - 1 & ", TotalPriceGross = " & gross)
+                form.DelNoteDetailsTableAdapter.Fill(form.DataSet_Store_DelNoteDetails.DelNoteDetails)
+                Dim report As New FormReportDeliveryNote()
+                Show(report)
+                report.ButtonPDF.PerformClick()
+                report.Dispose()
+            Next
+        End Using
+        Assert.Equal(1L, Period("SELECT COUNT(*) FROM DeliveryNotes"))
+        Assert.Equal(12.0, Period("SELECT TotalGross FROM DeliveryNotes"))
+    End Sub
+
+End Class

@@ -1,0 +1,81 @@
+Imports System.IO
+Imports System.Windows.Forms
+
+''' <summary>
+''' The offer editor's handlers that had no code (navigator save, payment, grid), the terms its
+''' report prints, and the offer number dialog, against a Store made from src/Store.sql.
+''' </summary>
+Public Class FormWriteOffertTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = TestDatabase.NewStore()
+    Private ReadOnly form As FormWriteOffert = Global.MyBusiness.My.MyProject.Forms.FormWriteOffert
+    Private ReadOnly main As FORM_MAIN = Global.MyBusiness.My.MyProject.Forms.FORM_MAIN
+
+    Public Sub New()
+        main.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
+        Global.MyBusiness.My.MySettings.Default.CheckBoxDeadline = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.MyBusiness.My.MyProject.Forms.FormWriteOffert = Nothing
+    End Sub
+
+    Private Function Store(ByVal text As String) As Object
+        Return Sql(Path.Combine(folder, "Store.mdb"), text)
+    End Function
+
+    Private Sub Show()
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub ThePaymentMethodAndItsDueDateAreThoseTheReportPrints()
+        Store("INSERT INTO PayMethods (MethodL1) VALUES ('Bank transfer')")
+        main.prmOffertDate = #3/1/2025#
+        Show()
+        Assert.Equal(2, form.ListBoxPayment.Items.Count)
+        Assert.False(form.PayDaysNumericUpDown.Enabled)
+        form.ListBoxPayment.SelectedIndex = 1
+        Assert.True(form.PayDaysNumericUpDown.Enabled)
+        form.PayDaysNumericUpDown.Value = 10
+        Assert.Equal(#3/11/2025#, main.prmDueDate)
+        Dim report As New FormReportOffert()
+        report.Show()
+        Application.DoEvents()
+        report.Dispose()
+        Assert.Equal("Bank transfer", main.prmTermsOfPayment)
+    End Sub
+
+    <Fact>
+    Public Sub TheNavigatorSaveWritesTheEditedLine()
+        Store("INSERT INTO OffertDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Show()
+        form.OffertDetailsDataGridView.Rows(0).Cells("Quantity").Value = 4
+        form.OffertDetailsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(4.0, Store("SELECT Quantity FROM OffertDetails"))
+    End Sub
+
+    <Fact>
+    Public Sub TheNumberDialogOpensTheEditorUnderTheNewNumberAndClosingReleasesTheLock()
+        Dim dialog As DialogNewOffertNumber = Global.MyBusiness.My.MyProject.Forms.DialogNewOffertNumber
+        dialog.Show()
+        Application.DoEvents()
+        Dim title As String = Nothing
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       If title Is Nothing AndAlso Global.MyBusiness.My.MyProject.Forms.FormWriteOffert.Visible Then
+                                           title = Global.MyBusiness.My.MyProject.Forms.FormWriteOffert.Text
+                                           Global.MyBusiness.My.MyProject.Forms.FormWriteOffert.Close()
+                                       End If
+                                   End Sub
+            timer.Start()
+            dialog.ButtonYes.PerformClick()
+        End Using
+        Assert.Equal(main.prmOffertNumber, title)
+        Assert.False(dialog.Visible)
+        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'OffertInProgress' AND WertBoolean = 1"))
+    End Sub
+
+End Class
