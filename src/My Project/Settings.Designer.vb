@@ -2182,13 +2182,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public ReadOnly Property ShowLSCustomerList() As Boolean
+        Public Property ShowLSCustomerList() As Boolean
             Get
                 Return CType(Me("ShowLSCustomerList"),Boolean)
             End Get
+            Set
+                Me("ShowLSCustomerList") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2632,13 +2635,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("740")>  _
-        Public ReadOnly Property WriteDeliveryNoteHeight() As Integer
+        Public Property WriteDeliveryNoteHeight() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteHeight"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteHeight") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2653,13 +2659,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("1024")>  _
-        Public ReadOnly Property WriteDeliveryNoteWidth() As Integer
+        Public Property WriteDeliveryNoteWidth() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteWidth"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteWidth") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
