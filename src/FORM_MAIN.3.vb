@@ -128,7 +128,11 @@ Partial Public Class FORM_MAIN
 
         ' Asked before the company data and counts are loaded.
         If StartUpPasswordRequired() = True Then
-            LoginFormStart.ShowDialog()
+            ' Without the right password the program ends here.
+            If LoginFormStart.ShowDialog() <> DialogResult.OK Then
+                Me.Close()
+                Exit Sub
+            End If
         End If
 
         ' The adapters get the same connection string as OleDbConnectionStore before Fill uses

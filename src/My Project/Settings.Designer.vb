@@ -799,13 +799,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property FirstNameFirst() As Boolean
+        Public Property FirstNameFirst() As Boolean
             Get
                 Return CType(Me("FirstNameFirst"),Boolean)
             End Get
+            Set
+                Me("FirstNameFirst") = value
+            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
@@ -2422,13 +2425,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property TitleAndName() As Boolean
+        Public Property TitleAndName() As Boolean
             Get
                 Return CType(Me("TitleAndName"),Boolean)
             End Get
+            Set
+                Me("TitleAndName") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
