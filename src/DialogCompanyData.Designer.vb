@@ -133,7 +133,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxCompName1
         '
-        Me.TextBoxCompName1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "CompName1", True))
+        Me.TextBoxCompName1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "CompName1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxCompName1.Location = New System.Drawing.Point(190, 12)
         Me.TextBoxCompName1.Name = "TextBoxCompName1"
         Me.TextBoxCompName1.Size = New System.Drawing.Size(250, 20)
@@ -148,7 +148,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxCompName2
         '
-        Me.TextBoxCompName2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "CompName2", True))
+        Me.TextBoxCompName2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "CompName2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxCompName2.Location = New System.Drawing.Point(190, 40)
         Me.TextBoxCompName2.Name = "TextBoxCompName2"
         Me.TextBoxCompName2.Size = New System.Drawing.Size(250, 20)
@@ -163,7 +163,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxAddress1
         '
-        Me.TextBoxAddress1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Address1", True))
+        Me.TextBoxAddress1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Address1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxAddress1.Location = New System.Drawing.Point(190, 68)
         Me.TextBoxAddress1.Name = "TextBoxAddress1"
         Me.TextBoxAddress1.Size = New System.Drawing.Size(250, 20)
@@ -178,7 +178,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxAddress2
         '
-        Me.TextBoxAddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Address2", True))
+        Me.TextBoxAddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Address2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxAddress2.Location = New System.Drawing.Point(190, 96)
         Me.TextBoxAddress2.Name = "TextBoxAddress2"
         Me.TextBoxAddress2.Size = New System.Drawing.Size(250, 20)
@@ -193,7 +193,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxCity
         '
-        Me.TextBoxCity.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "City", True))
+        Me.TextBoxCity.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "City", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxCity.Location = New System.Drawing.Point(190, 124)
         Me.TextBoxCity.Name = "TextBoxCity"
         Me.TextBoxCity.Size = New System.Drawing.Size(250, 20)
@@ -208,7 +208,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxCountry
         '
-        Me.TextBoxCountry.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Country", True))
+        Me.TextBoxCountry.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Country", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxCountry.Location = New System.Drawing.Point(190, 152)
         Me.TextBoxCountry.Name = "TextBoxCountry"
         Me.TextBoxCountry.Size = New System.Drawing.Size(250, 20)
@@ -223,7 +223,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxPhone1
         '
-        Me.TextBoxPhone1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Phone1", True))
+        Me.TextBoxPhone1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Phone1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxPhone1.Location = New System.Drawing.Point(190, 180)
         Me.TextBoxPhone1.Name = "TextBoxPhone1"
         Me.TextBoxPhone1.Size = New System.Drawing.Size(250, 20)
@@ -238,7 +238,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxFax
         '
-        Me.TextBoxFax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Fax", True))
+        Me.TextBoxFax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Fax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxFax.Location = New System.Drawing.Point(190, 208)
         Me.TextBoxFax.Name = "TextBoxFax"
         Me.TextBoxFax.Size = New System.Drawing.Size(250, 20)
@@ -253,7 +253,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxEMail1
         '
-        Me.TextBoxEMail1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "EMail1", True))
+        Me.TextBoxEMail1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "EMail1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxEMail1.Location = New System.Drawing.Point(190, 236)
         Me.TextBoxEMail1.Name = "TextBoxEMail1"
         Me.TextBoxEMail1.Size = New System.Drawing.Size(250, 20)
@@ -268,7 +268,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxInternet1
         '
-        Me.TextBoxInternet1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Internet1", True))
+        Me.TextBoxInternet1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Internet1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxInternet1.Location = New System.Drawing.Point(190, 264)
         Me.TextBoxInternet1.Name = "TextBoxInternet1"
         Me.TextBoxInternet1.Size = New System.Drawing.Size(250, 20)
@@ -283,7 +283,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxTaxID
         '
-        Me.TextBoxTaxID.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "TaxID", True))
+        Me.TextBoxTaxID.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "TaxID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxTaxID.Location = New System.Drawing.Point(190, 292)
         Me.TextBoxTaxID.Name = "TextBoxTaxID"
         Me.TextBoxTaxID.Size = New System.Drawing.Size(250, 20)
@@ -298,7 +298,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxLogo1
         '
-        Me.TextBoxLogo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Logo1", True))
+        Me.TextBoxLogo1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Logo1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxLogo1.Location = New System.Drawing.Point(190, 320)
         Me.TextBoxLogo1.Name = "TextBoxLogo1"
         Me.TextBoxLogo1.Size = New System.Drawing.Size(250, 20)
@@ -321,7 +321,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxSender
         '
-        Me.TextBoxSender.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Sender", True))
+        Me.TextBoxSender.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Sender", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxSender.Location = New System.Drawing.Point(190, 12)
         Me.TextBoxSender.Name = "TextBoxSender"
         Me.TextBoxSender.Size = New System.Drawing.Size(250, 20)
@@ -348,7 +348,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxFooter1
         '
-        Me.TextBoxFooter1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer1", True))
+        Me.TextBoxFooter1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxFooter1.Location = New System.Drawing.Point(190, 12)
         Me.TextBoxFooter1.Name = "TextBoxFooter1"
         Me.TextBoxFooter1.Size = New System.Drawing.Size(250, 20)
@@ -363,7 +363,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxFooter2
         '
-        Me.TextBoxFooter2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer2", True))
+        Me.TextBoxFooter2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxFooter2.Location = New System.Drawing.Point(190, 40)
         Me.TextBoxFooter2.Name = "TextBoxFooter2"
         Me.TextBoxFooter2.Size = New System.Drawing.Size(250, 20)
@@ -378,7 +378,7 @@ Partial Class DialogCompanyData
         '
         'TextBoxFooter3
         '
-        Me.TextBoxFooter3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer3", True))
+        Me.TextBoxFooter3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CompanyBindingSource, "Footer3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBoxFooter3.Location = New System.Drawing.Point(190, 68)
         Me.TextBoxFooter3.Name = "TextBoxFooter3"
         Me.TextBoxFooter3.Size = New System.Drawing.Size(250, 20)

@@ -16,7 +16,6 @@ Public Class DialogCompanyData
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Try
-            Me.Validate()
             CompanyBindingSource.EndEdit()
             CompanyTableAdapter.Update(StoreDataSetCompany.Company)
         Catch ex As Exception
