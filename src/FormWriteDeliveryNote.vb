@@ -233,7 +233,7 @@ Partial Public Class FormWriteDeliveryNote
     ''' Public String fields start as Nothing until this form or another one assigns them.
     ''' </summary>
     Public DatumPrefix As String
-    Public LSMemoText As String
+    Public LSMemoText As String = String.Empty
     ''' <summary>
     ''' TotalAmount and TotalAmountNet are Double, which stores values in binary: 0.1 + 0.2 gives
     ''' 0.30000000000000004, so round to two places before comparing or showing a sum.

@@ -262,7 +262,7 @@ Partial Public Class FormWriteInvoice
     ''' </summary>
     Dim rm As System.Resources.ResourceManager
     Public DatumPrefix As String 'Rechnungsnummer
-    Public InvoiceMemoText As String
+    Public InvoiceMemoText As String = String.Empty
     ''' <summary>
     ''' These class-level fields are private and start at 0. Unlike locals, they keep their values
     ''' from one event handler to the next.
