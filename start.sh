@@ -8,10 +8,13 @@ if [ ! -f "$exe" ] || [ -n "$(find "$here/src" "$here/stubs" -path "$here/src/bi
       -o -type f -newer "$exe" -print -quit)" ]; then
   dotnet build "$here/src/MyBusiness.vbproj" -c Release -nologo -v q
 fi
-# The data folder of the settings' defaults, with Store.mdb made from src/Store.sql where it is missing.
+# The data folder of the settings' defaults, with Store.mdb and the sample period database
+# Business20XX.mdb made from their .sql files in src/ where they are missing.
 data=/var/tmp/MyBusiness/BusinessServerData
 mkdir -p "$data"/{Images,PDFInvoices,PDFDelivery,PDFOffer,Reports}
-[ -f "$data/Store.mdb" ] || sqlite3 -bail "$data/Store.mdb" < "$here/src/Store.sql" || { rm -f "$data/Store.mdb"; exit 1; }
+for db in Store Business20XX; do
+  [ -f "$data/$db.mdb" ] || sqlite3 -bail "$data/$db.mdb" < "$here/src/$db.sql" || { rm -f "$data/$db.mdb"; exit 1; }
+done
 export PATH="$here/stubs/bin:$PATH" MONO_IOMAP=all
 # The settings that hold program paths point at /var/tmp/MyBusiness/bin: this checkout's stand-ins.
 mkdir -p /var/tmp/MyBusiness && ln -sfn "$here/stubs/bin" /var/tmp/MyBusiness/bin

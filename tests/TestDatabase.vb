@@ -18,7 +18,7 @@ Public Module TestDatabase
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
             connection.Open()
             Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Store.sql"))
+                command.CommandText = File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Store.sql"))
                 command.ExecuteNonQuery()
             End Using
         End Using
