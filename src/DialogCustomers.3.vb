@@ -149,6 +149,8 @@ Partial Public Class DialogCustomers
 #Region "Load DialogCustomers"
     Private Sub DialogCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        MonoBindings.EnableFormatting(Me)
+
         Dim bAllCustomers As Boolean = True
 
         ' A form still at the origin has not been positioned, so it is centred instead.

@@ -2406,7 +2406,7 @@ Partial Class DialogCustomers
         '
         'CheckBoxCompany
         '
-        Me.CheckBoxCompany.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CustomersBindingSource, "IsCompany", True))
+        Me.CheckBoxCompany.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CustomersBindingSource, "IsCompany", True))
         resources.ApplyResources(Me.CheckBoxCompany, "CheckBoxCompany")
         Me.CheckBoxCompany.Name = "CheckBoxCompany"
         Me.CheckBoxCompany.UseVisualStyleBackColor = True
@@ -2425,7 +2425,7 @@ Partial Class DialogCustomers
         '
         'NoTaxCheckBox
         '
-        Me.NoTaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CustomersBindingSource, "NoTax", True))
+        Me.NoTaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CustomersBindingSource, "NoTax", True))
         Me.NoTaxCheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         resources.ApplyResources(Me.NoTaxCheckBox, "NoTaxCheckBox")
         Me.NoTaxCheckBox.Name = "NoTaxCheckBox"
@@ -2565,7 +2565,7 @@ Partial Class DialogCustomers
         '
         'NoReminderCheckBox
         '
-        Me.NoReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CustomersBindingSource, "NoReminder", True))
+        Me.NoReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CustomersBindingSource, "NoReminder", True))
         Me.NoReminderCheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         resources.ApplyResources(Me.NoReminderCheckBox, "NoReminderCheckBox")
         Me.NoReminderCheckBox.Name = "NoReminderCheckBox"

@@ -118,6 +118,8 @@ Partial Public Class DialogProducts
 
     Private Sub DialogProducts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        MonoBindings.EnableFormatting(Me)
+
         ' A stored location of 0,0 means no position is known yet, so the dialog is centred.
         If Me.Location = New Point(0, 0) Then CenterToScreen()
 

@@ -885,7 +885,7 @@ Partial Class DialogProducts
         Me.DiscountYesNoCheckBox.AccessibleName = Nothing
         resources.ApplyResources(Me.DiscountYesNoCheckBox, "DiscountYesNoCheckBox")
         Me.DiscountYesNoCheckBox.BackgroundImage = Nothing
-        Me.DiscountYesNoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProductsBindingSource, "DiscountYesNo", True))
+        Me.DiscountYesNoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProductsBindingSource, "DiscountYesNo", True))
         Me.DiscountYesNoCheckBox.Font = Nothing
         Me.DiscountYesNoCheckBox.Name = "DiscountYesNoCheckBox"
         Me.DiscountYesNoCheckBox.TabStop = False
@@ -1451,7 +1451,7 @@ Partial Class DialogProducts
         Me.YesNo1CheckBox.AccessibleName = Nothing
         resources.ApplyResources(Me.YesNo1CheckBox, "YesNo1CheckBox")
         Me.YesNo1CheckBox.BackgroundImage = Nothing
-        Me.YesNo1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProductsBindingSource, "YesNo1", True))
+        Me.YesNo1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProductsBindingSource, "YesNo1", True))
         Me.YesNo1CheckBox.Font = Nothing
         Me.YesNo1CheckBox.ForeColor = System.Drawing.SystemColors.ControlText
         Me.YesNo1CheckBox.Name = "YesNo1CheckBox"
@@ -1515,7 +1515,7 @@ Partial Class DialogProducts
         Me.DisplayWarehouseCheckBox.BackgroundImage = Nothing
         Me.DisplayWarehouseCheckBox.Checked = True
         Me.DisplayWarehouseCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.DisplayWarehouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProductsBindingSource, "DisplayWarehouse", True))
+        Me.DisplayWarehouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProductsBindingSource, "DisplayWarehouse", True))
         Me.DisplayWarehouseCheckBox.Font = Nothing
         Me.DisplayWarehouseCheckBox.ForeColor = System.Drawing.SystemColors.ControlText
         Me.DisplayWarehouseCheckBox.Name = "DisplayWarehouseCheckBox"

@@ -5,6 +5,8 @@ Partial Public Class FormWriteInvoice
     'EVENT FORM_LOAD
     Private Sub FormWriteInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        MonoBindings.EnableFormatting(Me)
+
         Try
             Dim pt As New Point(0, 0)
             ' A location of (0,0) is taken to mean no position was set, so the form is centred

@@ -612,7 +612,7 @@ Partial Class FormWriteInvoice
         Me.NoReminderCheckBox.AccessibleName = Nothing
         resources.ApplyResources(Me.NoReminderCheckBox, "NoReminderCheckBox")
         Me.NoReminderCheckBox.BackgroundImage = Nothing
-        Me.NoReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CustomersBindingSource, "NoReminder", True))
+        Me.NoReminderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CustomersBindingSource, "NoReminder", True))
         Me.NoReminderCheckBox.Font = Nothing
         Me.NoReminderCheckBox.Name = "NoReminderCheckBox"
         Me.NoReminderCheckBox.TabStop = False
