@@ -805,13 +805,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property FirstNameFirst() As Boolean
+        Public Property FirstNameFirst() As Boolean
             Get
                 Return CType(Me("FirstNameFirst"),Boolean)
             End Get
+            Set
+                Me("FirstNameFirst") = value
+            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
@@ -1249,40 +1252,52 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public ReadOnly Property LSAmountsVisible() As Boolean
+        Public Property LSAmountsVisible() As Boolean
             Get
                 Return CType(Me("LSAmountsVisible"),Boolean)
             End Get
+            Set
+                Me("LSAmountsVisible") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property LSCompUserVisible() As Boolean
+        Public Property LSCompUserVisible() As Boolean
             Get
                 Return CType(Me("LSCompUserVisible"),Boolean)
             End Get
+            Set
+                Me("LSCompUserVisible") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Lieferschein")>  _
-        Public ReadOnly Property LSPrefixDE() As String
+        Public Property LSPrefixDE() As String
             Get
                 Return CType(Me("LSPrefixDE"),String)
             End Get
+            Set
+                Me("LSPrefixDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Delivery note")>  _
-        Public ReadOnly Property LSPrefixEN() As String
+        Public Property LSPrefixEN() As String
             Get
                 Return CType(Me("LSPrefixEN"),String)
             End Get
+            Set
+                Me("LSPrefixEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1405,13 +1420,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property LSWeightVisible() As Boolean
+        Public Property LSWeightVisible() As Boolean
             Get
                 Return CType(Me("LSWeightVisible"),Boolean)
             End Get
+            Set
+                Me("LSWeightVisible") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1669,22 +1687,28 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Angebot")>  _
-        Public ReadOnly Property OFPrefixDE() As String
+        Public Property OFPrefixDE() As String
             Get
                 Return CType(Me("OFPrefixDE"),String)
             End Get
+            Set
+                Me("OFPrefixDE") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Offer")>  _
-        Public ReadOnly Property OFPrefixEN() As String
+        Public Property OFPrefixEN() As String
             Get
                 Return CType(Me("OFPrefixEN"),String)
             End Get
+            Set
+                Me("OFPrefixEN") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2173,13 +2197,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public ReadOnly Property ShowLSCustomerList() As Boolean
+        Public Property ShowLSCustomerList() As Boolean
             Get
                 Return CType(Me("ShowLSCustomerList"),Boolean)
             End Get
+            Set
+                Me("ShowLSCustomerList") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2434,13 +2461,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property TitleAndName() As Boolean
+        Public Property TitleAndName() As Boolean
             Get
                 Return CType(Me("TitleAndName"),Boolean)
             End Get
+            Set
+                Me("TitleAndName") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2589,6 +2619,24 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://evatr.bff-online.de/eVatR/")>  _
+        Public ReadOnly Property VATValidationDE() As String
+            Get
+                Return CType(Me("VATValidationDE"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://ec.europa.eu/taxation_customs/vies/")>  _
+        Public ReadOnly Property VATValidationEN() As String
+            Get
+                Return CType(Me("VATValidationEN"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("https://www.xe.com/de/currencyconverter/")>  _
         Public ReadOnly Property WaehrungsrechnerDE() As String
             Get
@@ -2605,13 +2653,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("740")>  _
-        Public ReadOnly Property WriteDeliveryNoteHeight() As Integer
+        Public Property WriteDeliveryNoteHeight() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteHeight"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteHeight") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2626,13 +2677,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("1024")>  _
-        Public ReadOnly Property WriteDeliveryNoteWidth() As Integer
+        Public Property WriteDeliveryNoteWidth() As Integer
             Get
                 Return CType(Me("WriteDeliveryNoteWidth"),Integer)
             End Get
+            Set
+                Me("WriteDeliveryNoteWidth") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
