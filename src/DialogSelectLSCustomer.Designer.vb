@@ -26,6 +26,7 @@ Partial Class DialogSelectLSCustomer
         Me.CustomersDataGridView = New System.Windows.Forms.DataGridView
         Me.ColumnCustomerNo = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ColumnCompanyName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ColumnFamilyName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ColumnCity = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.OK_Button = New System.Windows.Forms.Button
         Me.Cancel_Button = New System.Windows.Forms.Button
@@ -57,7 +58,7 @@ Partial Class DialogSelectLSCustomer
             Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.CustomersDataGridView.AutoGenerateColumns = False
         Me.CustomersDataGridView.BackgroundColor = System.Drawing.SystemColors.Control
-        Me.CustomersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColumnCustomerNo, Me.ColumnCompanyName, Me.ColumnCity})
+        Me.CustomersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColumnCustomerNo, Me.ColumnCompanyName, Me.ColumnFamilyName, Me.ColumnCity})
         Me.CustomersDataGridView.DataSource = Me.CustomersBindingSource
         Me.CustomersDataGridView.Location = New System.Drawing.Point(12, 12)
         Me.CustomersDataGridView.MultiSelect = False
@@ -80,7 +81,14 @@ Partial Class DialogSelectLSCustomer
         Me.ColumnCompanyName.DataPropertyName = "CompanyName"
         Me.ColumnCompanyName.HeaderText = "Customer"
         Me.ColumnCompanyName.Name = "ColumnCompanyName"
-        Me.ColumnCompanyName.Width = 220
+        Me.ColumnCompanyName.Width = 160
+        '
+        'ColumnFamilyName
+        '
+        Me.ColumnFamilyName.DataPropertyName = "FamilyName"
+        Me.ColumnFamilyName.HeaderText = "Family name"
+        Me.ColumnFamilyName.Name = "ColumnFamilyName"
+        Me.ColumnFamilyName.Width = 120
         '
         'ColumnCity
         '
@@ -137,6 +145,7 @@ Partial Class DialogSelectLSCustomer
     Friend WithEvents CustomersDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents ColumnCustomerNo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColumnCompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnFamilyName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColumnCity As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button

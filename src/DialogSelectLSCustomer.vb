@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class DialogSelectLSCustomer
 
-    ' The company name of the chosen customer, as the delivery notes carry it in CustomerName.
+    ' The company name of the chosen customer, or a private customer's family name, as the delivery
+    ' notes carry it in CustomerName.
     Public SelectedCustomer As String = ""
 
     Private Sub DialogSelectLSCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -19,6 +20,7 @@ Public Class DialogSelectLSCustomer
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         If CustomersBindingSource.Current Is Nothing Then Exit Sub
         SelectedCustomer = CType(CustomersBindingSource.Current, DataRowView)("CompanyName").ToString.Trim
+        If SelectedCustomer = "" Then SelectedCustomer = CType(CustomersBindingSource.Current, DataRowView)("FamilyName").ToString.Trim
         Try
             DialogDeliveryNotes.Dispose()
         Catch ex As Exception

@@ -10,6 +10,8 @@ Partial Public Class FormWriteDeliveryNote
     ''' into DelNoteDetails before that table is filled, so the grid shows the copied lines.
     ''' </summary>
     Private Sub FormWriteDeliveryNote_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoBindings.FollowNewRows(components)
+        MonoToolStrips.SizeTextBoxes(Me)
 #Region "Form Layout"
         Try
             Dim lDefault As New System.Drawing.Point(0, 0)
@@ -73,10 +75,6 @@ Partial Public Class FormWriteDeliveryNote
             Catch ex As Exception
                 MsgBox(ex.Message & vbLf & "CopyDelNoteDetailsToInvoiceDetails")
             End Try
-            Try
-                Me.CalculateValues()
-            Catch ex As Exception
-            End Try
         End If
 
 
@@ -90,6 +88,17 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteDetailsTableAdapter.Fill(Me.DataSet_Store_DelNoteDetails.DelNoteDetails)
         Catch ex As Exception
         End Try
+        ' The lines copied from an offer come without their totals: each is worked out once the
+        ' grid holds it, as an edit of the line would.
+        If FORM_MAIN.OffertIntoLieferschein = True Then
+            For Each row As DataGridViewRow In DelNoteDetailsDataGridView.Rows
+                Try
+                    DelNoteDetailsDataGridView.CurrentCell = row.Cells("ColumnQuantity")
+                    Me.CalculateValues()
+                Catch ex As Exception
+                End Try
+            Next
+        End If
         Try
             Me.CustomersTableAdapter.FillByCompanyName(Me.StoreDataSetCustomers.Customers)
         Catch ex As Exception
@@ -361,7 +370,10 @@ Partial Public Class FormWriteDeliveryNote
     End Sub
 
     Private Sub FormWriteDeliveryNote_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' This runs only when closing was not cancelled in FormClosing.
+        ' This runs only when closing was not cancelled in FormClosing. The number dialog is still
+        ' disabled by this editor's modal loop here, and Mono ignores Close on a disabled form, so
+        ' its DialogResult, which ends a modal dialog, is set first.
+        DialogNewDeliveryNumber.DialogResult = DialogResult.Cancel
         DialogNewDeliveryNumber.Close()
         FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
         FORM_MAIN.StatusLabelInvoiceNumber.Text = ""

@@ -516,6 +516,10 @@ Partial Public Class FormWriteDeliveryNote
             Validate()
             Me.DelNoteIntroductionBindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteIntroduction.UpdateAll(Me.DataSet_Store_DelNoteIntroduction)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteIntroductionTableAdapter.Fill(Me.DataSet_Store_DelNoteIntroduction.DelNoteIntroduction)
+            Me.DelNoteIntroductionBindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -580,6 +584,10 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext1BindingSource.EndEdit()
             Me.DelNoteBodytext1TableAdapter.Update(Me.DataSet_Store_DelNoteBodyText)
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteBodytext1TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext1)
+            Me.DelNoteBodytext1BindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -597,6 +605,10 @@ Partial Public Class FormWriteDeliveryNote
             Validate()
             Me.DelNoteBodytext2BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteBodytext2TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext2)
+            Me.DelNoteBodytext2BindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -613,6 +625,10 @@ Partial Public Class FormWriteDeliveryNote
             Validate()
             Me.DelNoteBodytext3BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteBodytext3TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext3)
+            Me.DelNoteBodytext3BindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -629,6 +645,10 @@ Partial Public Class FormWriteDeliveryNote
             Validate()
             Me.DelNoteBodytext4BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteBodytext4TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext4)
+            Me.DelNoteBodytext4BindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -646,6 +666,10 @@ Partial Public Class FormWriteDeliveryNote
             Validate()
             Me.DelNoteBodytext5BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
+            ' Filled again, as a new line of the document is, so the new row carries the number the
+            ' database gave it and later saves of the row find it.
+            Me.DelNoteBodytext5TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext5)
+            Me.DelNoteBodytext5BindingSource.MoveLast()
         Catch ex As Exception
 
         End Try

@@ -6,7 +6,10 @@ Partial Public Class FormWriteOffert
         Me.Close()
     End Sub
     Private Sub FormWriteOffert_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' This runs only when closing was not cancelled in FormClosing.
+        ' This runs only when closing was not cancelled in FormClosing. The number dialog is still
+        ' disabled by this editor's modal loop here, and Mono ignores Close on a disabled form, so
+        ' its DialogResult, which ends a modal dialog, is set first.
+        DialogNewOffertNumber.DialogResult = DialogResult.Cancel
         DialogNewOffertNumber.Close()
         FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
         FORM_MAIN.StatusLabelInvoiceNumber.Text = ""
@@ -121,6 +124,8 @@ Partial Public Class FormWriteOffert
         End Try
     End Sub
     Private Sub FormWriteOffert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoBindings.FollowNewRows(components)
+        MonoToolStrips.SizeTextBoxes(Me)
 
         ' prüfen ob die Fensterposition korrekt ist oder auf 0,0
         Try

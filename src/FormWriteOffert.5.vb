@@ -560,6 +560,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertIntroductionBindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertIntroductionTableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertIntroduction)
+      Me.OffertIntroductionBindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub
@@ -588,6 +592,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertBodytext1BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertBodytext1TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext1)
+      Me.OffertBodytext1BindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub
@@ -615,6 +623,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertBodytext2BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertBodytext2TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext2)
+      Me.OffertBodytext2BindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub
@@ -641,6 +653,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertBodytext3BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertBodytext3TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext3)
+      Me.OffertBodytext3BindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub
@@ -667,6 +683,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertBodytext4BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertBodytext4TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext4)
+      Me.OffertBodytext4BindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub
@@ -680,6 +700,10 @@ Partial Public Class FormWriteOffert
       Me.Validate()
       Me.OffertBodytext5BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
+      ' Filled again, as a new line of the document is, so the new row carries the number the
+      ' database gave it and later saves of the row find it.
+      Me.OffertBodytext5TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext5)
+      Me.OffertBodytext5BindingSource.MoveLast()
     Catch ex As Exception
     End Try
   End Sub

@@ -3,7 +3,10 @@
 ' check box or a date picker) throws instead of leaving the control as it is; and its
 ' ContainerControl.Validate does nothing, so the field being edited never reaches its row when a
 ' tool strip button saves. EnableFormatting sets formatting again on every binding of a form and lets
-' each one write its value as it changes.
+' each one write its value as it changes. Mono's BindingSource.AddNew also leaves the position on the
+' row that was current once the list has rows, so the EndEdit that follows commits that row and the
+' new one is dropped; FollowNewRows moves each binding source of a form onto the row its AddNew adds,
+' as .NET does.
 Public Module MonoBindings
 
     Public Sub EnableFormatting(ByVal parent As Control)
@@ -15,6 +18,21 @@ Public Module MonoBindings
                 End If
             Next
             EnableFormatting(child)
+        Next
+    End Sub
+
+    Public Sub FollowNewRows(ByVal components As System.ComponentModel.IContainer)
+        For Each component As System.ComponentModel.IComponent In components.Components
+            Dim current As BindingSource = TryCast(component, BindingSource)
+            If current Is Nothing Then Continue For
+            Dim adding As Boolean = False
+            AddHandler current.AddingNew, Sub() adding = True
+            AddHandler current.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                                If adding AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+                                                    adding = False
+                                                    If current.Position <> e.NewIndex Then current.Position = e.NewIndex
+                                                End If
+                                            End Sub
         Next
     End Sub
 

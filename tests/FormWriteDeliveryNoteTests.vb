@@ -173,4 +173,106 @@ Public Class FormWriteDeliveryNoteTests
         Assert.Equal(12.0, Period("SELECT TotalGross FROM DeliveryNotes"))
     End Sub
 
+    <Fact>
+    Public Sub IssuingADeliveryNoteWritesItsPdfItsRowAndItsLinesAndReducesTheStock()
+        TestDatabase.NewPeriod(folder)
+        settings.PDFLieferscheinPath = folder
+        settings.LSReduceStockWhen = "1"
+        Store("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Store("INSERT INTO DelNoteDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (3, 4, 'Bolt', 5, 20, 15, 3, 18)")
+        main.strDNNumber = "0008"
+        main.strLieferscheinNumber = "0008"
+        main.strLieferscheinTransDate = "#1/2/2025#"
+        main.prmCompanyName = "Miller Ltd"
+        main.LSOfferteInvoicedYN = ""
+        Show(form)
+        Dim report As New FormReportDeliveryNote()
+        Show(report)
+        Using Answer(DialogResult.Yes)
+            report.ButtonPDF.PerformClick()
+        End Using
+        report.Dispose()
+        Dim id As String = settings.SelectedInvoiceDBName & form.DatumPrefix & "_0008"
+        Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
+        Assert.Equal(18.0, Period("SELECT TotalGross FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
+        Assert.Equal("Bolt", Period("SELECT Description FROM AllDelNoteDetails WHERE PDFDeliveryNoteID = '" & id & "'"))
+        Assert.Equal("1", main.LabelTotalLieferscheine.Text)
+        Assert.Equal(7.0, Store("SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub ASecondLineIsAddedBelowTheFirst()
+        Show(form)
+        form.ButtonNewEmptyLine.PerformClick()
+        form.DelNoteDetailsDataGridView.Rows(0).Cells("ColumnDescription").Value = "Bolt"
+        form.ButtonNewEmptyLine.PerformClick()
+        Assert.Equal(2L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal("Bolt", Store("SELECT Description FROM DelNoteDetails ORDER BY AutoID LIMIT 1"))
+    End Sub
+
+    <Fact>
+    Public Sub ATextWrittenIntoAnAddedLineIsSavedWithTheNextOne()
+        Show(form)
+        form.TabControlMain.SelectedTab = form.StandardText
+        form.CheckBoxIntroduction.Checked = True
+        Application.DoEvents()
+        form.ButtonAddText1.PerformClick()
+        form.DataGridViewIntroduction.Rows(0).Cells("ColumnIntroduction").Value = "Delivered as agreed"
+        form.ButtonAddText1.PerformClick()
+        Assert.Equal(2L, Store("SELECT COUNT(*) FROM DelNoteIntroduction"))
+        Assert.Equal("Delivered as agreed", Store("SELECT Text1 FROM DelNoteIntroduction ORDER BY AutoID LIMIT 1"))
+    End Sub
+
+    <Fact>
+    Public Sub AnOfferTurnedIntoADeliveryNoteBringsItsLinesWithTheirTotalsAndIsMarkedDelivered()
+        TestDatabase.NewPeriod(folder)
+        Period("INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName, DelNoteYN) VALUES ('OF1', 'OF1', 'Miller Ltd', 'N')")
+        Period("INSERT INTO AllOffertDetails (PDFOffertID, Quantity, ProductNo, Description, PriceNet, TaxRate) VALUES ('OF1', 2, 4, 'Bolt', 10, 20)")
+        settings.PDFLieferscheinPath = folder
+        settings.LSReduceStockWhen = "2"
+        main.OffertIntoLieferschein = True
+        main.OffertIntoLSOffertID = "OF1"
+        main.strDNNumber = "0009"
+        main.strLieferscheinNumber = "0009"
+        main.strLieferscheinTransDate = "#1/2/2025#"
+        main.LSOfferteInvoicedYN = ""
+        Show(form)
+        Assert.Equal(24.0, CDbl(form.DelNoteDetailsDataGridView.Rows(0).Cells("ColumnTotalPriceGross").Value))
+        Dim report As New FormReportDeliveryNote()
+        Show(report)
+        Using Answer()
+            report.ButtonPDF.PerformClick()
+        End Using
+        report.Dispose()
+        Assert.Equal(24.0, Period("SELECT TotalGross FROM DeliveryNotes"))
+        Assert.Equal("Y", Period("SELECT DelNoteYN FROM Offerte WHERE PDFOffertID = 'OF1'"))
+    End Sub
+
+    <Fact>
+    Public Sub TheNumberDialogClosesWithTheEditorItOpenedAndFreesTheLock()
+        Dim dialog As DialogNewDeliveryNumber = Global.MyBusiness.My.MyProject.Forms.DialogNewDeliveryNumber
+        Dim title As String = Nothing
+        Dim waited As Integer = 0
+        AddHandler dialog.Shown, Sub() dialog.ButtonYes.PerformClick()
+        Dim result As DialogResult
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       Dim editor As FormWriteDeliveryNote = Global.MyBusiness.My.MyProject.Forms.FormWriteDeliveryNote
+                                       If title Is Nothing Then
+                                           If editor.Visible Then title = editor.Text : editor.Close()
+                                       Else
+                                           ' The user's Cancel, should the dialog have stayed open.
+                                           waited += 1
+                                           If waited = 20 Then dialog.DialogResult = DialogResult.Abort
+                                       End If
+                                   End Sub
+            timer.Start()
+            result = dialog.ShowDialog()
+        End Using
+        dialog.Dispose()
+        Assert.Equal(DialogResult.Cancel, result)
+        Assert.Equal(main.prmLieferscheinNumber, title)
+        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
+    End Sub
+
 End Class

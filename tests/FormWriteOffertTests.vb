@@ -25,6 +25,10 @@ Public Class FormWriteOffertTests
         Return Sql(Path.Combine(folder, "Store.mdb"), text)
     End Function
 
+    Private Function Period(ByVal text As String) As Object
+        Return Sql(Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"), text)
+    End Function
+
     Private Sub Show()
         form.Show()
         Application.DoEvents()
@@ -76,6 +80,30 @@ Public Class FormWriteOffertTests
         Assert.Equal(main.prmOffertNumber, title)
         Assert.False(dialog.Visible)
         Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'OffertInProgress' AND WertBoolean = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub IssuingAnOfferWritesItsPdfItsRowAndItsLines()
+        TestDatabase.NewPeriod(folder)
+        Global.MyBusiness.My.MySettings.Default.PDFOffertPath = folder
+        Store("INSERT INTO OffertDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 'Bolt', 10, 20, 20, 4, 24)")
+        main.strOFNumber = "0005"
+        main.strOffertNumber = "0005"
+        main.strOffertTransDate = "#3/1/2025#"
+        main.prmOffertDate = #3/1/2025#
+        Show()
+        Dim report As New FormReportOffert()
+        report.Show()
+        Application.DoEvents()
+        Using Answer()
+            report.ButtonSave.PerformClick()
+        End Using
+        report.Dispose()
+        Dim id As String = Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & form.DatumPrefix & "_0005"
+        Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
+        Assert.Equal(24.0, Period("SELECT OffertTotalGross FROM Offerte WHERE PDFOffertID = '" & id & "'"))
+        Assert.Equal("Bolt", Period("SELECT Description FROM AllOffertDetails WHERE PDFOffertID = '" & id & "'"))
+        Assert.Equal("1", main.LabelTotalOfferte.Text)
     End Sub
 
 End Class

@@ -27,6 +27,20 @@ Public Module TestDatabase
     End Function
 
     ''' <summary>
+    ''' Makes in the folder the period database that SelectedInvoiceDBName names, from src/Business20XX.sql
+    ''' (copied beside the tests), as the start script makes the sample one.
+    ''' </summary>
+    Public Sub NewPeriod(ByVal folder As String)
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"))
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Business20XX.sql"))
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' An open connection of the program's own OleDbConnection (the stand-in) to the Store that
     ''' getConnStore names. Tests see System.Data's OleDb too, so it comes typed as DbConnection.
     ''' </summary>
