@@ -595,7 +595,7 @@ Partial Public Class DialogCustomers
 
     End Sub
 
-    Private Sub RefreshLieferscheinList()
+    Public Sub RefreshLieferscheinList()
 
 
         Try

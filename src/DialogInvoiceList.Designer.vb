@@ -102,14 +102,14 @@ Partial Class DialogInvoiceList
         Me.CustomerName.DataPropertyName = "CustomerName"
         Me.CustomerName.HeaderText = "Customer"
         Me.CustomerName.Name = "CustomerName"
-        Me.CustomerName.Width = 160
+        Me.CustomerName.Width = 145
         '
         'CustomerNo
         '
         Me.CustomerNo.DataPropertyName = "CustomerNo"
         Me.CustomerNo.HeaderText = "Customer no."
         Me.CustomerNo.Name = "CustomerNo"
-        Me.CustomerNo.Width = 70
+        Me.CustomerNo.Width = 85
         '
         'InvoiceReceivableDebit
         '

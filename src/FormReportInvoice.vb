@@ -37,9 +37,12 @@ Public Class FormReportInvoice
     End Sub
 
     ''' <summary>
-    ''' Disposing makes the next use of the default instance a new form, which loads afresh.
+    ''' Disposing makes the next use of the default instance a new form, which loads afresh. The
+    ''' wait status and cursor are reset here too, as the other report forms do: where the form is
+    ''' never activated (no window manager), they stayed.
     ''' </summary>
     Private Sub FormReportInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        FormReportInvoice_Activated(sender, e)
         Try
             Me.Dispose()
         Catch ex As Exception
@@ -253,6 +256,16 @@ Public Class FormReportInvoice
             FORM_MAIN.GetInvoicesPeriod()
         Catch ex As Exception
         End Try
+        ' The customer's list shows the billed delivery note or offer as invoiced at once, as
+        ' FormReportDeliveryNote does for an offer turned into a delivery note; left as it was, it
+        ' let the same note be billed again.
+        If DialogCustomers.TabControlCustomerDetails.Visible Then
+            Try
+                If FORM_MAIN.LieferscheinVerrechnen Then DialogCustomers.RefreshLieferscheinList()
+                If FORM_MAIN.OffertVerrechnen Then DialogCustomers.RefreshAngeboteList()
+            Catch ex As Exception
+            End Try
+        End If
         If My.Settings.ReduceStockWhen = "1" Then
             Try
                 FormWriteInvoice.LagerstandVerringern()

@@ -164,7 +164,9 @@ Partial Public Class FormWriteInvoice
                 preis = Convert.ToDecimal(row.Cells("Price").Value)
 
                 If preis >= 0 Then
-                    row.Cells("Price").Selected = True
+                    ' Made current, not only selected: CalculateValues works out the current row,
+                    ' and the totals of the other lines kept their positive values.
+                    InvoiceDetailsDataGridView.CurrentCell = row.Cells("Price")
                     Dim result As DialogResult = MessageBox.Show(FORM_MAIN.rm.GetString("String97"), _
                                                             "BusinessManager", MessageBoxButtons.OKCancel, _
                                                             MessageBoxIcon.Question, _
@@ -312,7 +314,10 @@ Partial Public Class FormWriteInvoice
     End Sub
 
     Private Sub FormWriteInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' This runs only when closing was not cancelled in FormClosing.
+        ' This runs only when closing was not cancelled in FormClosing. Mono ignores Close on a
+        ' disabled form, and this form's ShowDialog keeps the number dialog disabled until after
+        ' this event; left open, it kept the main window disabled.
+        DialogNewInvoiceNumber.Enabled = True
         DialogNewInvoiceNumber.Close()
         FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
         FORM_MAIN.StatusLabelInvoiceNumber.Text = ""

@@ -128,6 +128,7 @@ Partial Public Class FormWriteInvoice
 			TextBoxCity.Text = String.Empty
 			TextBoxCountry.Text = String.Empty
 			TextBoxTaxID.Text = String.Empty
+			TextBoxUID.Text = String.Empty
 			NumericUpDownReminder.Value = My.Settings.ReminderDays
 			TextBoxTitle.Enabled = True
 			CheckBoxCompany.Checked = False
@@ -571,6 +572,8 @@ Partial Public Class FormWriteInvoice
 	Private Sub ButtonAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd1.Click
 		Try
 			Bodytext1BindingSource.AddNew()
+			' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+			Bodytext1BindingSource.MoveLast()
 		Catch ex As Exception
 
 		End Try
@@ -578,6 +581,10 @@ Partial Public Class FormWriteInvoice
 			Me.Validate()
 			Bodytext1BindingSource.EndEdit()
 			Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
+			' Refilled, so that the new row has the number the database gave it: with the one the
+			' DataSet made up, the text typed into it later was never saved.
+			Me.Bodytext1TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext1)
+			Bodytext1BindingSource.MoveLast()
 		Catch ex As Exception
 		End Try
 	End Sub
@@ -603,6 +610,8 @@ Partial Public Class FormWriteInvoice
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd2.Click
 		Try
 			Bodytext2BindingSource.AddNew()
+			' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+			Bodytext2BindingSource.MoveLast()
 		Catch ex As Exception
 
 		End Try
@@ -610,6 +619,10 @@ Partial Public Class FormWriteInvoice
 			Me.Validate()
 			Bodytext2BindingSource.EndEdit()
 			Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
+			' Refilled, so that the new row has the number the database gave it: with the one the
+			' DataSet made up, the text typed into it later was never saved.
+			Me.Bodytext2TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext2)
+			Bodytext2BindingSource.MoveLast()
 		Catch ex As Exception
 		End Try
 	End Sub

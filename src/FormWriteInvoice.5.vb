@@ -61,6 +61,8 @@ Partial Public Class FormWriteInvoice
             ' AddNew on a list that cannot add throws; the error is ignored and the save below
             ' still runs.
             Bodytext3BindingSource.AddNew()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            Bodytext3BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -70,6 +72,10 @@ Partial Public Class FormWriteInvoice
             Me.Validate()
             Bodytext3BindingSource.EndEdit()
             Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
+            ' Refilled, so that the new row has the number the database gave it: with the one the
+            ' DataSet made up, the text typed into it later was never saved.
+            Me.Bodytext3TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext3)
+            Bodytext3BindingSource.MoveLast()
         Catch ex As Exception
         End Try
     End Sub
@@ -77,6 +83,8 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAdd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd4.Click
         Try
             Bodytext4BindingSource.AddNew()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            Bodytext4BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -84,6 +92,10 @@ Partial Public Class FormWriteInvoice
             Me.Validate()
             Bodytext4BindingSource.EndEdit()
             Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
+            ' Refilled, so that the new row has the number the database gave it: with the one the
+            ' DataSet made up, the text typed into it later was never saved.
+            Me.Bodytext4TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext4)
+            Bodytext4BindingSource.MoveLast()
         Catch ex As Exception
         End Try
     End Sub
@@ -121,6 +133,8 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAddIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddIntro.Click
         Try
             IntroductionBindingSource.AddNew()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            IntroductionBindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -128,6 +142,10 @@ Partial Public Class FormWriteInvoice
             Me.Validate()
             IntroductionBindingSource.EndEdit()
             Me.TableAdapterManager3.UpdateAll(Me.StoreDataSetIntroduction)
+            ' Refilled, so that the new row has the number the database gave it: with the one the
+            ' DataSet made up, the text typed into it later was never saved.
+            Me.IntroductionTableAdapter.Fill(Me.StoreDataSetIntroduction.Introduction)
+            IntroductionBindingSource.MoveLast()
         Catch ex As Exception
         End Try
     End Sub
@@ -149,6 +167,8 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAddExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddExtra1.Click
         Try
             Extratext1BindingSource.AddNew()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            Extratext1BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -156,6 +176,10 @@ Partial Public Class FormWriteInvoice
             Me.Validate()
             Extratext1BindingSource.EndEdit()
             Me.TableAdapterManager4.UpdateAll(Me.StoreDataSetExtratext)
+            ' Refilled, so that the new row has the number the database gave it: with the one the
+            ' DataSet made up, the text typed into it later was never saved.
+            Me.Extratext1TableAdapter.Fill(Me.StoreDataSetExtratext.Extratext1)
+            Extratext1BindingSource.MoveLast()
         Catch ex As Exception
         End Try
     End Sub

@@ -144,4 +144,61 @@ Public Class FormWriteInvoiceTests
         Assert.Equal(7.0, Sql("SELECT Stock FROM Products WHERE [No] = 4"))
     End Sub
 
+    <Fact>
+    Public Sub ASecondNewLineIsSavedToo()
+        Show()
+        form.ButtonNewEmptyLine.PerformClick()
+        form.InvoiceDetailsDataGridView.Rows(0).Cells("Quantity").Value = 2
+        form.ButtonNewEmptyLine.PerformClick()
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(2.0, Sql("SELECT Quantity FROM InvoiceDetails ORDER BY AutoID LIMIT 1"))
+    End Sub
+
+    <Fact>
+    Public Sub ATextTypedIntoANewTextIsSavedWithTheNextSave()
+        Show()
+        form.TabControl1.SelectedTab = form.StandardText
+        form.CheckBoxText1.Checked = True
+        Application.DoEvents()
+        form.ButtonAdd1.PerformClick()
+        Dim grid As DataGridView = form.Bodytext1DataGridView1
+        grid.CurrentCell = grid.Rows(0).Cells(0)
+        grid.BeginEdit(False)
+        grid.EditingControl.Text = "Payable without deduction"
+        grid.EndEdit()
+        form.ButtonAdd1.PerformClick()
+        Assert.Equal("Payable without deduction", Sql("SELECT Text1 FROM Bodytext1 ORDER BY AutoID LIMIT 1"))
+    End Sub
+
+    ''' <summary>
+    ''' The way the main window opens the editor: the number dialog's Write invoice, then the
+    ''' editor's Close. The window behind (here a plain form) is usable again afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingTheEditorOpenedFromTheNumberDialogGivesTheWindowBehindBack()
+        Dim behind As New Form()
+        behind.Show()
+        Application.DoEvents()
+        Dim forms As Global.MyBusiness.My.MyProject.MyForms = Global.MyBusiness.My.MyProject.Forms
+        Dim stage As Integer = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       If stage = 0 AndAlso forms.DialogNewInvoiceNumber.Visible Then
+                                           stage = 1
+                                           behind.BeginInvoke(New MethodInvoker(AddressOf forms.DialogNewInvoiceNumber.ButtonYes.PerformClick))
+                                       ElseIf stage = 1 AndAlso forms.FormWriteInvoice.Visible Then
+                                           stage = 2
+                                           behind.BeginInvoke(New MethodInvoker(AddressOf forms.FormWriteInvoice.ButtonClose.PerformClick))
+                                       End If
+                                   End Sub
+            timer.Start()
+            forms.DialogNewInvoiceNumber.ShowDialog()
+        End Using
+        Application.DoEvents()
+        Assert.Equal(2, stage)
+        Assert.True(behind.Enabled)
+        behind.Dispose()
+        forms.FormWriteInvoice = Nothing
+    End Sub
+
 End Class
