@@ -6,6 +6,8 @@ Partial Public Class FormWriteInvoice
     Private Sub FormWriteInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MonoBindings.EnableFormatting(Me)
+        MonoBindings.FollowNewRows(components)
+        MonoToolStrips.SizeTextBoxes(Me)
 
         Try
             Dim pt As New Point(0, 0)
@@ -156,8 +158,6 @@ Partial Public Class FormWriteInvoice
         Me.InvoiceDetailsBindingNavigator.Visible = False
         Me.LabelTaxRate.Visible = False
         Me.ComboBoxVATPercent.Visible = False
-        ' Mono lays out a tool strip text box as wide as its text: empty, the search box had no width.
-        Me.ComboBoxSearch.TextBox.MinimumSize = Me.ComboBoxSearch.Size
 
         Me.ButtonNewEmptyLine.Image = Me.InvoiceDetailsBindingNavigator.AddNewItem.Image
         Me.ButtonNewArticle.Image = Me.InvoiceDetailsBindingNavigator.AddNewItem.Image
@@ -384,8 +384,6 @@ Partial Public Class FormWriteInvoice
 
         Try
             Me.InvoiceDetailsBindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            Me.InvoiceDetailsBindingSource.MoveLast()
             Me.InvoiceDetailsDataGridView.Refresh()
         Catch ex As Exception
         End Try
@@ -427,8 +425,6 @@ Partial Public Class FormWriteInvoice
 
         Try
             Me.InvoiceDetailsBindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            Me.InvoiceDetailsBindingSource.MoveLast()
             Me.InvoiceDetailsDataGridView.Refresh()
         Catch ex As Exception
         End Try

@@ -314,10 +314,10 @@ Partial Public Class FormWriteInvoice
     End Sub
 
     Private Sub FormWriteInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' This runs only when closing was not cancelled in FormClosing. Mono ignores Close on a
-        ' disabled form, and this form's ShowDialog keeps the number dialog disabled until after
-        ' this event; left open, it kept the main window disabled.
-        DialogNewInvoiceNumber.Enabled = True
+        ' This runs only when closing was not cancelled in FormClosing. The number dialog is still
+        ' disabled by this editor's modal loop here, and Mono ignores Close on a disabled form, so
+        ' its DialogResult, which ends a modal dialog, is set first.
+        DialogNewInvoiceNumber.DialogResult = DialogResult.Cancel
         DialogNewInvoiceNumber.Close()
         FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
         FORM_MAIN.StatusLabelInvoiceNumber.Text = ""

@@ -572,8 +572,6 @@ Partial Public Class FormWriteInvoice
 	Private Sub ButtonAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd1.Click
 		Try
 			Bodytext1BindingSource.AddNew()
-			' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-			Bodytext1BindingSource.MoveLast()
 		Catch ex As Exception
 
 		End Try
@@ -610,8 +608,6 @@ Partial Public Class FormWriteInvoice
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd2.Click
 		Try
 			Bodytext2BindingSource.AddNew()
-			' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-			Bodytext2BindingSource.MoveLast()
 		Catch ex As Exception
 
 		End Try

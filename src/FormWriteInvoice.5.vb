@@ -61,8 +61,6 @@ Partial Public Class FormWriteInvoice
             ' AddNew on a list that cannot add throws; the error is ignored and the save below
             ' still runs.
             Bodytext3BindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            Bodytext3BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -83,8 +81,6 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAdd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd4.Click
         Try
             Bodytext4BindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            Bodytext4BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -133,8 +129,6 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAddIntro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddIntro.Click
         Try
             IntroductionBindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            IntroductionBindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -167,8 +161,6 @@ Partial Public Class FormWriteInvoice
     Private Sub ButtonAddExtra1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddExtra1.Click
         Try
             Extratext1BindingSource.AddNew()
-            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
-            Extratext1BindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
