@@ -95,6 +95,6 @@ Public Class DialogASignSettings
     ''' is set.
     ''' </summary>
     Private Sub ButtonDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault.Click
-        TextBoxPath.Text = "c:\Program Files\A-Trust GmbH\asignPDF\asignPDF.exe"
+        TextBoxPath.Text = "/var/tmp/MyBusiness/bin/asignPDF.exe"
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class DialogAloahaSignerSettings
     Private Sub ButtonDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault.Click
         ' The binding updates AloahaSignerStartPath on property change, so the default reaches the
         ' setting at once.
-        Me.TextBoxPath.Text = "c:\Program Files\Wrocklage\PDFSignator.exe"
+        Me.TextBoxPath.Text = "/var/tmp/MyBusiness/bin/PDFSignator.exe"
     End Sub
 
     ''' <summary>

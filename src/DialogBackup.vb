@@ -2,7 +2,8 @@ Public Class DialogBackup
 
 
     Private Sub DialogBackup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Under Mono the path box follows a newly chosen folder only through this.
+        FollowSettings(Me)
     End Sub
 
 

@@ -15,14 +15,15 @@ Public Class DialogDatabaseDirectory
 
     ''' <summary>
     ''' Settings change at once, not on OK, so closing the dialog afterwards keeps the defaults. The
-    ''' PDF folders are reset with the data folder so they stay beneath it.
+    ''' PDF folders are reset with the data folder so they stay beneath it. The defaults are those of
+    ''' the settings: a folder with a drive letter cannot be opened under Mono.
     ''' </summary>
     Private Sub ButtonStandard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStandard.Click
         Try
-            My.Settings.DBPath = "c:\BeltaVikData\MyBusiness\BusinessServerData"
-            My.Settings.PDFInvoicePath = "c:\BeltaVikData\MyBusiness\BusinessServerData\PDFInvoices"
-            My.Settings.PDFLieferscheinPath = "c:\BeltaVikData\MyBusiness\BusinessServerData\PDFDelivery"
-            My.Settings.PDFOffertPath = "c:\BeltaVikData\MyBusiness\BusinessServerData\PDFOffer"
+            My.Settings.DBPath = "/var/tmp/MyBusiness/BusinessServerData"
+            My.Settings.PDFInvoicePath = "/var/tmp/MyBusiness/BusinessServerData/PDFInvoices"
+            My.Settings.PDFLieferscheinPath = "/var/tmp/MyBusiness/BusinessServerData/PDFDelivery"
+            My.Settings.PDFOffertPath = "/var/tmp/MyBusiness/BusinessServerData/PDFOffer"
             TextBoxDBDir.Text = My.Settings.DBPath
         Catch ex As Exception
 
@@ -31,7 +32,7 @@ Public Class DialogDatabaseDirectory
 
     Private Sub ButtonStandardImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStandardImg.Click
         Try
-            My.Settings.ImagePath = "c:\BeltaVikData\MyBusiness\BusinessServerData\Images"
+            My.Settings.ImagePath = "/var/tmp/MyBusiness/BusinessServerData/Images"
             TextBoxImageDir.Text = My.Settings.ImagePath
         Catch ex As Exception
 

@@ -61,7 +61,7 @@ Public Class DialogDigiSignerSettings
 
     Private Sub ButtonDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault.Click
         ' The binding passes this default into DigiSignerStartPath at once.
-        TextBoxPath.Text = "c:\Program Files\DigiSigner\DigiSigner.exe"
+        TextBoxPath.Text = "/var/tmp/MyBusiness/bin/DigiSigner.exe"
     End Sub
 
     Private Sub LinkLabelDownload_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelDownload.LinkClicked

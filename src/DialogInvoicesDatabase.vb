@@ -151,7 +151,9 @@ Public Class DialogInvoicesDatabase
 
     End Sub
 
-    Private Sub DateTimePickerYear_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePickerYear.TextChanged
+    ' Under Mono a picker raises ValueChanged but no TextChanged, and ticking the month raises
+    ' neither: the name also follows ValueChanged and the click on the month picker.
+    Private Sub DateTimePickerYear_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePickerYear.TextChanged, DateTimePickerYear.ValueChanged
         Try
             Call SetNewInvoicesDatabaseName()
         Catch ex As Exception
@@ -159,7 +161,7 @@ Public Class DialogInvoicesDatabase
         End Try
     End Sub
 
-    Private Sub DateTimePickerMonth_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePickerMonth.TextChanged
+    Private Sub DateTimePickerMonth_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePickerMonth.TextChanged, DateTimePickerMonth.ValueChanged, DateTimePickerMonth.MouseUp
         Try
             Call SetNewInvoicesDatabaseName()
         Catch ex As Exception
@@ -554,6 +556,7 @@ Public Class DialogInvoicesDatabase
                 Case Windows.Forms.DialogResult.Yes
                     DialogInvoiceSettingsTab = 3
                     Try
+                        DialogInvoiceSettings.TabControl1.SelectedIndex = DialogInvoiceSettingsTab
                         DialogInvoiceSettings.ShowDialog()
 
                     Catch ex As Exception

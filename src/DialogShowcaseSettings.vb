@@ -45,6 +45,8 @@ Public Class DialogShowcaseSettings
         End Try
     End Sub
     Private Sub DialogShowcaseSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the colour panels follow a newly chosen colour only through this.
+        FollowSettings(Me)
         Try
             Me.TextBoxFont.Font = My.Settings.SCTextFont
             Me.TextBoxFont.BackColor = My.Settings.SCTextBackColor

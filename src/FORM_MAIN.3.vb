@@ -12,6 +12,9 @@ Partial Public Class FORM_MAIN
     ''' </summary>
     Private Sub FORM_MAIN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        ' Under Mono the labels bound to My.Settings follow a changed setting only through this.
+        FollowSettings(Me)
+
         FirstInitialization()
 
         ' Connection money_erdBM.mdb
@@ -415,6 +418,9 @@ Partial Public Class FORM_MAIN
     End Sub
     Private Sub ButtonOff_Click(sender As Object, e As EventArgs) Handles ButtonOff.Click
         Try
+            ' Under Mono, Application.Exit raises no FormClosed (backup and compacting on close):
+            ' the main window is closed first.
+            Me.Close()
             Application.Exit()
         Catch ex As Exception
 

@@ -112,8 +112,9 @@ Public Class FormShowcase
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            ' Image1 holds a file name relative to the ImagePath setting.
-            Me.PictureBox1.Image = Image.FromFile(My.Settings.ImagePath & "\" & ImageID)
+            ' Image1 holds a file name relative to the ImagePath setting. The system's separator:
+            ' under Mono the picture decoder gets the path unmapped, and "\" is no separator there.
+            Me.PictureBox1.Image = Image.FromFile(My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & ImageID)
             Me.PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
             Me.LabelSCText.Text = Comments
 

@@ -377,6 +377,7 @@ Partial Public Class FORM_MAIN
       resources.ApplyResources(Me.LinkLabelSuppliers, "LinkLabelSuppliers")
       resources.ApplyResources(Me.LinkLabelArticles, "LinkLabelArticles")
       resources.ApplyResources(Me.LinkLabelCustomers, "LinkLabelCustomers")
+      resources.ApplyResources(Me.LabelLicense, "LabelLicense")
 
       '----------------------------------------------------------------------------------
       resources.ApplyResources(Me.GroupBoxOfferte, "GroupBoxOfferte")

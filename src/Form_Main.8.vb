@@ -484,6 +484,9 @@ Partial Public Class FORM_MAIN
 
     Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Try
+            ' Under Mono, Application.Exit raises no FormClosed (backup and compacting on close):
+            ' the main window is closed first.
+            Me.Close()
             Application.Exit()
         Catch ex As Exception
 

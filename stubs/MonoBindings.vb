@@ -3,7 +3,9 @@
 ' check box or a date picker) throws instead of leaving the control as it is; and its
 ' ContainerControl.Validate does nothing, so the field being edited never reaches its row when a
 ' tool strip button saves. EnableFormatting sets formatting again on every binding of a form and lets
-' each one write its value as it changes.
+' each one write its value as it changes. Its Binding also follows only a data source's <name>Changed
+' events, never INotifyPropertyChanged, so a control bound to My.Settings keeps showing the old value
+' when code sets the setting; FollowSettings reads such bindings again when their setting changes.
 Public Module MonoBindings
 
     Public Sub EnableFormatting(ByVal parent As Control)
@@ -15,6 +17,21 @@ Public Module MonoBindings
                 End If
             Next
             EnableFormatting(child)
+        Next
+    End Sub
+
+    Public Sub FollowSettings(ByVal form As Form)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Sub(sender, e) ReadSetting(form, e.PropertyName)
+        AddHandler My.MySettings.Default.PropertyChanged, handler
+        AddHandler form.Disposed, Sub(sender, e) RemoveHandler My.MySettings.Default.PropertyChanged, handler
+    End Sub
+
+    Private Sub ReadSetting(ByVal parent As Control, ByVal name As String)
+        For Each binding As Binding In parent.DataBindings
+            If binding.DataSource Is My.MySettings.Default AndAlso binding.BindingMemberInfo.BindingField = name Then binding.ReadValue()
+        Next
+        For Each child As Control In parent.Controls
+            ReadSetting(child, name)
         Next
     End Sub
 
