@@ -6,7 +6,9 @@
 ' each one write its value as it changes. Mono's BindingSource.AddNew also leaves the position on the
 ' row that was current once the list has rows, so the EndEdit that follows commits that row and the
 ' new one is dropped; FollowNewRows moves each binding source of a form onto the row its AddNew adds,
-' as .NET does.
+' as .NET does. Its Binding also follows only a data source's <name>Changed
+' events, never INotifyPropertyChanged, so a control bound to My.Settings keeps showing the old value
+' when code sets the setting; FollowSettings reads such bindings again when their setting changes.
 Public Module MonoBindings
 
     Public Sub EnableFormatting(ByVal parent As Control)
@@ -33,6 +35,21 @@ Public Module MonoBindings
                                                     If current.Position <> e.NewIndex Then current.Position = e.NewIndex
                                                 End If
                                             End Sub
+        Next
+    End Sub
+
+    Public Sub FollowSettings(ByVal form As Form)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Sub(sender, e) ReadSetting(form, e.PropertyName)
+        AddHandler My.MySettings.Default.PropertyChanged, handler
+        AddHandler form.Disposed, Sub(sender, e) RemoveHandler My.MySettings.Default.PropertyChanged, handler
+    End Sub
+
+    Private Sub ReadSetting(ByVal parent As Control, ByVal name As String)
+        For Each binding As Binding In parent.DataBindings
+            If binding.DataSource Is My.MySettings.Default AndAlso binding.BindingMemberInfo.BindingField = name Then binding.ReadValue()
+        Next
+        For Each child As Control In parent.Controls
+            ReadSetting(child, name)
         Next
     End Sub
 
