@@ -45,6 +45,8 @@ Partial Public Class DialogCustomers
             ' Adding the row must come before ShowMaxNumber, so the proposed number is written
             ' into the text box while it shows the new record.
             CustomersBindingNavigator.AddNewItem.PerformClick()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            CustomersBindingSource.MoveLast()
         Catch ex As Exception
         End Try
 
@@ -234,8 +236,12 @@ Partial Public Class DialogCustomers
                     Try
                         ' The deletion is written to the database straight away by UpdateAll
                         ' below. An exception anywhere in this block is swallowed, and nothing
-                        ' tells the user.
+                        ' tells the user. Mono's BindingSource lands one row further on than .NET
+                        ' after the removal (its grid does not): the position is set back to the
+                        ' row's place.
+                        Dim position As Integer = CustomersBindingSource.Position
                         BindingNavigatorDeleteItem.PerformClick()
+                        CustomersBindingSource.Position = Math.Min(position, CustomersBindingSource.Count - 1)
                         'ACHTUNG Verletzung der Datenint.: Kunden (alt) in Offerten etc. steht noch!
 
                         'FirmennameIntext abfüllen

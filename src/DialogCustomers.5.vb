@@ -775,7 +775,8 @@ Partial Public Class DialogCustomers
         End If
 
         Try
-            Dim strImagePath As String = My.Settings.ImagePath & "\" & strImageFIlename
+            ' The system's separator: Mono's Image.FromFile takes no "\" for "/".
+            Dim strImagePath As String = My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & strImageFIlename
             PictureBox1.Image = Image.FromFile(strImagePath)
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
 

@@ -33,7 +33,7 @@ Partial Public Class DialogCustomers
                     ' A missing file or an empty ID ends the handler with no message.
                     If System.IO.File.Exists(My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf") = True Then
                         Try
-                            System.Diagnostics.Process.Start("AcroRd32.exe", My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf")
+                            System.Diagnostics.Process.Start("AcroRd32.exe", """" & My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf" & """")
                         Catch ex As Exception
                         End Try
                     Else
@@ -46,7 +46,7 @@ Partial Public Class DialogCustomers
 
                     If System.IO.File.Exists(My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf") = True Then
                         Try
-                            System.Diagnostics.Process.Start(My.Settings.PDFReader, My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf")
+                            System.Diagnostics.Process.Start(My.Settings.PDFReader, """" & My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf" & """")
                         Catch ex As Exception
 
                         End Try
@@ -334,7 +334,7 @@ Partial Public Class DialogCustomers
 
                     If System.IO.File.Exists(My.Settings.PDFOffertPath & "\" & OfferteNo & ".pdf") = True Then
                         Try
-                            System.Diagnostics.Process.Start("AcroRd32.exe", My.Settings.PDFOffertPath & "\" & OfferteNo & ".pdf")
+                            System.Diagnostics.Process.Start("AcroRd32.exe", """" & My.Settings.PDFOffertPath & "\" & OfferteNo & ".pdf" & """")
                         Catch ex As Exception
 
                         End Try
@@ -348,7 +348,7 @@ Partial Public Class DialogCustomers
 
                     If System.IO.File.Exists(My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf") = True Then
                         Try
-                            System.Diagnostics.Process.Start("AcroRd32.exe", My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf")
+                            System.Diagnostics.Process.Start("AcroRd32.exe", """" & My.Settings.PDFLieferscheinPath & "\" & DelNoteNo & ".pdf" & """")
                         Catch ex As Exception
 
                         End Try
@@ -361,7 +361,7 @@ Partial Public Class DialogCustomers
 
                     If System.IO.File.Exists(My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf") = True Then
                         Try
-                            System.Diagnostics.Process.Start(My.Settings.PDFReader, My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf")
+                            System.Diagnostics.Process.Start(My.Settings.PDFReader, """" & My.Settings.PDFInvoicePath & "\" & InvoiceNo & ".pdf" & """")
                         Catch ex As Exception
 
                         End Try

@@ -2885,7 +2885,7 @@ Partial Class DialogCustomers
         'ButtonDelete
         '
         resources.ApplyResources(Me.ButtonDelete, "ButtonDelete")
-        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonDelete.Name = "ButtonDelete"
         '
         'ToolStripSeparator8
@@ -2908,7 +2908,7 @@ Partial Class DialogCustomers
         'ButtonCalc
         '
         resources.ApplyResources(Me.ButtonCalc, "ButtonCalc")
-        Me.ButtonCalc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonCalc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonCalc.Image = My.Resources.Resources.Calc32_Mil
         Me.ButtonCalc.Name = "ButtonCalc"
         '

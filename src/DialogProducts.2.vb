@@ -291,8 +291,8 @@ Partial Public Class DialogProducts
 
         Try
             ' The database keeps only the file name; the folder always comes from the ImagePath
-            ' setting.
-            Dim imagefile As String = My.Settings.ImagePath & "\" & strInhalt
+            ' setting. The system's separator: Mono's Image.FromFile takes no "\" for "/".
+            Dim imagefile As String = My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & strInhalt
             PictureBoxLarge.Image = Image.FromFile(imagefile)
             PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
@@ -341,7 +341,7 @@ Partial Public Class DialogProducts
         End If
 
         Try
-            Dim imagefile As String = My.Settings.ImagePath & "\" & strInhalt
+            Dim imagefile As String = My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & strInhalt
             PictureBoxLarge.Image = Image.FromFile(imagefile)
             PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
@@ -490,6 +490,8 @@ Partial Public Class DialogProducts
         Try
             ' The row is added before ShowMaxNumber so the computed number lands in the new row.
             BindingNavigatorAddNewItem.PerformClick()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            ProductsBindingSource.MoveLast()
         Catch ex As Exception
 
         End Try
@@ -597,8 +599,11 @@ Partial Public Class DialogProducts
             Case System.Windows.Forms.DialogResult.Yes
                 Try
                     ' Delete, EndEdit and UpdateAll together write the removal to the database at
-                    ' once.
+                    ' once. Mono's BindingSource lands one row further on than .NET after the
+                    ' removal (its grid does not): the position is set back to the row's place.
+                    Dim position As Integer = ProductsBindingSource.Position
                     BindingNavigatorDeleteItem.PerformClick()
+                    ProductsBindingSource.Position = Math.Min(position, ProductsBindingSource.Count - 1)
                     Me.ProductsBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
                 Catch ex As Exception

@@ -1796,7 +1796,7 @@ Partial Class DialogProducts
         Me.ButtonDelete.AccessibleName = Nothing
         resources.ApplyResources(Me.ButtonDelete, "ButtonDelete")
         Me.ButtonDelete.BackgroundImage = Nothing
-        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonDelete.Name = "ButtonDelete"
         '
         'ToolStripSeparator5
@@ -1829,7 +1829,7 @@ Partial Class DialogProducts
         Me.ButtonCalc.AccessibleName = Nothing
         resources.ApplyResources(Me.ButtonCalc, "ButtonCalc")
         Me.ButtonCalc.BackgroundImage = Nothing
-        Me.ButtonCalc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonCalc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonCalc.Image = My.Resources.Calc32_Mil
         Me.ButtonCalc.Name = "ButtonCalc"
         '

@@ -118,7 +118,6 @@ Partial Class DialogSupplier
         Me.ToolStripContainer1.LeftToolStripPanelVisible = False
         Me.ToolStripContainer1.Name = "ToolStripContainer1"
         Me.ToolStripContainer1.RightToolStripPanelVisible = False
-        Me.ToolStripContainer1.TopToolStripPanel.BackColor = System.Drawing.Color.Transparent
         resources.ApplyResources(Me.ToolStripContainer1.TopToolStripPanel, "ToolStripContainer1.TopToolStripPanel")
         '
         'SupplierDataGridView
@@ -474,7 +473,7 @@ Partial Class DialogSupplier
         'ButtonDelete
         '
         resources.ApplyResources(Me.ButtonDelete, "ButtonDelete")
-        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonDelete.Name = "ButtonDelete"
         '
         'ToolStripSeparator8

@@ -228,15 +228,17 @@ Public Class DialogSupplier
 
         Try
             Me.BindingNavigatorAddNewItem.PerformClick()
+            ' Mono's BindingSource.AddNew leaves the position where it was; the new row is the last.
+            Me.SupplierBindingSource.MoveLast()
         Catch ex As Exception
             '_Nothing
         End Try
 
         Try
             'Supplier Number
-            Dim SupplierLastRow As DataGridViewRow = Me.SupplierDataGridView.CurrentRow
-            ' After AddNew the binding position is on the new row, so CurrentRow is the row to
-            ' number.
+            ' After AddNew the binding position is on the new row, the row to number. (Mono's grid
+            ' has no current row when this is the first one.)
+            Dim SupplierLastRow As DataGridViewRow = Me.SupplierDataGridView.Rows(Me.SupplierBindingSource.Position)
             SupplierLastRow.Cells(1).Value = Nummerhoechste + 1
         Catch ex As Exception
             '_Nothing
@@ -247,6 +249,9 @@ Public Class DialogSupplier
 
         Dim CurrentRow As DataGridViewRow = Me.SupplierDataGridView.CurrentRow
         If CurrentRow Is Nothing Then Exit Sub
+        ' Mono's BindingSource lands one row further on than .NET after the removal (its grid does
+        ' not): the position is set back to the row's place.
+        Dim position As Integer = Me.SupplierBindingSource.Position
 
         'check if deletion is allowed
         Dim SMSupplierName As String = String.Empty
@@ -257,6 +262,7 @@ Public Class DialogSupplier
         If SMSupplierName = String.Empty Then
             Try
                 Me.BindingNavigatorDeleteItem.PerformClick()
+                Me.SupplierBindingSource.Position = Math.Min(position, Me.SupplierBindingSource.Count - 1)
             Catch ex As Exception
                 '_Nothing
             End Try
@@ -270,6 +276,7 @@ Public Class DialogSupplier
                 Case DialogResult.OK
                     Try
                         Me.BindingNavigatorDeleteItem.PerformClick()
+                        Me.SupplierBindingSource.Position = Math.Min(position, Me.SupplierBindingSource.Count - 1)
                     Catch ex As Exception
                         '_Nothing
                     End Try

@@ -312,7 +312,10 @@ Partial Public Class FormWriteInvoice
     End Sub
 
     Private Sub FormWriteInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' This runs only when closing was not cancelled in FormClosing.
+        ' This runs only when closing was not cancelled in FormClosing. The number dialog is hidden
+        ' and, while this editor closes, still disabled: Mono ignores Close there and, ending it
+        ' without a result, leaves the windows it disabled disabled; the result ends it as Close does.
+        DialogNewInvoiceNumber.DialogResult = DialogResult.Cancel
         DialogNewInvoiceNumber.Close()
         FORM_MAIN.StatusLabelInvoiceNumber.Visible = False
         FORM_MAIN.StatusLabelInvoiceNumber.Text = ""

@@ -3,7 +3,8 @@
 ' file that Data Source names is an SQLite database, and what the program's Jet SQL says otherwise
 ' is turned into SQLite before it runs (CREATE TABLE with AUTOINCREMENT and a PRIMARY KEY clause
 ' between the columns, IN '<file>', #date# literals, DEFAULT Yes/No).
-' Stored values: Yes/No as 1/0 (so TRUE/FALSE in the SQL match them), dates as the text
+' Stored values: Yes/No as 1/0 (so TRUE/FALSE in the SQL match them; a missing one as 0, as Jet
+' keeps no Null there), dates as the text
 ' 'yyyy-MM-dd HH:mm:ss' (so comparisons, ORDER BY, MIN and MAX work on them).
 Imports System.Data.Common
 Imports System.Globalization
@@ -259,7 +260,10 @@ Namespace Global.System.Data.OleDb
             command.CommandText = JetSql.ToSqlite(CommandText, Connection)
             If Connection.Transaction IsNot Nothing Then command.Transaction = Connection.Transaction.Sqlite
             For Each parameter As OleDbParameter In _parameters
-                command.Parameters.Add(New SqliteParameter() With {.Value = JetSql.ToStored(parameter.Value)})
+                Dim value As Object = JetSql.ToStored(parameter.Value)
+                ' A Jet Yes/No column holds no Null: a Yes/No value that is missing is stored as No.
+                If parameter.OleDbType = OleDbType.Boolean AndAlso value Is DBNull.Value Then value = 0L
+                command.Parameters.Add(New SqliteParameter() With {.Value = value})
             Next
             Return command
         End Function

@@ -19,13 +19,8 @@ Public Class DialogCustomersTests
         AddHandler Application.ThreadException, AddressOf BindingError
         Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, [Image]) VALUES (1, 1, 'Zeta Ltd', 'Old St 1', 'zeta.jpg')")
         Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street) VALUES (2, 1, 'Alpha Ltd', 'Main St 2')")
-        Dim columns As New List(Of String)
-        For Each column As DataColumn In New DataSet_Business20XX_DeliveryNotes().DeliveryNotes.Columns
-            columns.Add("[" & column.ColumnName & "]")
-        Next
-        Dim period As String = Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName
-        Sql(period, "CREATE TABLE DeliveryNotes (" & String.Join(", ", columns) & ", PRIMARY KEY (PDFDeliveryNoteID))")
-        Sql(period, "INSERT INTO DeliveryNotes (PDFDeliveryNoteID, strDeliveryNoteNo, CustomerName, Invoiced) VALUES ('LS1', 'LS1', 'Zeta Ltd', 'N')")
+        PeriodTable(New DataSet_Business20XX_DeliveryNotes().DeliveryNotes, "PDFDeliveryNoteID")
+        Sql(period, "INSERT INTO DeliveryNotes (PDFDeliveryNoteID, strDeliveryNoteNo, CustomerName, intCustomerNo, Invoiced) VALUES ('LS1', 'LS1', 'Zeta Ltd', 1, 'N')")
         Global.MyBusiness.My.MyProject.Forms.FORM_MAIN.CustomerRequestor = "ButtonCustomers"
         With Global.MyBusiness.My.MySettings.Default
             .ShowAllCustomers = True
@@ -42,6 +37,32 @@ Public Class DialogCustomersTests
         RemoveHandler Application.ThreadException, AddressOf BindingError
         If Not form.IsDisposed Then form.Dispose()
     End Sub
+
+    Private ReadOnly period As String = Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName
+
+    ''' <summary>Makes a table of the period database with the columns of the program's typed table.</summary>
+    Private Sub PeriodTable(ByVal table As DataTable, ByVal key As String)
+        Dim columns As New List(Of String)
+        For Each column As DataColumn In table.Columns
+            columns.Add("[" & column.ColumnName & "]")
+        Next
+        Sql(period, "CREATE TABLE " & table.TableName & " (" & String.Join(", ", columns) & ", PRIMARY KEY (" & key & "))")
+    End Sub
+
+    ''' <summary>Answers each message box that opens with the given result.</summary>
+    Private Function Answer(ByVal result As DialogResult) As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.GetType().Name = "MessageBoxForm" Then
+                                           open.DialogResult = result
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
 
     Private Function Sql(ByVal database As String, ByVal text As String) As Object
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, database & ".mdb"))
@@ -92,6 +113,198 @@ Public Class DialogCustomersTests
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
             form.DeliveryNotesDataGridView, {EventArgs.Empty})
         Assert.Equal("Y", Sql(Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, "SELECT Invoiced FROM DeliveryNotes"))
+    End Sub
+
+    ''' <summary>A new customer gets the next number, lands in its own row, and its unset Yes/No fields are saved as No.</summary>
+    <Fact>
+    Public Sub ANewCustomerGetsTheNextNumberAndIsSavedAsItsOwnRow()
+        Show()
+        form.ButtonNewItem.PerformClick()
+        Assert.Equal("3", form.CustomerNoTextBox.Text)
+        form.FamilyNameTextBox.Text = "Miller"
+        Using Answer(DialogResult.OK)
+            form.ButtonSave.PerformClick()
+        End Using
+        Assert.Equal("Zeta Ltd", Sql("Store", "SELECT CompanyName FROM Customers WHERE CustomerNo = 1"))
+        Assert.Equal("Miller", Sql("Store", "SELECT FamilyName FROM Customers WHERE CustomerNo = 3"))
+        Assert.Equal(False, Sql("Store", "SELECT NoReminder FROM Customers WHERE CustomerNo = 3"))
+    End Sub
+
+    <Fact>
+    Public Sub ADeletedCustomerIsGoneAndTheNextOneIsShown()
+        Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName) VALUES (3, 1, 'Omega Ltd'), (4, 1, 'Sigma Ltd')")
+        Show()
+        form.ButtonNext.PerformClick()
+        Using Answer(DialogResult.Yes)
+            form.ButtonDelete.PerformClick()
+        End Using
+        Assert.Equal(0L, Sql("Store", "SELECT COUNT(*) FROM Customers WHERE CustomerNo = 2"))
+        Assert.Equal("3", form.CustomerNoTextBox.Text)
+        Assert.Equal(1, form.CustomersDataGridView.CurrentRow.Index)
+    End Sub
+
+    <Fact>
+    Public Sub TheGroupFilterShowsOnlyThatGroup()
+        Sql("Store", "UPDATE Customers SET CustomerGroup = 'VIP' WHERE CustomerNo = 2")
+        Show()
+        form.GroupComboBoxFilter.Text = "VIP"
+        form.ButtonFilter.PerformClick()
+        Assert.Equal(1, form.CustomersBindingSource.Count)
+        form.ButtonClearFilter.PerformClick()
+        Assert.Equal(2, form.CustomersBindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheCustomersPictureIsShownWhenTheCustomerOpens()
+        Dim images As String = Path.Combine(folder, "Images")
+        Directory.CreateDirectory(images)
+        Using picture As New System.Drawing.Bitmap(4, 4)
+            picture.Save(Path.Combine(images, "zeta.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Global.MyBusiness.My.MySettings.Default.ImagePath = images
+        Show()
+        form.TabControlCustomers.SelectedIndex = 1
+        form.TabControlCustomerDetails.SelectedIndex = 1
+        Assert.NotNull(form.PictureBox1.Image)
+    End Sub
+
+    <Fact>
+    Public Sub AnOfferMarkedOrderedIsSavedSo()
+        PeriodTable(New DataSet_Business20XX_Offerte().Offerte, "PDFOffertID")
+        Sql(period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName, OfferAcceptedYN) VALUES ('OF1', 'OF1', 'Zeta Ltd', 'N')")
+        Show()
+        form.TabControlCustomers.SelectedIndex = 1
+        form.TabControlCustomerDetails.SelectedIndex = 2
+        Application.DoEvents()
+        form.OfferteDataGridView.CurrentCell = form.OfferteDataGridView.Rows(0).Cells("OfferAcceptedYN")
+        Using Answer(DialogResult.OK)
+            form.ButtonOrdered.PerformClick()
+        End Using
+        Assert.Equal("Y", Sql(period, "SELECT OfferAcceptedYN FROM Offerte"))
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceMarkedPaidIsSavedSo()
+        PeriodTable(New InvoicesDataSetInvoices().Invoices, "PDFInvoiceID")
+        Sql(period, "INSERT INTO Invoices (PDFInvoiceID, strInvoiceNo, CustomerName, PaidYN) VALUES ('IN1', 'IN1', 'Zeta Ltd', 0)")
+        Show()
+        form.TabControlCustomers.SelectedIndex = 1
+        form.TabControlCustomerDetails.SelectedIndex = 4
+        Application.DoEvents()
+        form.InvoicesDataGridView.CurrentCell = form.InvoicesDataGridView.Rows(0).Cells("PaidYN")
+        Using Answer(DialogResult.OK)
+            form.ButtonPaid.PerformClick()
+        End Using
+        Assert.Equal(1L, Sql(period, "SELECT PaidYN FROM Invoices"))
+    End Sub
+
+    <Fact>
+    Public Sub ADeliveryNoteMarkedBilledIsSavedSo()
+        Show()
+        form.TabControlCustomers.SelectedIndex = 1
+        form.TabControlCustomerDetails.SelectedIndex = 3
+        Application.DoEvents()
+        form.DeliveryNotesDataGridView.CurrentCell = form.DeliveryNotesDataGridView.Rows(0).Cells("ColumnInvoiced")
+        Using Answer(DialogResult.OK)
+            form.ButtonBilled.PerformClick()
+        End Using
+        Assert.Equal("Y", Sql(period, "SELECT Invoiced FROM DeliveryNotes"))
+    End Sub
+
+    ''' <summary>
+    ''' Billing a delivery note opens the invoice number dialog and then the invoice editor; once the
+    ''' editor is closed the customer window can be used again.
+    ''' </summary>
+    <Fact>
+    Public Sub AfterBillingADeliveryNoteTheCustomerWindowCanBeUsedAgain()
+        Global.MyBusiness.My.MyProject.Forms.FORM_MAIN.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
+        Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = False
+        Show()
+        form.TabControlCustomers.SelectedIndex = 1
+        form.TabControlCustomerDetails.SelectedIndex = 3
+        Application.DoEvents()
+        form.DeliveryNotesDataGridView.CurrentCell = form.DeliveryNotesDataGridView.Rows(0).Cells("ColumnInvoiced")
+        Dim clicked As Boolean = False
+        Dim editorSeen As Boolean = False
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open.GetType().Name = "MessageBoxForm" Then
+                                           open.DialogResult = DialogResult.OK
+                                           Exit Sub
+                                       End If
+                                   Next
+                                   For Each open As Form In Application.OpenForms
+                                       If TypeOf open Is FormWriteInvoice AndAlso open.Visible Then
+                                           editorSeen = True
+                                           open.Close()
+                                           Exit Sub
+                                       End If
+                                   Next
+                                   For Each open As Form In Application.OpenForms
+                                       If TypeOf open Is DialogNewInvoiceNumber AndAlso open.Visible AndAlso Not clicked Then
+                                           ' Clicked after this tick, so the timer goes on while the editor is open.
+                                           open.BeginInvoke(New MethodInvoker(AddressOf DirectCast(open, DialogNewInvoiceNumber).ButtonYes.PerformClick))
+                                           clicked = True
+                                           Exit Sub
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            form.ButtonVerrechnen.PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
+        Assert.True(editorSeen)
+        Assert.True(form.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheCustomerListReportShowsTheCustomers()
+        Show()
+        form.ButtonReport.PerformClick()
+        Dim report As FormReportCustomers = Global.MyBusiness.My.MyProject.Forms.FormReportCustomers
+        Assert.True(report.Visible)
+        Assert.Equal(2, report.StoreDataSetCustomers.Customers.Count)
+        report.Close()
+    End Sub
+
+    ''' <summary>A click on an offer's number hands its PDF to the reader (the stand-in in stubs/bin, which logs it).</summary>
+    <Fact>
+    Public Sub ClickingAnOffersNumberOpensItsPdf()
+        PeriodTable(New DataSet_Business20XX_Offerte().Offerte, "PDFOffertID")
+        Sql(period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName) VALUES ('OF1', 'OF1', 'Zeta Ltd')")
+        Dim pdfs As String = Path.Combine(folder, "PDFOffer")
+        Directory.CreateDirectory(pdfs)
+        File.WriteAllText(Path.Combine(pdfs, "OF1.pdf"), "%PDF-1.4")
+        Global.MyBusiness.My.MySettings.Default.PDFOffertPath = pdfs
+        Dim log As String = Path.Combine(folder, "programs.log")
+        Dim programs As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(DialogCustomersTests).Assembly.Location), "..", "..", "..", "..", "stubs", "bin"))
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", programs & Path.PathSeparator & searchPath)
+        Environment.SetEnvironmentVariable("MYBUSINESS_LOG", log)
+        Try
+            Show()
+            form.TabControlCustomers.SelectedIndex = 1
+            form.TabControlCustomerDetails.SelectedIndex = 2
+            Application.DoEvents()
+            Dim grid As DataGridView = form.OfferteDataGridView
+            Dim cell As New DataGridViewCellEventArgs(grid.Columns("strOffertNo").Index, 0)
+            grid.CurrentCell = grid.Rows(0).Cells("strOffertNo")
+            For Each handler As String In {"OnCellClick", "OnCellContentClick"}
+                GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {cell})
+            Next
+            Dim waited As Integer = 0
+            Do Until File.Exists(log) OrElse waited > 5000
+                Threading.Thread.Sleep(100)
+                waited += 100
+            Loop
+            Assert.Contains("AcroRd32.exe " & pdfs & "\OF1.pdf", File.ReadAllText(log))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+            Environment.SetEnvironmentVariable("MYBUSINESS_LOG", Nothing)
+        End Try
     End Sub
 
 End Class

@@ -50,19 +50,20 @@ Public Class DialogProductsTests
     Private Sub Show()
         form.Show()
         Application.DoEvents()
-        ' Mono's DataGridView misses the rows that Load fills into its list; the list is given to
-        ' it again, as it shows them on .NET.
-        form.ProductsDataGridView.DataSource = Nothing
-        form.ProductsDataGridView.DataSource = form.ProductsBindingSource
     End Sub
 
     ''' <summary>Answers each message box that opens with OK.</summary>
     Private Function AnswerOK() As Timer
+        Return Answer(DialogResult.OK)
+    End Function
+
+    ''' <summary>Answers each message box that opens with the given result.</summary>
+    Private Function Answer(ByVal result As DialogResult) As Timer
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
                                        If open.GetType().Name = "MessageBoxForm" Then
-                                           open.DialogResult = DialogResult.OK
+                                           open.DialogResult = result
                                            Exit For
                                        End If
                                    Next
@@ -153,6 +154,70 @@ Public Class DialogProductsTests
         form.ButtonReport.PerformClick()
         Assert.True(forms.FormReportProducts.Visible)
         forms.FormReportProducts.Close()
+    End Sub
+
+    ''' <summary>A new product is added after the others with the next number; the product shown before keeps its own.</summary>
+    <Fact>
+    Public Sub ANewProductIsAddedAfterTheOthers()
+        Show()
+        form.ButtonNewItem.PerformClick()
+        Assert.Equal("4", form.NoTextBox.Text)
+        form.NameTextBox.Text = "Saw"
+        Using AnswerOK()
+            form.ButtonSave.PerformClick()
+        End Using
+        Assert.Equal("Drill", Sql("SELECT Name FROM Products WHERE [No] = 1"))
+        Assert.Equal("Saw", Sql("SELECT Name FROM Products WHERE [No] = 4"))
+    End Sub
+
+    ''' <summary>After a delete the next product is shown, and leaving the dialog keeps every other product's number.</summary>
+    <Fact>
+    Public Sub ADeletedProductIsGoneAndTheOthersKeepTheirNumbers()
+        Sql("INSERT INTO Products ([No], Name) VALUES (4, 'Saw')")
+        Show()
+        form.ButtonNext.PerformClick()
+        Using Answer(DialogResult.Yes)
+            form.ButtonDelete.PerformClick()
+            Assert.Equal("3", form.NoTextBox.Text)
+            form.Close()
+        End Using
+        Assert.Equal("1, 3, 4", Sql("SELECT group_concat([No], ', ') FROM (SELECT [No] FROM Products ORDER BY [No])"))
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstPictureIsShownWhenTheProductOpensAndZoomedWhenClicked()
+        Dim images As String = Path.Combine(folder, "Images")
+        Directory.CreateDirectory(images)
+        Using picture As New System.Drawing.Bitmap(4, 4)
+            picture.Save(Path.Combine(images, "drill.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Global.MyBusiness.My.MySettings.Default.ImagePath = images
+        Sql("UPDATE Products SET Image1 = 'drill.jpg' WHERE [No] = 1")
+        Show()
+        Assert.NotNull(form.PictureBoxLarge.Image)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
+            form.PictureBoxLarge, {EventArgs.Empty})
+        Assert.True(forms.FormZoomPicture.Visible)
+        Assert.Same(form.PictureBoxLarge.Image, forms.FormZoomPicture.PictureBox1.Image)
+        forms.FormZoomPicture.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingASupplierEntersItsNumber()
+        Sql("INSERT INTO Supplier (SupplierNo, SupplierName) VALUES (7, 'Tool Trade')")
+        Show()
+        form.SupplierNameComboBox.SelectedIndex = form.SupplierNameComboBox.FindStringExact("Tool Trade")
+        Assert.Equal("7", form.SupplierNoTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ThePlusButtonRaisesTheStock()
+        Sql("UPDATE Products SET Stock = 5, DisplayWarehouse = 1 WHERE [No] = 1")
+        Show()
+        form.TabControlItems.SelectedTab = form.TabPageItems
+        form.ButtonUp.PerformClick()
+        form.Close()
+        Assert.Equal(6.0, Sql("SELECT Stock FROM Products WHERE [No] = 1"))
     End Sub
 
 End Class
