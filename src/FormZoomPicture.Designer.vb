@@ -87,7 +87,7 @@ Partial Class FormZoomPicture
         Me.ToolStripButtonSave.AccessibleName = Nothing
         resources.ApplyResources(Me.ToolStripButtonSave, "ToolStripButtonSave")
         Me.ToolStripButtonSave.BackgroundImage = Nothing
-        Me.ToolStripButtonSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripButtonSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ToolStripButtonSave.Image = My.Resources.Resources.Save1632ico1
         Me.ToolStripButtonSave.Name = "ToolStripButtonSave"
         '
@@ -175,7 +175,7 @@ Partial Class FormZoomPicture
         Me.ButtonClipboard.AccessibleName = Nothing
         resources.ApplyResources(Me.ButtonClipboard, "ButtonClipboard")
         Me.ButtonClipboard.BackgroundImage = Nothing
-        Me.ButtonClipboard.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ButtonClipboard.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.ButtonClipboard.Image = My.Resources.Resources.PasteHS
         Me.ButtonClipboard.Name = "ButtonClipboard"
         '
