@@ -150,6 +150,7 @@ Partial Public Class DialogCustomers
     Private Sub DialogCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MonoBindings.EnableFormatting(Me)
+        MonoBindings.FollowNewRows(components)
 
         Dim bAllCustomers As Boolean = True
 

@@ -234,8 +234,12 @@ Partial Public Class DialogCustomers
                     Try
                         ' The deletion is written to the database straight away by UpdateAll
                         ' below. An exception anywhere in this block is swallowed, and nothing
-                        ' tells the user.
+                        ' tells the user. Mono's BindingSource lands one row further on than .NET
+                        ' after the removal (its grid does not): the position is set back to the
+                        ' row's place.
+                        Dim position As Integer = CustomersBindingSource.Position
                         BindingNavigatorDeleteItem.PerformClick()
+                        CustomersBindingSource.Position = Math.Min(position, CustomersBindingSource.Count - 1)
                         'ACHTUNG Verletzung der Datenint.: Kunden (alt) in Offerten etc. steht noch!
 
                         'FirmennameIntext abfüllen

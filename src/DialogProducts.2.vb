@@ -119,6 +119,7 @@ Partial Public Class DialogProducts
     Private Sub DialogProducts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MonoBindings.EnableFormatting(Me)
+        MonoBindings.FollowNewRows(components)
 
         ' A stored location of 0,0 means no position is known yet, so the dialog is centred.
         If Me.Location = New Point(0, 0) Then CenterToScreen()
@@ -291,8 +292,8 @@ Partial Public Class DialogProducts
 
         Try
             ' The database keeps only the file name; the folder always comes from the ImagePath
-            ' setting.
-            Dim imagefile As String = My.Settings.ImagePath & "\" & strInhalt
+            ' setting. The system's separator: Mono's Image.FromFile takes no "\" for "/".
+            Dim imagefile As String = My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & strInhalt
             PictureBoxLarge.Image = Image.FromFile(imagefile)
             PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
@@ -341,7 +342,7 @@ Partial Public Class DialogProducts
         End If
 
         Try
-            Dim imagefile As String = My.Settings.ImagePath & "\" & strInhalt
+            Dim imagefile As String = My.Settings.ImagePath & IO.Path.DirectorySeparatorChar & strInhalt
             PictureBoxLarge.Image = Image.FromFile(imagefile)
             PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
@@ -597,8 +598,11 @@ Partial Public Class DialogProducts
             Case System.Windows.Forms.DialogResult.Yes
                 Try
                     ' Delete, EndEdit and UpdateAll together write the removal to the database at
-                    ' once.
+                    ' once. Mono's BindingSource lands one row further on than .NET after the
+                    ' removal (its grid does not): the position is set back to the row's place.
+                    Dim position As Integer = ProductsBindingSource.Position
                     BindingNavigatorDeleteItem.PerformClick()
+                    ProductsBindingSource.Position = Math.Min(position, ProductsBindingSource.Count - 1)
                     Me.ProductsBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
                 Catch ex As Exception

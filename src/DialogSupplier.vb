@@ -74,6 +74,7 @@ Public Class DialogSupplier
     End Sub
 
     Private Sub DialogSupplier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoBindings.FollowNewRows(components)
 
         Dim Zeile As DataGridViewRow
 
@@ -234,9 +235,9 @@ Public Class DialogSupplier
 
         Try
             'Supplier Number
-            Dim SupplierLastRow As DataGridViewRow = Me.SupplierDataGridView.CurrentRow
-            ' After AddNew the binding position is on the new row, so CurrentRow is the row to
-            ' number.
+            ' After AddNew the binding position is on the new row, the row to number. (Mono's grid
+            ' has no current row when this is the first one.)
+            Dim SupplierLastRow As DataGridViewRow = Me.SupplierDataGridView.Rows(Me.SupplierBindingSource.Position)
             SupplierLastRow.Cells(1).Value = Nummerhoechste + 1
         Catch ex As Exception
             '_Nothing
@@ -247,6 +248,9 @@ Public Class DialogSupplier
 
         Dim CurrentRow As DataGridViewRow = Me.SupplierDataGridView.CurrentRow
         If CurrentRow Is Nothing Then Exit Sub
+        ' Mono's BindingSource lands one row further on than .NET after the removal (its grid does
+        ' not): the position is set back to the row's place.
+        Dim position As Integer = Me.SupplierBindingSource.Position
 
         'check if deletion is allowed
         Dim SMSupplierName As String = String.Empty
@@ -257,6 +261,7 @@ Public Class DialogSupplier
         If SMSupplierName = String.Empty Then
             Try
                 Me.BindingNavigatorDeleteItem.PerformClick()
+                Me.SupplierBindingSource.Position = Math.Min(position, Me.SupplierBindingSource.Count - 1)
             Catch ex As Exception
                 '_Nothing
             End Try
@@ -270,6 +275,7 @@ Public Class DialogSupplier
                 Case DialogResult.OK
                     Try
                         Me.BindingNavigatorDeleteItem.PerformClick()
+                        Me.SupplierBindingSource.Position = Math.Min(position, Me.SupplierBindingSource.Count - 1)
                     Catch ex As Exception
                         '_Nothing
                     End Try
