@@ -464,6 +464,21 @@ Namespace Global.System.Data.OleDb
         Public Shadows Property UpdateCommand As OleDbCommand
         Public Shadows Property DeleteCommand As OleDbCommand
 
+        ' The database numbers a new row's counter itself. As an adapter that reads the new counter
+        ' back after each insert, the row takes it, so that a later change of the row finds it.
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            MyBase.OnRowUpdated(value)
+            If value.StatementType <> StatementType.Insert OrElse value.Status <> UpdateStatus.Continue Then Return
+            For Each column As DataColumn In value.Row.Table.Columns
+                If column.AutoIncrement Then
+                    Dim wasReadOnly As Boolean = column.ReadOnly
+                    column.ReadOnly = False
+                    value.Row(column) = New OleDbCommand("SELECT last_insert_rowid()", InsertCommand.Connection).ExecuteScalar()
+                    column.ReadOnly = wasReadOnly
+                End If
+            Next
+        End Sub
+
         Private Property SelectCommandOfAdapter As IDbCommand Implements IDbDataAdapter.SelectCommand
             Get
                 Return SelectCommand

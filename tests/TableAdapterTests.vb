@@ -53,12 +53,11 @@ Public Class CustomersTableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub AnEditedAndADeletedCustomerAreWrittenByUpdateAll()
+    Public Sub ACustomerEditedAfterItsInsertAndADeletedOneAreWrittenByUpdateAll()
         Dim ds As New StoreDataSetCustomers()
         AddCustomer(ds, 1, "Old Name")
         AddCustomer(ds, 2, "Gone Ltd")
         manager.UpdateAll(ds)
-        adapter.Fill(ds.Customers)
 
         ds.Customers.First(Function(r) r.CustomerNo = 1).CompanyName = "New Name"
         ds.Customers.First(Function(r) r.CustomerNo = 2).Delete()
