@@ -122,12 +122,14 @@ Partial Public Class DialogCustomers
             For Each DR In CustomersDataGridView.Rows
 
                 Try
-                    ' The current row is skipped so a saved record does not clash with itself. A
+                    ' The row of the record being edited is skipped so a saved record does not
+                    ' clash with itself; it is found through the binding source, since the grid's
+                    ' current row can be another one (or none) while the grid is not shown. A
                     ' row whose cell 1 is Nothing throws in ToString, lands in the Catch and is
                     ' skipped. The loop does not stop at a match, so each further row with the
                     ' same number shows its own message.
                     If CustomerNoTextBox.Text.ToString = DR.Cells(1).Value.ToString _
-                        And DR IsNot CustomersDataGridView.CurrentRow Then
+                        And DR.DataBoundItem IsNot CustomersBindingSource.Current Then
                         Dim strOld As String
                         ' The typed number is kept before ShowMaxNumber runs, so the message title
                         ' names what was entered whatever ShowMaxNumber does to the box.

@@ -189,10 +189,11 @@ Partial Public Class DialogProducts
         For Each r As DataGridViewRow In ProductsDataGridView.Rows
             Try
                 ' Each grid row's number cell is compared as exact text with the typed number. The
-                ' row being edited is skipped so it never matches itself. A row with an empty
-                ' number cell throws on ToString and is skipped by the catch.
+                ' row being edited (the binding source's, since the grid's current row can be
+                ' another one while the grid is not shown) is skipped so it never matches itself.
+                ' A row with an empty number cell throws on ToString and is skipped by the catch.
                 If NoTextBox.Text.ToString = r.Cells("ArticleNumber").Value.ToString _
-                    And Not r Is ProductsDataGridView.CurrentRow Then
+                    And Not r.DataBoundItem Is ProductsBindingSource.Current Then
                     MessageBox.Show(FORM_MAIN.rm.GetString("String10") + vbLf + _
                         FORM_MAIN.rm.GetString("String11"), "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     ' On a duplicate, the current row's number is cleared and ShowMaxNumber is

@@ -148,6 +148,19 @@ Public Class DialogProductsTests
         Assert.Equal("4", form.NoTextBox.Text)
     End Sub
 
+    ''' <summary>A product keeps its own number when its box is left while the list is not shown.</summary>
+    <Fact>
+    Public Sub AProductsOwnNumberIsNoDuplicate()
+        form.TabControlItems.SelectedTab = form.TabPageItems
+        Show()
+        form.ProductsBindingSource.Position = 1
+        Using AnswerOK()
+            GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
+                form.NoTextBox, {New System.ComponentModel.CancelEventArgs()})
+        End Using
+        Assert.Equal("2", form.NoTextBox.Text)
+    End Sub
+
     <Fact>
     Public Sub TheReportButtonShowsTheProductList()
         Show()
