@@ -58,18 +58,12 @@ Partial Public Class FORM_MAIN
 
     ''' <summary>
     ''' Opens the address in the built-in browser when UseInternalBrowser is set, else in the
-    ''' system's browser (through the shell, or xdg-open where the shell cannot open an address, as
-    ''' under Mono), and in the built-in one when neither can be started.
+    ''' system's browser, and in the built-in one when that cannot be started.
     ''' </summary>
     Public Sub StartInternet(ByVal url As String)
         If My.Settings.UseInternalBrowser = False Then
             Try
-                System.Diagnostics.Process.Start(url)
-                Exit Sub
-            Catch ex As Exception
-            End Try
-            Try
-                System.Diagnostics.Process.Start("xdg-open", """" & url & """")
+                Process.Start(url)
                 Exit Sub
             Catch ex As Exception
             End Try

@@ -279,6 +279,35 @@ Public Class DialogCustomersTests
         Directory.CreateDirectory(pdfs)
         File.WriteAllText(Path.Combine(pdfs, "OF1.pdf"), "%PDF-1.4")
         Global.MyBusiness.My.MySettings.Default.PDFOffertPath = pdfs
+        Dim log As String = ProgramsLogged(
+            Sub()
+                form.TabControlCustomers.SelectedIndex = 1
+                form.TabControlCustomerDetails.SelectedIndex = 2
+                Application.DoEvents()
+                Dim grid As DataGridView = form.OfferteDataGridView
+                Dim cell As New DataGridViewCellEventArgs(grid.Columns("strOffertNo").Index, 0)
+                grid.CurrentCell = grid.Rows(0).Cells("strOffertNo")
+                For Each handler As String In {"OnCellClick", "OnCellContentClick"}
+                    GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {cell})
+                Next
+            End Sub)
+        Assert.Contains("AcroRd32.exe " & pdfs & "\OF1.pdf", log)
+    End Sub
+
+    ''' <summary>A click on the business e-mail label hands the address to the mail program (the stand-in xdg-open).</summary>
+    <Fact>
+    Public Sub ClickingTheEMailLabelOpensTheMailProgram()
+        Dim log As String = ProgramsLogged(
+            Sub()
+                form.Email1TextBox.Text = "anna@example.org"
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
+                    form.LinkLabelEMailBusiness, {New LinkLabelLinkClickedEventArgs(form.LinkLabelEMailBusiness.Links(0))})
+            End Sub)
+        Assert.Contains("xdg-open mailto:anna@example.org", log)
+    End Sub
+
+    ''' <summary>Shows the dialog, runs what a user does with stubs/bin first on PATH, and returns the stand-ins' log.</summary>
+    Private Function ProgramsLogged(ByVal action As Action) As String
         Dim log As String = Path.Combine(folder, "programs.log")
         Dim programs As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(DialogCustomersTests).Assembly.Location), "..", "..", "..", "..", "stubs", "bin"))
         Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
@@ -286,25 +315,17 @@ Public Class DialogCustomersTests
         Environment.SetEnvironmentVariable("MYBUSINESS_LOG", log)
         Try
             Show()
-            form.TabControlCustomers.SelectedIndex = 1
-            form.TabControlCustomerDetails.SelectedIndex = 2
-            Application.DoEvents()
-            Dim grid As DataGridView = form.OfferteDataGridView
-            Dim cell As New DataGridViewCellEventArgs(grid.Columns("strOffertNo").Index, 0)
-            grid.CurrentCell = grid.Rows(0).Cells("strOffertNo")
-            For Each handler As String In {"OnCellClick", "OnCellContentClick"}
-                GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {cell})
-            Next
+            action()
             Dim waited As Integer = 0
             Do Until File.Exists(log) OrElse waited > 5000
                 Threading.Thread.Sleep(100)
                 waited += 100
             Loop
-            Assert.Contains("AcroRd32.exe " & pdfs & "\OF1.pdf", File.ReadAllText(log))
+            Return If(File.Exists(log), File.ReadAllText(log), "")
         Finally
             Environment.SetEnvironmentVariable("PATH", searchPath)
             Environment.SetEnvironmentVariable("MYBUSINESS_LOG", Nothing)
         End Try
-    End Sub
+    End Function
 
 End Class
