@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The customer dialog's joined handler and mended slips, as a user meets them, against a Store
@@ -17,10 +16,10 @@ Public Class DialogCustomersTests
         ' on (a CheckState bound to a Boolean column, an empty date in a DateTimePicker); the
         ' tests go on as a user's Continue in Mono's error box does.
         AddHandler Application.ThreadException, AddressOf BindingError
-        Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, [Image]) VALUES (1, 1, 'Zeta Ltd', 'Old St 1', 'zeta.jpg')")
-        Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street) VALUES (2, 1, 'Alpha Ltd', 'Main St 2')")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, [Image]) VALUES (1, 1, 'Zeta Ltd', 'Old St 1', 'zeta.jpg')")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street) VALUES (2, 1, 'Alpha Ltd', 'Main St 2')")
         PeriodTable(New DataSet_Business20XX_DeliveryNotes().DeliveryNotes, "PDFDeliveryNoteID")
-        Sql(period, "INSERT INTO DeliveryNotes (PDFDeliveryNoteID, strDeliveryNoteNo, CustomerName, intCustomerNo, Invoiced) VALUES ('LS1', 'LS1', 'Zeta Ltd', 1, 'N')")
+        Sql(folder, period, "INSERT INTO DeliveryNotes (PDFDeliveryNoteID, strDeliveryNoteNo, CustomerName, intCustomerNo, Invoiced) VALUES ('LS1', 'LS1', 'Zeta Ltd', 1, 'N')")
         Global.MyBusiness.My.MyProject.Forms.FORM_MAIN.CustomerRequestor = "ButtonCustomers"
         With Global.MyBusiness.My.MySettings.Default
             .ShowAllCustomers = True
@@ -46,33 +45,8 @@ Public Class DialogCustomersTests
         For Each column As DataColumn In table.Columns
             columns.Add("[" & column.ColumnName & "]")
         Next
-        Sql(period, "CREATE TABLE " & table.TableName & " (" & String.Join(", ", columns) & ", PRIMARY KEY (" & key & "))")
+        Sql(folder, period, "CREATE TABLE " & table.TableName & " (" & String.Join(", ", columns) & ", PRIMARY KEY (" & key & "))")
     End Sub
-
-    ''' <summary>Answers each message box that opens with the given result.</summary>
-    Private Function Answer(ByVal result As DialogResult) As Timer
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.GetType().Name = "MessageBoxForm" Then
-                                           open.DialogResult = result
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
-    Private Function Sql(ByVal database As String, ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, database & ".mdb"))
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     Private Sub Show()
         form.Show()
@@ -98,8 +72,8 @@ Public Class DialogCustomersTests
         form.StreetTextBox.Text = "New St 3"
         form.StreetTextBox.DataBindings("Text").WriteValue()
         form.Close()
-        Assert.Equal("New St 3", Sql("Store", "SELECT Street FROM Customers WHERE CustomerNo = 1"))
-        Assert.Equal("""", Sql("Store", "SELECT [Image] FROM Customers WHERE CustomerNo = 1"))
+        Assert.Equal("New St 3", Sql(folder, "Store", "SELECT Street FROM Customers WHERE CustomerNo = 1"))
+        Assert.Equal("""", Sql(folder, "Store", "SELECT [Image] FROM Customers WHERE CustomerNo = 1"))
     End Sub
 
     <Fact>
@@ -112,7 +86,7 @@ Public Class DialogCustomersTests
         form.DataSet_Business20XX_DeliveryNotes.DeliveryNotes(0)("Invoiced") = "Y"
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
             form.DeliveryNotesDataGridView, {EventArgs.Empty})
-        Assert.Equal("Y", Sql(Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, "SELECT Invoiced FROM DeliveryNotes"))
+        Assert.Equal("Y", Sql(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, "SELECT Invoiced FROM DeliveryNotes"))
     End Sub
 
     ''' <summary>A new customer gets the next number, lands in its own row, and its unset Yes/No fields are saved as No.</summary>
@@ -125,27 +99,27 @@ Public Class DialogCustomersTests
         Using Answer(DialogResult.OK)
             form.ButtonSave.PerformClick()
         End Using
-        Assert.Equal("Zeta Ltd", Sql("Store", "SELECT CompanyName FROM Customers WHERE CustomerNo = 1"))
-        Assert.Equal("Miller", Sql("Store", "SELECT FamilyName FROM Customers WHERE CustomerNo = 3"))
-        Assert.Equal(False, Sql("Store", "SELECT NoReminder FROM Customers WHERE CustomerNo = 3"))
+        Assert.Equal("Zeta Ltd", Sql(folder, "Store", "SELECT CompanyName FROM Customers WHERE CustomerNo = 1"))
+        Assert.Equal("Miller", Sql(folder, "Store", "SELECT FamilyName FROM Customers WHERE CustomerNo = 3"))
+        Assert.Equal(False, Sql(folder, "Store", "SELECT NoReminder FROM Customers WHERE CustomerNo = 3"))
     End Sub
 
     <Fact>
     Public Sub ADeletedCustomerIsGoneAndTheNextOneIsShown()
-        Sql("Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName) VALUES (3, 1, 'Omega Ltd'), (4, 1, 'Sigma Ltd')")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName) VALUES (3, 1, 'Omega Ltd'), (4, 1, 'Sigma Ltd')")
         Show()
         form.ButtonNext.PerformClick()
         Using Answer(DialogResult.Yes)
             form.ButtonDelete.PerformClick()
         End Using
-        Assert.Equal(0L, Sql("Store", "SELECT COUNT(*) FROM Customers WHERE CustomerNo = 2"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Customers WHERE CustomerNo = 2"))
         Assert.Equal("3", form.CustomerNoTextBox.Text)
         Assert.Equal(1, form.CustomersDataGridView.CurrentRow.Index)
     End Sub
 
     <Fact>
     Public Sub TheGroupFilterShowsOnlyThatGroup()
-        Sql("Store", "UPDATE Customers SET CustomerGroup = 'VIP' WHERE CustomerNo = 2")
+        Sql(folder, "Store", "UPDATE Customers SET CustomerGroup = 'VIP' WHERE CustomerNo = 2")
         Show()
         form.GroupComboBoxFilter.Text = "VIP"
         form.ButtonFilter.PerformClick()
@@ -171,7 +145,7 @@ Public Class DialogCustomersTests
     <Fact>
     Public Sub AnOfferMarkedOrderedIsSavedSo()
         PeriodTable(New DataSet_Business20XX_Offerte().Offerte, "PDFOffertID")
-        Sql(period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName, OfferAcceptedYN) VALUES ('OF1', 'OF1', 'Zeta Ltd', 'N')")
+        Sql(folder, period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName, OfferAcceptedYN) VALUES ('OF1', 'OF1', 'Zeta Ltd', 'N')")
         Show()
         form.TabControlCustomers.SelectedIndex = 1
         form.TabControlCustomerDetails.SelectedIndex = 2
@@ -180,13 +154,13 @@ Public Class DialogCustomersTests
         Using Answer(DialogResult.OK)
             form.ButtonOrdered.PerformClick()
         End Using
-        Assert.Equal("Y", Sql(period, "SELECT OfferAcceptedYN FROM Offerte"))
+        Assert.Equal("Y", Sql(folder, period, "SELECT OfferAcceptedYN FROM Offerte"))
     End Sub
 
     <Fact>
     Public Sub AnInvoiceMarkedPaidIsSavedSo()
         PeriodTable(New InvoicesDataSetInvoices().Invoices, "PDFInvoiceID")
-        Sql(period, "INSERT INTO Invoices (PDFInvoiceID, strInvoiceNo, CustomerName, PaidYN) VALUES ('IN1', 'IN1', 'Zeta Ltd', 0)")
+        Sql(folder, period, "INSERT INTO Invoices (PDFInvoiceID, strInvoiceNo, CustomerName, PaidYN) VALUES ('IN1', 'IN1', 'Zeta Ltd', 0)")
         Show()
         form.TabControlCustomers.SelectedIndex = 1
         form.TabControlCustomerDetails.SelectedIndex = 4
@@ -195,7 +169,7 @@ Public Class DialogCustomersTests
         Using Answer(DialogResult.OK)
             form.ButtonPaid.PerformClick()
         End Using
-        Assert.Equal(1L, Sql(period, "SELECT PaidYN FROM Invoices"))
+        Assert.Equal(1L, Sql(folder, period, "SELECT PaidYN FROM Invoices"))
     End Sub
 
     <Fact>
@@ -208,7 +182,7 @@ Public Class DialogCustomersTests
         Using Answer(DialogResult.OK)
             form.ButtonBilled.PerformClick()
         End Using
-        Assert.Equal("Y", Sql(period, "SELECT Invoiced FROM DeliveryNotes"))
+        Assert.Equal("Y", Sql(folder, period, "SELECT Invoiced FROM DeliveryNotes"))
     End Sub
 
     ''' <summary>
@@ -274,7 +248,7 @@ Public Class DialogCustomersTests
     <Fact>
     Public Sub ClickingAnOffersNumberOpensItsPdf()
         PeriodTable(New DataSet_Business20XX_Offerte().Offerte, "PDFOffertID")
-        Sql(period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName) VALUES ('OF1', 'OF1', 'Zeta Ltd')")
+        Sql(folder, period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName) VALUES ('OF1', 'OF1', 'Zeta Ltd')")
         Dim pdfs As String = Path.Combine(folder, "PDFOffer")
         Directory.CreateDirectory(pdfs)
         File.WriteAllText(Path.Combine(pdfs, "OF1.pdf"), "%PDF-1.4")

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -11,11 +10,11 @@ Public Class DialogInvoiceListTests
     Private ReadOnly main As FORM_MAIN = Global.MyBusiness.My.MyProject.Forms.FORM_MAIN
 
     Public Sub New()
-        Period(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(DialogInvoiceListTests).Assembly.Location), "Business20XX.sql")))
+        TestDatabase.NewPeriod(folder)
     End Sub
 
     Private Function Period(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"), text)
+        Return Sql(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, text)
     End Function
 
     Private Sub Invoice(ByVal number As String, ByVal docType As String, ByVal invoiceDate As String, ByVal paid As Integer, ByVal overdue As Date)

@@ -1,8 +1,6 @@
 Imports System.Drawing
-Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The invoice settings dialog's handlers, driven as a user drives them, against a Store made from
@@ -29,16 +27,6 @@ Public Class DialogInvoiceSettingsTests
         If Not form.IsDisposed Then form.Dispose()
     End Sub
 
-    Private Function Sql(ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Sub ShowTab(ByVal index As Integer)
         form.TabControl1.SelectedIndex = index
         Application.DoEvents()
@@ -59,22 +47,6 @@ Public Class DialogInvoiceSettingsTests
         Raise(picker, "OnMouseUp", e)
     End Sub
 
-    ''' <summary>Closes each dialog that opens (a message box or the colour dialog) with the given result, after the given step.</summary>
-    Private Function Answer(ByVal result As DialogResult, Optional ByVal before As Action = Nothing) As Timer
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open IsNot form AndAlso open IsNot main AndAlso open.Modal Then
-                                           If before IsNot Nothing Then before()
-                                           open.DialogResult = result
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
     <Fact>
     Public Sub TheNumberFieldsAreSavedAndThePreviewIsTheNumberTheNextInvoiceGets()
         ShowTab(3)
@@ -83,8 +55,8 @@ Public Class DialogInvoiceSettingsTests
         Tick(form.DateTimePickerMonth)
         form.IND2TextBox.Text = "/"
         PressEnter(form.IND2TextBox)
-        Assert.Equal("RE", Sql("SELECT INPrefix FROM Company WHERE CompanyID = 1"))
-        Assert.True(CBool(Sql("SELECT INMonthYN FROM Company WHERE CompanyID = 1")))
+        Assert.Equal("RE", Sql(folder, "Store", "SELECT INPrefix FROM Company WHERE CompanyID = 1"))
+        Assert.True(CBool(Sql(folder, "Store", "SELECT INMonthYN FROM Company WHERE CompanyID = 1")))
         Dim preview As String = form.LabelIN.Text
         Assert.Equal("Invoice RE" & Today.Year & "-" & Today.Month & "/0001", preview)
 
@@ -101,7 +73,7 @@ Public Class DialogInvoiceSettingsTests
             PressEnter(form.INumberTextBox)
         End Using
         Assert.Equal("0000", form.INumberTextBox.Text)
-        Assert.Equal("0000", Sql("SELECT INumber FROM Company WHERE CompanyID = 1"))
+        Assert.Equal("0000", Sql(folder, "Store", "SELECT INumber FROM Company WHERE CompanyID = 1"))
     End Sub
 
     <Fact>
@@ -110,12 +82,12 @@ Public Class DialogInvoiceSettingsTests
         form.INumberTextBox.Text = "41"
         PressEnter(form.INumberTextBox)
         form.INDigitsNumericUpDown.Value = 6
-        Assert.Equal("000041", Sql("SELECT INumber FROM Company WHERE CompanyID = 1"))
+        Assert.Equal("000041", Sql(folder, "Store", "SELECT INumber FROM Company WHERE CompanyID = 1"))
         Assert.EndsWith("-000042", form.LabelIN.Text)
         Using Answer(DialogResult.Yes)
             form.ButtonReset.PerformClick()
         End Using
-        Assert.Equal("000000", Sql("SELECT INumber FROM Company WHERE CompanyID = 1"))
+        Assert.Equal("000000", Sql(folder, "Store", "SELECT INumber FROM Company WHERE CompanyID = 1"))
     End Sub
 
     <Fact>
@@ -133,14 +105,14 @@ Public Class DialogInvoiceSettingsTests
         Using Answer(DialogResult.OK)
             form.ButtonAdd.PerformClick()
         End Using
-        Assert.Equal(5L, Sql("SELECT COUNT(*) FROM VAT"))
+        Assert.Equal(5L, Sql(folder, "Store", "SELECT COUNT(*) FROM VAT"))
         form.VATDataGridView.CurrentCell.Value = 5
         form.VATBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(5.0, CDbl(Sql("SELECT VATPercent FROM VAT ORDER BY AutoID DESC LIMIT 1")))
+        Assert.Equal(5.0, CDbl(Sql(folder, "Store", "SELECT VATPercent FROM VAT ORDER BY AutoID DESC LIMIT 1")))
         Using Answer(DialogResult.Yes)
             form.ButtonDelete.PerformClick()
         End Using
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM VAT WHERE VATPercent = 5"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM VAT WHERE VATPercent = 5"))
     End Sub
 
     <Fact>
@@ -150,7 +122,7 @@ Public Class DialogInvoiceSettingsTests
         form.PayMethodsDataGridView1.CurrentCell.Value = "Bank transfer"
         form.TextBoxCashPaymentText.Text = "Paid in cash"
         form.OK_Button.PerformClick()
-        Assert.Equal("Bank transfer", Sql("SELECT MethodL1 FROM PayMethods"))
+        Assert.Equal("Bank transfer", Sql(folder, "Store", "SELECT MethodL1 FROM PayMethods"))
         Assert.Equal("Paid in cash", Global.MyBusiness.My.MySettings.Default.CashPaymentTextEN)
         Global.MyBusiness.My.MySettings.Default.CashPaymentTextEN = "Cash payment"
     End Sub
@@ -161,7 +133,7 @@ Public Class DialogInvoiceSettingsTests
         ShowTab(5)
         ' Mono's colour dialog gives the colour of the panel that a click on a colour sets.
         Dim chosen As Panel = DirectCast(GetType(ColorDialog).GetField("selectedColorPanel", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form.ColorDialog1), Panel)
-        Using Answer(DialogResult.OK, Sub() chosen.BackColor = Color.Navy)
+        Using Answer(Sub() chosen.BackColor = Color.Navy, DialogResult.OK)
             form.ButtonPaid.PerformClick()
         End Using
         Assert.Equal(Color.Navy.ToArgb, Global.MyBusiness.My.MySettings.Default.ColorPaid.ToArgb)
@@ -171,12 +143,12 @@ Public Class DialogInvoiceSettingsTests
 
     <Fact>
     Public Sub ReleaseFreesTheInvoiceLock()
-        Sql("UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'InvoiceInProgress'")
+        Sql(folder, "Store", "UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'InvoiceInProgress'")
         ShowTab(1)
         Using Answer(DialogResult.OK)
             form.ButtonRelease.PerformClick()
         End Using
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM Settings WHERE SettingName = 'InvoiceInProgress' AND WertBoolean = 1"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Settings WHERE SettingName = 'InvoiceInProgress' AND WertBoolean = 1"))
     End Sub
 
     <Fact>

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The product dialog's joined handlers, driven as a user drives them, against a Store made from
@@ -18,9 +17,9 @@ Public Class DialogProductsTests
         ' on (a CheckState bound to a Boolean column, an empty date in a DateTimePicker); the
         ' tests go on as a user's Continue in Mono's error box does.
         AddHandler Application.ThreadException, AddressOf BindingError
-        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units, Image2) VALUES (1, 'Tools', 'Drill', 80, 20, 'pc', 'drill.jpg')")
-        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (2, 'Tools', 'Hammer', 12, 20, 'pc')")
-        Sql("INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (3, 'Colours', 'White paint', 30, 20, 'l')")
+        Sql(folder, "Store", "INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units, Image2) VALUES (1, 'Tools', 'Drill', 80, 20, 'pc', 'drill.jpg')")
+        Sql(folder, "Store", "INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (2, 'Tools', 'Hammer', 12, 20, 'pc')")
+        Sql(folder, "Store", "INSERT INTO Products ([No], [Group], Name, SalesPriceNet, TaxRate, Units) VALUES (3, 'Colours', 'White paint', 30, 20, 'l')")
         With Global.MyBusiness.My.MySettings.Default
             .SortProductsBy = "Number"
             .DisplayProductsSearchFirst = True
@@ -37,40 +36,10 @@ Public Class DialogProductsTests
         If Not form.IsDisposed Then form.Dispose()
     End Sub
 
-    Private Function Sql(ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Sub Show()
         form.Show()
         Application.DoEvents()
     End Sub
-
-    ''' <summary>Answers each message box that opens with OK.</summary>
-    Private Function AnswerOK() As Timer
-        Return Answer(DialogResult.OK)
-    End Function
-
-    ''' <summary>Answers each message box that opens with the given result.</summary>
-    Private Function Answer(ByVal result As DialogResult) As Timer
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.GetType().Name = "MessageBoxForm" Then
-                                           open.DialogResult = result
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
 
     Private Sub RaiseGridEvent(ByVal name As String, ByVal row As Integer)
         GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
@@ -131,7 +100,7 @@ Public Class DialogProductsTests
         form.RemovePictureToolStripMenuItem1.PerformClick()
         Assert.Equal("", form.ProductsDataGridView.CurrentRow.Cells("Image2").Value)
         form.Close()
-        Assert.Equal("", Sql("SELECT Image2 FROM Products WHERE [No] = 1"))
+        Assert.Equal("", Sql(folder, "Store", "SELECT Image2 FROM Products WHERE [No] = 1"))
     End Sub
 
     ''' <summary>A new product given another product's number gets the next free number instead.</summary>
@@ -140,7 +109,7 @@ Public Class DialogProductsTests
         Show()
         form.ButtonNewItem.PerformClick()
         form.NoTextBox.Text = "2"
-        Using AnswerOK()
+        Using Answer(DialogResult.OK)
             ' Leaving the box validates it (Mono does not validate on a change of the active control).
             GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
                 form.NoTextBox, {New System.ComponentModel.CancelEventArgs()})
@@ -154,7 +123,7 @@ Public Class DialogProductsTests
         form.TabControlItems.SelectedTab = form.TabPageItems
         Show()
         form.ProductsBindingSource.Position = 1
-        Using AnswerOK()
+        Using Answer(DialogResult.OK)
             GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
                 form.NoTextBox, {New System.ComponentModel.CancelEventArgs()})
         End Using
@@ -176,17 +145,17 @@ Public Class DialogProductsTests
         form.ButtonNewItem.PerformClick()
         Assert.Equal("4", form.NoTextBox.Text)
         form.NameTextBox.Text = "Saw"
-        Using AnswerOK()
+        Using Answer(DialogResult.OK)
             form.ButtonSave.PerformClick()
         End Using
-        Assert.Equal("Drill", Sql("SELECT Name FROM Products WHERE [No] = 1"))
-        Assert.Equal("Saw", Sql("SELECT Name FROM Products WHERE [No] = 4"))
+        Assert.Equal("Drill", Sql(folder, "Store", "SELECT Name FROM Products WHERE [No] = 1"))
+        Assert.Equal("Saw", Sql(folder, "Store", "SELECT Name FROM Products WHERE [No] = 4"))
     End Sub
 
     ''' <summary>After a delete the next product is shown, and leaving the dialog keeps every other product's number.</summary>
     <Fact>
     Public Sub ADeletedProductIsGoneAndTheOthersKeepTheirNumbers()
-        Sql("INSERT INTO Products ([No], Name) VALUES (4, 'Saw')")
+        Sql(folder, "Store", "INSERT INTO Products ([No], Name) VALUES (4, 'Saw')")
         Show()
         form.ButtonNext.PerformClick()
         Using Answer(DialogResult.Yes)
@@ -194,7 +163,7 @@ Public Class DialogProductsTests
             Assert.Equal("3", form.NoTextBox.Text)
             form.Close()
         End Using
-        Assert.Equal("1, 3, 4", Sql("SELECT group_concat([No], ', ') FROM (SELECT [No] FROM Products ORDER BY [No])"))
+        Assert.Equal("1, 3, 4", Sql(folder, "Store", "SELECT group_concat([No], ', ') FROM (SELECT [No] FROM Products ORDER BY [No])"))
     End Sub
 
     <Fact>
@@ -205,7 +174,7 @@ Public Class DialogProductsTests
             picture.Save(Path.Combine(images, "drill.jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
         End Using
         Global.MyBusiness.My.MySettings.Default.ImagePath = images
-        Sql("UPDATE Products SET Image1 = 'drill.jpg' WHERE [No] = 1")
+        Sql(folder, "Store", "UPDATE Products SET Image1 = 'drill.jpg' WHERE [No] = 1")
         Show()
         Assert.NotNull(form.PictureBoxLarge.Image)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(
@@ -217,7 +186,7 @@ Public Class DialogProductsTests
 
     <Fact>
     Public Sub ChoosingASupplierEntersItsNumber()
-        Sql("INSERT INTO Supplier (SupplierNo, SupplierName) VALUES (7, 'Tool Trade')")
+        Sql(folder, "Store", "INSERT INTO Supplier (SupplierNo, SupplierName) VALUES (7, 'Tool Trade')")
         Show()
         form.SupplierNameComboBox.SelectedIndex = form.SupplierNameComboBox.FindStringExact("Tool Trade")
         Assert.Equal("7", form.SupplierNoTextBox.Text)
@@ -225,12 +194,12 @@ Public Class DialogProductsTests
 
     <Fact>
     Public Sub ThePlusButtonRaisesTheStock()
-        Sql("UPDATE Products SET Stock = 5, DisplayWarehouse = 1 WHERE [No] = 1")
+        Sql(folder, "Store", "UPDATE Products SET Stock = 5, DisplayWarehouse = 1 WHERE [No] = 1")
         Show()
         form.TabControlItems.SelectedTab = form.TabPageItems
         form.ButtonUp.PerformClick()
         form.Close()
-        Assert.Equal(6.0, Sql("SELECT Stock FROM Products WHERE [No] = 1"))
+        Assert.Equal(6.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 1"))
     End Sub
 
 End Class

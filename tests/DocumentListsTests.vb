@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -14,8 +13,8 @@ Public Class DocumentListsTests
 
     Public Sub New()
         TestDatabase.NewPeriod(folder)
-        Store("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName) VALUES (1, 1, 'Miller Ltd')")
-        Store("INSERT INTO Customers (CustomerNo, IsCompany, GivenName, FamilyName) VALUES (2, 0, 'Anna', 'Berg')")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName) VALUES (1, 1, 'Miller Ltd')")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, GivenName, FamilyName) VALUES (2, 0, 'Anna', 'Berg')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -25,12 +24,8 @@ Public Class DocumentListsTests
         forms.FormReportAngebotsListe = Nothing
     End Sub
 
-    Private Function Store(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, "Store.mdb"), text)
-    End Function
-
     Private Function Period(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"), text)
+        Return Sql(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, text)
     End Function
 
     ''' <summary>

@@ -29,10 +29,10 @@ Public Class FormReportInvoiceTests
         settings.ReduceStockWhen = "1"
         settings.ReduceStockIndividually = False
         settings.SigningSoftware = "None"
-        Period(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(FormReportInvoiceTests).Assembly.Location), "Business20XX.sql")))
-        Store("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays, NoReminder) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14, 0)")
-        Store("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
-        Store("INSERT INTO InvoiceDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 4, 'Bolt', 5, 20, 10, 2, 12)")
+        TestDatabase.NewPeriod(folder)
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays, NoReminder) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14, 0)")
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 4, 'Bolt', 5, 20, 10, 2, 12)")
         main.strINumber = "0007"
         main.ShortInvoiceNumber = "IN2025-0007"
         main.prmInvoiceNumber = "Invoice IN2025-0007"
@@ -44,12 +44,8 @@ Public Class FormReportInvoiceTests
         settings.GutschriftSchreiben = False
     End Sub
 
-    Private Function Store(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, "Store.mdb"), text)
-    End Function
-
     Private Function Period(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, settings.SelectedInvoiceDBName & ".mdb"), text)
+        Return Sql(folder, settings.SelectedInvoiceDBName, text)
     End Function
 
     Private ReadOnly Property PdfInvoiceID As String
@@ -92,13 +88,13 @@ Public Class FormReportInvoiceTests
         Assert.Equal("Miller Ltd", Period("SELECT CustomerName FROM Invoices"))
         Assert.Equal(12.0, Period("SELECT InvoiceReceivableDebit FROM Invoices"))
         Assert.Equal("R", Period("SELECT strDocType FROM Invoices"))
-        Assert.Equal(8.0, Store("SELECT Stock FROM Products WHERE [No] = 4"))
+        Assert.Equal(8.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
     End Sub
 
     <Fact>
     Public Sub IssuingAgainUnderTheSameNumberUpdatesItsRow()
         Issue()
-        Store("UPDATE InvoiceDetails SET Quantity = 4, TotalPriceNet = 20, TaxAmount = 4, TotalPriceGross = 24")
+        Sql(folder, "Store", "UPDATE InvoiceDetails SET Quantity = 4, TotalPriceNet = 20, TaxAmount = 4, TotalPriceGross = 24")
         Global.MyBusiness.My.MyProject.Forms.FormWriteInvoice = Nothing
         Issue()
         Assert.Equal(1L, Period("SELECT COUNT(*) FROM Invoices"))
@@ -107,12 +103,12 @@ Public Class FormReportInvoiceTests
 
     <Fact>
     Public Sub ACreditNoteIsStoredWithTheTotalsOfEachLineNegated()
-        Store("INSERT INTO InvoiceDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (1, 'Nut', 10, 20, 10, 2, 12)")
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (1, 'Nut', 10, 20, 10, 2, 12)")
         settings.GutschriftSchreiben = True
         Issue()
         Assert.Equal("G", Period("SELECT strDocType FROM Invoices"))
         Assert.Equal(-24.0, Period("SELECT InvoiceReceivableDebit FROM Invoices"))
-        Assert.Equal(-24.0, Store("SELECT SUM(TotalPriceGross) FROM InvoiceDetails"))
+        Assert.Equal(-24.0, Sql(folder, "Store", "SELECT SUM(TotalPriceGross) FROM InvoiceDetails"))
     End Sub
 
     <Fact>

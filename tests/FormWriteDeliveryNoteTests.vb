@@ -1,38 +1,5 @@
 Imports System.IO
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
-
-''' <summary>
-''' Message boxes opened while a test runs are answered from a Timer, in the order given; boxes
-''' beyond the list get OK.
-''' </summary>
-Friend Module MessageBoxAnswers
-    Public Function Answer(ParamArray results() As DialogResult) As Timer
-        Dim pending As New Queue(Of DialogResult)(results)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.GetType().Name = "MessageBoxForm" Then
-                                           open.DialogResult = If(pending.Count > 0, pending.Dequeue(), DialogResult.OK)
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
-    ''' <summary>Runs a statement or query on an SQLite file of the test's folder.</summary>
-    Public Function Sql(ByVal file As String, ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & file)
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-End Module
 
 ''' <summary>
 ''' The delivery-note editor's joined handlers and its close, and the delivery-note report's save,
@@ -55,12 +22,8 @@ Public Class FormWriteDeliveryNoteTests
         Global.MyBusiness.My.MyProject.Forms.FormWriteDeliveryNote = Nothing
     End Sub
 
-    Private Function Store(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, "Store.mdb"), text)
-    End Function
-
     Private Function Period(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, settings.SelectedInvoiceDBName & ".mdb"), text)
+        Return Sql(folder, settings.SelectedInvoiceDBName, text)
     End Function
 
     Private Sub Show(ByVal editor As Form)
@@ -72,7 +35,7 @@ Public Class FormWriteDeliveryNoteTests
     Public Sub ANewLineIsSavedAndEditingItsQuantityWorksOutItsTotals()
         Show(form)
         form.ButtonNewEmptyLine.PerformClick()
-        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteDetails"))
         Dim grid As DataGridView = form.DelNoteDetailsDataGridView
         grid.Rows(0).Cells("ColumnPriceNet").Value = 10
         grid.Rows(0).Cells("ColumnUnitWeight").Value = 2
@@ -90,7 +53,7 @@ Public Class FormWriteDeliveryNoteTests
 
     <Fact>
     Public Sub AcceptTakesTheCustomerNamedInTheSearchBoxWithItsShippingAddress()
-        Store("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, DeliveryStreet, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 'Dock 4', 14)")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, DeliveryStreet, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 'Dock 4', 14)")
         Show(form)
         form.ComboBoxSearch.Text = "Miller Ltd"
         form.ButtonAccept.PerformClick()
@@ -106,7 +69,7 @@ Public Class FormWriteDeliveryNoteTests
         form.CheckBoxIntroduction.Checked = True
         Application.DoEvents()
         form.ButtonAddText1.PerformClick()
-        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteIntroduction"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteIntroduction"))
     End Sub
 
     <Fact>
@@ -123,37 +86,37 @@ Public Class FormWriteDeliveryNoteTests
 
     <Fact>
     Public Sub ClosingAndDeletingTheLinesEmptiesThemAndReleasesTheLock()
-        Store("INSERT INTO DelNoteDetails (Quantity, PriceNet) VALUES (1, 5)")
-        Store("UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'DeliveryNoteInProgress'")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Sql(folder, "Store", "UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'DeliveryNoteInProgress'")
         Show(form)
         form.Width = 900
         Using Answer(DialogResult.Yes)
             form.ButtonClose.PerformClick()
         End Using
         Assert.True(form.IsDisposed)
-        Assert.Equal(0L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
-        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
         Assert.Equal(900, settings.WriteDeliveryNoteWidth)
     End Sub
 
     <Fact>
     Public Sub ClosingAndKeepingTheLinesReducesTheStockWhenSetToReduceOnClose()
-        Store("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
-        Store("INSERT INTO DelNoteDetails (Quantity, ProductNo, Description) VALUES (3, 4, 'Bolt')")
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, ProductNo, Description) VALUES (3, 4, 'Bolt')")
         settings.LSReduceStockWhen = "2"
         Show(form)
         Using Answer(DialogResult.No, DialogResult.Yes)
             form.Close()
         End Using
-        Assert.Equal(1L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
-        Assert.Equal(7.0, Store("SELECT Stock FROM Products WHERE [No] = 4"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal(7.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
     End Sub
 
     <Fact>
     Public Sub SavingTheSameDeliveryNoteAgainUpdatesItsRow()
         Period("CREATE TABLE DeliveryNotes (AutoID INTEGER, strDeliveryNoteNo VARCHAR(50), DeliveryNoteDate DATETIME, CustomerName VARCHAR(50), intCustomerNo INTEGER, PDFDeliveryNoteID VARCHAR(50) PRIMARY KEY, TotalNet DOUBLE, TotalGross DOUBLE, IssuedByCompUser VARCHAR(50), strMemoM VARCHAR(5), strMemoText VARCHAR(255), Invoiced VARCHAR(5))")
         settings.PDFLieferscheinPath = folder
-        Store("INSERT INTO DelNoteDetails (Quantity, PriceNet, TaxRate, TotalPriceNet, TotalPriceGross) VALUES (1, 5, 20, 5, 6)")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, PriceNet, TaxRate, TotalPriceNet, TotalPriceGross) VALUES (1, 5, 20, 5, 6)")
         main.strDNNumber = "0007"
         main.strLieferscheinTransDate = "#1/2/2025#"
         main.prmCompanyName = "Miller Ltd"
@@ -161,7 +124,7 @@ Public Class FormWriteDeliveryNoteTests
         Show(form)
         Using Answer()
             For Each gross As Double In {6.0, 12.0}
-                Store("UPDATE DelNoteDetails SET TotalPriceNet = " & gross - 1 & ", TotalPriceGross = " & gross)
+                Sql(folder, "Store", "UPDATE DelNoteDetails SET TotalPriceNet = " & gross - 1 & ", TotalPriceGross = " & gross)
                 form.DelNoteDetailsTableAdapter.Fill(form.DataSet_Store_DelNoteDetails.DelNoteDetails)
                 Dim report As New FormReportDeliveryNote()
                 Show(report)
@@ -178,8 +141,8 @@ Public Class FormWriteDeliveryNoteTests
         TestDatabase.NewPeriod(folder)
         settings.PDFLieferscheinPath = folder
         settings.LSReduceStockWhen = "1"
-        Store("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
-        Store("INSERT INTO DelNoteDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (3, 4, 'Bolt', 5, 20, 15, 3, 18)")
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (3, 4, 'Bolt', 5, 20, 15, 3, 18)")
         main.strDNNumber = "0008"
         main.strLieferscheinNumber = "0008"
         main.strLieferscheinTransDate = "#1/2/2025#"
@@ -197,7 +160,7 @@ Public Class FormWriteDeliveryNoteTests
         Assert.Equal(18.0, Period("SELECT TotalGross FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("Bolt", Period("SELECT Description FROM AllDelNoteDetails WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("1", main.LabelTotalLieferscheine.Text)
-        Assert.Equal(7.0, Store("SELECT Stock FROM Products WHERE [No] = 4"))
+        Assert.Equal(7.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
     End Sub
 
     <Fact>
@@ -206,8 +169,8 @@ Public Class FormWriteDeliveryNoteTests
         form.ButtonNewEmptyLine.PerformClick()
         form.DelNoteDetailsDataGridView.Rows(0).Cells("ColumnDescription").Value = "Bolt"
         form.ButtonNewEmptyLine.PerformClick()
-        Assert.Equal(2L, Store("SELECT COUNT(*) FROM DelNoteDetails"))
-        Assert.Equal("Bolt", Store("SELECT Description FROM DelNoteDetails ORDER BY AutoID LIMIT 1"))
+        Assert.Equal(2L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteDetails"))
+        Assert.Equal("Bolt", Sql(folder, "Store", "SELECT Description FROM DelNoteDetails ORDER BY AutoID LIMIT 1"))
     End Sub
 
     <Fact>
@@ -219,8 +182,8 @@ Public Class FormWriteDeliveryNoteTests
         form.ButtonAddText1.PerformClick()
         form.DataGridViewIntroduction.Rows(0).Cells("ColumnIntroduction").Value = "Delivered as agreed"
         form.ButtonAddText1.PerformClick()
-        Assert.Equal(2L, Store("SELECT COUNT(*) FROM DelNoteIntroduction"))
-        Assert.Equal("Delivered as agreed", Store("SELECT Text1 FROM DelNoteIntroduction ORDER BY AutoID LIMIT 1"))
+        Assert.Equal(2L, Sql(folder, "Store", "SELECT COUNT(*) FROM DelNoteIntroduction"))
+        Assert.Equal("Delivered as agreed", Sql(folder, "Store", "SELECT Text1 FROM DelNoteIntroduction ORDER BY AutoID LIMIT 1"))
     End Sub
 
     <Fact>
@@ -272,7 +235,7 @@ Public Class FormWriteDeliveryNoteTests
         dialog.Dispose()
         Assert.Equal(DialogResult.Cancel, result)
         Assert.Equal(main.prmLieferscheinNumber, title)
-        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Settings WHERE SettingName = 'DeliveryNoteInProgress' AND WertBoolean = 1"))
     End Sub
 
 End Class

@@ -1,6 +1,4 @@
-Imports System.IO
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The invoice editor's joined handlers, driven as a user drives them, against a Store made from
@@ -25,40 +23,14 @@ Public Class FormWriteInvoiceTests
         If Not form.IsDisposed Then form.Dispose()
     End Sub
 
-    Private Function Sql(ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Sub Show()
         form.Show()
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Answers each message box that opens: the first with the given result, later ones with OK.</summary>
-    Private Function Answer(ByVal first As DialogResult) As Timer
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.GetType().Name = "MessageBoxForm" Then
-                                           open.DialogResult = first
-                                           first = DialogResult.OK
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
-
     <Fact>
     Public Sub LoadShowsTheLinesAndTheCreditNoteCaptions()
-        Sql("INSERT INTO InvoiceDetails (Quantity, PriceNet, TotalPriceGross) VALUES (2, 5, 12)")
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, PriceNet, TotalPriceGross) VALUES (2, 5, 12)")
         Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = True
         Show()
         Dim rm As New Resources.ResourceManager("MyBusiness.WinFormStrings", GetType(FormWriteInvoice).Assembly)
@@ -71,7 +43,7 @@ Public Class FormWriteInvoiceTests
     Public Sub ANewLineIsSavedAndEditingItsPriceWorksOutItsTotals()
         Show()
         form.ButtonNewEmptyLine.PerformClick()
-        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM InvoiceDetails"))
         Dim grid As DataGridView = form.InvoiceDetailsDataGridView
         grid.Rows(0).Cells("Quantity").Value = 3
         grid.Rows(0).Cells("DiscountRate").Value = 15
@@ -86,7 +58,7 @@ Public Class FormWriteInvoiceTests
 
     <Fact>
     Public Sub AcceptTakesTheCustomerNamedInTheSearchBox()
-        Sql("INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14)")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14)")
         Show()
         form.ComboBoxSearch.Text = "Miller Ltd"
         form.ButtonAccept.PerformClick()
@@ -103,13 +75,13 @@ Public Class FormWriteInvoiceTests
         form.CheckBoxText1.Checked = True
         Application.DoEvents()
         form.ButtonAdd1.PerformClick()
-        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM Bodytext1"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM Bodytext1"))
     End Sub
 
     <Fact>
     Public Sub ClosingAndDeletingTheLinesEmptiesThemAndReleasesTheLock()
-        Sql("INSERT INTO InvoiceDetails (Quantity, PriceNet) VALUES (1, 5)")
-        Sql("UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'InvoiceInProgress'")
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Sql(folder, "Store", "UPDATE Settings SET WertTextA = 'me', WertBoolean = 1 WHERE SettingName = 'InvoiceInProgress'")
         Show()
         main.LieferscheinVerrechnen = True
         form.Width = 900
@@ -117,31 +89,25 @@ Public Class FormWriteInvoiceTests
             form.ButtonClose.PerformClick()
         End Using
         Assert.True(form.IsDisposed)
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM Settings WHERE SettingName = 'InvoiceInProgress' AND WertBoolean = 1"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Settings WHERE SettingName = 'InvoiceInProgress' AND WertBoolean = 1"))
         Assert.Equal(900, Global.MyBusiness.My.MySettings.Default.WriteInvoiceWidth)
         Assert.False(main.LieferscheinVerrechnen)
     End Sub
 
     <Fact>
     Public Sub ClosingAndKeepingTheLinesReducesTheStockWhenSetToReduceOnClose()
-        Sql("INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
-        Sql("INSERT INTO InvoiceDetails (Quantity, ProductNo, PriceNet) VALUES (3, 4, 5)")
-        Using period As New SqliteConnection("Data Source=" & Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"))
-            period.Open()
-            Using command As SqliteCommand = period.CreateCommand()
-                command.CommandText = "CREATE TABLE AllOffertDetails (PDFOffertID VARCHAR(50), ProductNo INTEGER, Invoiced BIT, StockReduced BIT, StockReducedDate DATETIME)"
-                command.ExecuteNonQuery()
-            End Using
-        End Using
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, ProductNo, PriceNet) VALUES (3, 4, 5)")
+        Sql(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, "CREATE TABLE AllOffertDetails (PDFOffertID VARCHAR(50), ProductNo INTEGER, Invoiced BIT, StockReduced BIT, StockReducedDate DATETIME)")
         Global.MyBusiness.My.MySettings.Default.ReduceStockWhen = "2"
         Global.MyBusiness.My.MySettings.Default.ReduceStockIndividually = False
         Show()
         Using Answer(DialogResult.No)
             form.Close()
         End Using
-        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
-        Assert.Equal(7.0, Sql("SELECT Stock FROM Products WHERE [No] = 4"))
+        Assert.Equal(1L, Sql(folder, "Store", "SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(7.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
     End Sub
 
     <Fact>
@@ -150,8 +116,8 @@ Public Class FormWriteInvoiceTests
         form.ButtonNewEmptyLine.PerformClick()
         form.InvoiceDetailsDataGridView.Rows(0).Cells("Quantity").Value = 2
         form.ButtonNewEmptyLine.PerformClick()
-        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM InvoiceDetails"))
-        Assert.Equal(2.0, Sql("SELECT Quantity FROM InvoiceDetails ORDER BY AutoID LIMIT 1"))
+        Assert.Equal(2L, Sql(folder, "Store", "SELECT COUNT(*) FROM InvoiceDetails"))
+        Assert.Equal(2.0, Sql(folder, "Store", "SELECT Quantity FROM InvoiceDetails ORDER BY AutoID LIMIT 1"))
     End Sub
 
     <Fact>
@@ -167,7 +133,7 @@ Public Class FormWriteInvoiceTests
         grid.EditingControl.Text = "Payable without deduction"
         grid.EndEdit()
         form.ButtonAdd1.PerformClick()
-        Assert.Equal("Payable without deduction", Sql("SELECT Text1 FROM Bodytext1 ORDER BY AutoID LIMIT 1"))
+        Assert.Equal("Payable without deduction", Sql(folder, "Store", "SELECT Text1 FROM Bodytext1 ORDER BY AutoID LIMIT 1"))
     End Sub
 
     ''' <summary>

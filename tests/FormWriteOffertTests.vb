@@ -21,12 +21,8 @@ Public Class FormWriteOffertTests
         Global.MyBusiness.My.MyProject.Forms.FormWriteOffert = Nothing
     End Sub
 
-    Private Function Store(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, "Store.mdb"), text)
-    End Function
-
     Private Function Period(ByVal text As String) As Object
-        Return Sql(Path.Combine(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & ".mdb"), text)
+        Return Sql(folder, Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName, text)
     End Function
 
     Private Sub Show()
@@ -36,7 +32,7 @@ Public Class FormWriteOffertTests
 
     <Fact>
     Public Sub ThePaymentMethodAndItsDueDateAreThoseTheReportPrints()
-        Store("INSERT INTO PayMethods (MethodL1) VALUES ('Bank transfer')")
+        Sql(folder, "Store", "INSERT INTO PayMethods (MethodL1) VALUES ('Bank transfer')")
         main.prmOffertDate = #3/1/2025#
         Show()
         Assert.Equal(2, form.ListBoxPayment.Items.Count)
@@ -54,11 +50,11 @@ Public Class FormWriteOffertTests
 
     <Fact>
     Public Sub TheNavigatorSaveWritesTheEditedLine()
-        Store("INSERT INTO OffertDetails (Quantity, PriceNet) VALUES (1, 5)")
+        Sql(folder, "Store", "INSERT INTO OffertDetails (Quantity, PriceNet) VALUES (1, 5)")
         Show()
         form.OffertDetailsDataGridView.Rows(0).Cells("Quantity").Value = 4
         form.OffertDetailsBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(4.0, Store("SELECT Quantity FROM OffertDetails"))
+        Assert.Equal(4.0, Sql(folder, "Store", "SELECT Quantity FROM OffertDetails"))
     End Sub
 
     <Fact>
@@ -79,14 +75,14 @@ Public Class FormWriteOffertTests
         End Using
         Assert.Equal(main.prmOffertNumber, title)
         Assert.False(dialog.Visible)
-        Assert.Equal(0L, Store("SELECT COUNT(*) FROM Settings WHERE SettingName = 'OffertInProgress' AND WertBoolean = 1"))
+        Assert.Equal(0L, Sql(folder, "Store", "SELECT COUNT(*) FROM Settings WHERE SettingName = 'OffertInProgress' AND WertBoolean = 1"))
     End Sub
 
     <Fact>
     Public Sub IssuingAnOfferWritesItsPdfItsRowAndItsLines()
         TestDatabase.NewPeriod(folder)
         Global.MyBusiness.My.MySettings.Default.PDFOffertPath = folder
-        Store("INSERT INTO OffertDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 'Bolt', 10, 20, 20, 4, 24)")
+        Sql(folder, "Store", "INSERT INTO OffertDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 'Bolt', 10, 20, 20, 4, 24)")
         main.strOFNumber = "0005"
         main.strOffertNumber = "0005"
         main.strOffertTransDate = "#3/1/2025#"

@@ -125,13 +125,7 @@ Public Class MainWindowJobsTests
         timer.Dispose()
         dialog.Close()
         Assert.Equal(3, tab)
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(folder, "Business2031.mdb"))
-            connection.Open()
-            Using command As Mono.Data.Sqlite.SqliteCommand = connection.CreateCommand()
-                command.CommandText = "SELECT COUNT(*) FROM sqlite_master WHERE type = 'table' AND name IN ('Invoices', 'DeliveryNotes', 'Offerte')"
-                Assert.Equal(3L, command.ExecuteScalar())
-            End Using
-        End Using
+        Assert.Equal(3L, Sql(folder, "Business2031", "SELECT COUNT(*) FROM sqlite_master WHERE type = 'table' AND name IN ('Invoices', 'DeliveryNotes', 'Offerte')"))
     End Sub
 
     <Fact>

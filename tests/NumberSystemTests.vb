@@ -1,6 +1,4 @@
-Imports System.IO
 Imports System.Windows.Forms
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The delivery-note and offer number systems set in their settings dialogs, against a Store made
@@ -15,16 +13,6 @@ Public Class NumberSystemTests
         main.OleDbConnectionStore.ConnectionString = ModuleDBConn.getConnStore()
         Global.MyBusiness.My.MySettings.Default.Language = "en"
     End Sub
-
-    Private Function Sql(ByVal text As String) As Object
-        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "Store.mdb"))
-            connection.Open()
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = text
-                Return command.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ''' <summary>Shows the dialog, lets the action fill it in and returns how it closed.</summary>
     Private Function Run(ByVal dialog As Form, ByVal action As Action) As DialogResult
@@ -49,7 +37,7 @@ Public Class NumberSystemTests
                                                      dialog.OK_Button.PerformClick()
                                                  End Sub)
         Assert.Equal(DialogResult.OK, result)
-        Assert.Equal("00041", Sql("SELECT DNNumber FROM DelNoteCompany WHERE CompanyID = 1"))
+        Assert.Equal("00041", Sql(folder, "Store", "SELECT DNNumber FROM DelNoteCompany WHERE CompanyID = 1"))
         Assert.True(Global.MyBusiness.My.MySettings.Default.LSWeightVisible)
         main.NextLieferscheinNumber()
         Assert.Equal("Note LS-" & Today.Month & "/00042", preview)
@@ -69,7 +57,7 @@ Public Class NumberSystemTests
                                                      dialog.OK_Button.PerformClick()
                                                  End Sub)
         Assert.Equal(DialogResult.OK, result)
-        Assert.Equal("00", Sql("SELECT OFNumber FROM OffertCompany WHERE CompanyID = 1"))
+        Assert.Equal("00", Sql(folder, "Store", "SELECT OFNumber FROM OffertCompany WHERE CompanyID = 1"))
         main.NextOffertNumber()
         Assert.Equal("Quote OF" & Today.Year & "-" & Today.Day & "01", preview)
         Assert.Equal(preview, main.getOffertNumber())
@@ -78,13 +66,7 @@ Public Class NumberSystemTests
     <Fact>
     Public Sub ALastNumberThatIsNoWholeNumberIsRefusedAndNothingIsSaved()
         Dim dialog As New DialogLieferscheinSettings
-        Dim answered As New Timer With {.Interval = 100}
-        AddHandler answered.Tick, Sub()
-                                      For Each open As Form In Application.OpenForms
-                                          If open.GetType().Name = "MessageBoxForm" Then open.DialogResult = DialogResult.OK : Exit For
-                                      Next
-                                  End Sub
-        answered.Start()
+        Dim answered As Timer = Answer(DialogResult.OK)
         Dim stillOpen As Boolean
         Dim result As DialogResult = Run(dialog, Sub()
                                                      dialog.DNPrefixTextBox.Text = "XX"
@@ -96,8 +78,8 @@ Public Class NumberSystemTests
         answered.Stop()
         Assert.True(stillOpen)
         Assert.Equal(DialogResult.Cancel, result)
-        Assert.Equal("DN", Sql("SELECT DNPrefix FROM DelNoteCompany WHERE CompanyID = 1"))
-        Assert.Equal("0000", Sql("SELECT DNNumber FROM DelNoteCompany WHERE CompanyID = 1"))
+        Assert.Equal("DN", Sql(folder, "Store", "SELECT DNPrefix FROM DelNoteCompany WHERE CompanyID = 1"))
+        Assert.Equal("0000", Sql(folder, "Store", "SELECT DNNumber FROM DelNoteCompany WHERE CompanyID = 1"))
     End Sub
 
 End Class

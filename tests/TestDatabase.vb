@@ -40,6 +40,17 @@ Public Module TestDatabase
         End Using
     End Sub
 
+    ''' <summary>Runs a statement or query on the folder's database of that name ("Store" or a period's) and returns the first value.</summary>
+    Public Function Sql(ByVal folder As String, ByVal database As String, ByVal text As String) As Object
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, database & ".mdb"))
+            connection.Open()
+            Using command As SqliteCommand = connection.CreateCommand()
+                command.CommandText = text
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     ''' <summary>
     ''' An open connection of the program's own OleDbConnection (the stand-in) to the Store that
     ''' getConnStore names. Tests see System.Data's OleDb too, so it comes typed as DbConnection.
