@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The customer dialog's joined handler and mended slips, as a user meets them, against a Store

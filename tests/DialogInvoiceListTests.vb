@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The invoice lists that the main window's Invoices menu opens, over a period database made from
 ''' src/Business20XX.sql. The modal dialogs are read and closed from a Timer.

@@ -1,6 +1,4 @@
-Imports System.Drawing
 Imports System.Reflection
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The invoice settings dialog's handlers, driven as a user drives them, against a Store made from

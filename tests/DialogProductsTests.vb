@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The product dialog's joined handlers, driven as a user drives them, against a Store made from

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The supplier dialog as a user drives it, against a Store made from src/Store.sql. Message boxes
 ''' are answered from a Timer.

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The period database's delivery notes and offers listed, all of them or those of the customer
 ''' chosen, as the main window's menu items open the lists, against a Store made from src/Store.sql

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' Issuing from the invoice editor: Preview opens the invoice report, whose PDF button writes the

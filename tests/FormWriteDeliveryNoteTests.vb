@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The delivery-note editor's joined handlers and its close, and the delivery-note report's save,

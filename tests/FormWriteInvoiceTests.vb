@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The invoice editor's joined handlers, driven as a user drives them, against a Store made from
 ''' src/Store.sql. Message boxes are answered from a Timer.

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The offer editor's handlers that had no code (navigator save, payment, grid), the terms its

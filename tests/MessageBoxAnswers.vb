@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Message boxes (and Mono's colour dialog) that open while a test runs are answered from a Timer,
 ''' in the order of the results given; boxes beyond them get OK. Disposing the timer stops it.

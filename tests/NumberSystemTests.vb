@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The delivery-note and offer number systems set in their settings dialogs, against a Store made
 ''' from src/Store.sql: what the dialog saves is what FORM_MAIN numbers the next document with.
