@@ -16,7 +16,7 @@ Public Class DialogCompanyData
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Try
-            CompanyBindingSource.EndEdit()
+            MonoBindings.EndEdit(CompanyBindingSource)
             CompanyTableAdapter.Update(StoreDataSetCompany.Company)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -392,9 +392,8 @@ _Ende:
         'Zeige den Kundennamen an
         strMsg = ""
         Try
-            ' The name comes from column 2 of the current grid row. With no current row the error
-            ' is shown and the message carries an empty name.
-            strMsg = Me.CustomersDataGridView.CurrentRow.Cells(2).Value.ToString
+            ' The company name of the customer being shown (the list may be empty).
+            strMsg = TextBoxCompany.Text
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -224,9 +224,8 @@ Partial Public Class DialogCustomers
     Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
         Dim caption As String = "BusinessManager"
         Try
-            ' Shows the value in cell index 2 of the current row. With no current row this throws,
-            ' the outer catch skips the deletion, and only the position text is updated.
-            Select Case MessageBox.Show(FORM_MAIN.rm.GetString("String2") & vbLf & vbLf & Trim(CustomersDataGridView.CurrentRow.Cells(2).Value.ToString), caption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+            ' Asks with the company name of the customer being shown (the list may be empty).
+            Select Case MessageBox.Show(FORM_MAIN.rm.GetString("String2") & vbLf & vbLf & Trim(TextBoxCompany.Text), caption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                 Case Windows.Forms.DialogResult.Yes
 
                     'delete attempt

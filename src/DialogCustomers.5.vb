@@ -740,8 +740,9 @@ Partial Public Class DialogCustomers
 
         PictureBox1.Image = Nothing
 
-        ' A customer with an empty company field never shows a picture.
-        If TextBoxCompany.Text = String.Empty Then
+        ' A customer with an empty company field never shows a picture. The values come from the
+        ' current row: under Mono, PositionChanged runs before the bound boxes show the new customer.
+        If CustomersBindingSource.Current("CompanyName").ToString = String.Empty Then
             Exit Sub
         End If
 
@@ -756,7 +757,7 @@ Partial Public Class DialogCustomers
 
             OleDbCommandStore.CommandText = strImageSQL
             OleDbCommandStore.Parameters.Clear()
-            OleDbCommandStore.Parameters.AddWithValue("?", CDbl(CustomerNoTextBox.Text))
+            OleDbCommandStore.Parameters.AddWithValue("?", CDbl(CustomersBindingSource.Current("CustomerNo")))
             ' A NULL Image column returns DBNull, and converting it to String throws. The Catch
             ' then leaves strImageFIlename empty, and the method exits with no picture.
             strImageFIlename = OleDbCommandStore.ExecuteScalar

@@ -313,6 +313,7 @@ Partial Class DialogCustomersSettings
         Me.Icon = Nothing
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogCustomersSettings"
         Me.ShowInTaskbar = False
         Me.ToolTip1.SetToolTip(Me, resources.GetString("$this.ToolTip"))

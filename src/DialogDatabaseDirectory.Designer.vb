@@ -175,6 +175,7 @@ Partial Class DialogDatabaseDirectory
         Me.Icon = Nothing
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogDatabaseDirectory"
         Me.ShowInTaskbar = False
         Me.GroupBoxDBDir.ResumeLayout(False)

@@ -239,6 +239,7 @@ Partial Class DialogInvoicesDatabase
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogInvoicesDatabase"
         Me.ShowInTaskbar = False
         Me.GroupBox1.ResumeLayout(False)

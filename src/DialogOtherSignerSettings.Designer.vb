@@ -158,6 +158,7 @@ Partial Class DialogOtherSignerSettings
         Me.Icon = Nothing
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogOtherSignerSettings"
         Me.ShowInTaskbar = False
         Me.ToolTip1.SetToolTip(Me, resources.GetString("$this.ToolTip"))

@@ -691,7 +691,7 @@ Partial Public Class DialogProducts
             ' This builds a mailto link with an empty subject and body and hands it to the
             ' system's default mail handler. If no handler is registered, the error is swallowed.
             Dim startmail As String = "mailto:" + SupplierEMail + "?subject= &Body="
-            System.Diagnostics.Process.Start(startmail)
+            Process.Start(startmail)
         Catch ex As Exception
 
         End Try

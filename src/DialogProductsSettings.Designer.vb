@@ -510,6 +510,7 @@ Partial Class DialogProductsSettings
         Me.Icon = Nothing
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogProductsSettings"
         Me.ShowInTaskbar = False
         Me.ToolTip1.SetToolTip(Me, resources.GetString("$this.ToolTip"))

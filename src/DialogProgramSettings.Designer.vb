@@ -415,6 +415,7 @@ Partial Class DialogProgramSettings
         Me.Icon = Nothing
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogProgramSettings"
         Me.ShowInTaskbar = False
         Me.ToolTip1.SetToolTip(Me, resources.GetString("$this.ToolTip"))

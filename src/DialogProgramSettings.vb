@@ -131,7 +131,7 @@ Public Class DialogProgramSettings
                     Try
                         ' Process.Start hands the string to the Windows shell, which opens it in
                         ' the system's default handler.
-                        System.Diagnostics.Process.Start(My.Settings.AccountServerHomePage)
+                        Process.Start(My.Settings.AccountServerHomePage)
                     Catch ex As Exception
                     End Try
                 Catch ex As Exception
@@ -220,7 +220,7 @@ Public Class DialogProgramSettings
 
                 Try
                     Try
-                        System.Diagnostics.Process.Start(Homepage)
+                        Process.Start(Homepage)
                     Catch ex As Exception
                     End Try
                 Catch ex As Exception

@@ -138,6 +138,7 @@ Partial Class DialogSignDocument
         Me.Location = My.MySettings.Default.DialogSignDocumentLoc
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "DialogSignDocument"
         Me.ShowInTaskbar = False
         Me.ToolTip1.SetToolTip(Me, resources.GetString("$this.ToolTip"))

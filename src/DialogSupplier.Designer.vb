@@ -534,6 +534,7 @@ Partial Class DialogSupplier
         Me.Controls.Add(Me.ToolStripContainer2)
         Me.DataBindings.Add(New System.Windows.Forms.Binding("Location", My.MySettings.Default, "DialogSupplierLoc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Location = My.MySettings.Default.DialogSupplierLoc
+        Me.KeyPreview = True
         Me.Name = "DialogSupplier"
         Me.ToolStripContainer1.ContentPanel.ResumeLayout(False)
         Me.ToolStripContainer1.ContentPanel.PerformLayout()

@@ -373,7 +373,7 @@ Public Class DialogSupplier
             Try
                 Try
                     'set homepage
-                    Process.Start(My.Settings.MyHomepage)
+                    Process.Start(HomepageAddress)
                 Catch ex As Exception
                     '_Nothing
                 End Try

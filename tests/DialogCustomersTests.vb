@@ -116,6 +116,29 @@ Public Class DialogCustomersTests
         Assert.Equal(1, form.CustomersDataGridView.CurrentRow.Index)
     End Sub
 
+    ''' <summary>
+    ''' Opened by Search customer (the list empty): Save reports no error, and Delete removes
+    ''' it and leaves the private customer shown next as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveAndDeleteWorkOnTheCustomerShownWhileTheListIsEmpty()
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, GivenName, FamilyName) VALUES (3, 0, 'Anna', 'Berger')")
+        Global.MyBusiness.My.MyProject.Forms.FORM_MAIN.CustomerRequestor = "SearchCustomerMenuItem"
+        Show()
+        form.ButtonNext.PerformClick()
+        form.TabControlCustomers.SelectedIndex = 1
+        Application.DoEvents()
+        Dim boxes As Integer = 0
+        Using Answer(Sub() boxes += 1)
+            form.ButtonSave.PerformClick()
+        End Using
+        Assert.Equal(1, boxes)
+        Using Answer(DialogResult.Yes)
+            form.ButtonDelete.PerformClick()
+        End Using
+        Assert.Equal("1 Zeta Ltd, 3 Berger", Sql(folder, "Store", "SELECT group_concat(CustomerNo || ' ' || CompanyName, ', ') FROM Customers"))
+    End Sub
+
     <Fact>
     Public Sub TheGroupFilterShowsOnlyThatGroup()
         Sql(folder, "Store", "UPDATE Customers SET CustomerGroup = 'VIP' WHERE CustomerNo = 2")

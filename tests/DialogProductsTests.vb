@@ -129,6 +129,19 @@ Public Class DialogProductsTests
         Assert.Equal("2", form.NoTextBox.Text)
     End Sub
 
+    ''' <summary>Moving onto a product of another tax rate shows its own prices and stores none of the one before.</summary>
+    <Fact>
+    Public Sub BrowsingChangesNoProductsPrices()
+        Sql(folder, "Store", "UPDATE Products SET TaxRate = 10, TaxAmount = 8, SalesPriceGross = 88")
+        Sql(folder, "Store", "UPDATE Products SET TaxRate = 20, TaxAmount = 2.4, SalesPriceGross = 14.4 WHERE [No] = 2")
+        form.TabControlItems.SelectedTab = form.TabPageItems
+        Show()
+        form.ButtonNext.PerformClick()
+        Assert.Equal(12.0, CDbl(form.SalesPriceNetTextBox.Text))
+        form.Close()
+        Assert.Equal("80.0 8.0 88.0, 12.0 2.4 14.4", Sql(folder, "Store", "SELECT group_concat(SalesPriceNet || ' ' || TaxAmount || ' ' || SalesPriceGross, ', ') FROM (SELECT * FROM Products WHERE [No] < 3 ORDER BY [No])"))
+    End Sub
+
     <Fact>
     Public Sub TheReportButtonShowsTheProductList()
         Show()
