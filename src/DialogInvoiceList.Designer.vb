@@ -29,6 +29,14 @@ Partial Class DialogInvoiceList
         Me.CustomerName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.CustomerNo = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.InvoiceReceivableDebit = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.tax0 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TaxAmount0 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.tax1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TaxAmount1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.tax2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TaxAmount2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.tax3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TaxAmount3 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DueDate = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PaidYN = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.PaymentReceivedDate = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -43,6 +51,7 @@ Partial Class DialogInvoiceList
         Me.LabelUnpaid = New System.Windows.Forms.Label
         Me.LabelOverdue = New System.Windows.Forms.Label
         Me.ButtonCustomer = New System.Windows.Forms.Button
+        Me.ButtonDelete = New System.Windows.Forms.Button
         Me.ButtonClose = New System.Windows.Forms.Button
         CType(Me.InvoicesDataSetInvoices, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InvoicesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -72,7 +81,7 @@ Partial Class DialogInvoiceList
         Me.InvoicesDataGridView.AllowUserToResizeRows = False
         Me.InvoicesDataGridView.AutoGenerateColumns = False
         Me.InvoicesDataGridView.BackgroundColor = System.Drawing.SystemColors.Control
-        Me.InvoicesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.strInvoiceNo, Me.InvoiceDate, Me.CustomerName, Me.CustomerNo, Me.InvoiceReceivableDebit, Me.DueDate, Me.PaidYN, Me.PaymentReceivedDate, Me.OverdueDate1, Me.strMemoM, Me.IssuedByCompUser})
+        Me.InvoicesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.strInvoiceNo, Me.InvoiceDate, Me.CustomerName, Me.CustomerNo, Me.InvoiceReceivableDebit, Me.tax0, Me.TaxAmount0, Me.tax1, Me.TaxAmount1, Me.tax2, Me.TaxAmount2, Me.tax3, Me.TaxAmount3, Me.DueDate, Me.PaidYN, Me.PaymentReceivedDate, Me.OverdueDate1, Me.strMemoM, Me.IssuedByCompUser})
         Me.InvoicesDataGridView.DataSource = Me.InvoicesBindingSource
         Me.InvoicesDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.InvoicesDataGridView.MultiSelect = False
@@ -119,6 +128,70 @@ Partial Class DialogInvoiceList
         Me.InvoiceReceivableDebit.HeaderText = "Amount"
         Me.InvoiceReceivableDebit.Name = "InvoiceReceivableDebit"
         Me.InvoiceReceivableDebit.Width = 90
+        '
+        'tax0
+        '
+        Me.tax0.DataPropertyName = "tax0"
+        Me.tax0.HeaderText = "Tax rate 1"
+        Me.tax0.Name = "tax0"
+        Me.tax0.Width = 70
+        '
+        'TaxAmount0
+        '
+        Me.TaxAmount0.DataPropertyName = "TaxAmount0"
+        Me.TaxAmount0.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.TaxAmount0.DefaultCellStyle.Format = "N2"
+        Me.TaxAmount0.HeaderText = "Tax 1"
+        Me.TaxAmount0.Name = "TaxAmount0"
+        Me.TaxAmount0.Width = 70
+        '
+        'tax1
+        '
+        Me.tax1.DataPropertyName = "tax1"
+        Me.tax1.HeaderText = "Tax rate 2"
+        Me.tax1.Name = "tax1"
+        Me.tax1.Width = 70
+        '
+        'TaxAmount1
+        '
+        Me.TaxAmount1.DataPropertyName = "TaxAmount1"
+        Me.TaxAmount1.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.TaxAmount1.DefaultCellStyle.Format = "N2"
+        Me.TaxAmount1.HeaderText = "Tax 2"
+        Me.TaxAmount1.Name = "TaxAmount1"
+        Me.TaxAmount1.Width = 70
+        '
+        'tax2
+        '
+        Me.tax2.DataPropertyName = "tax2"
+        Me.tax2.HeaderText = "Tax rate 3"
+        Me.tax2.Name = "tax2"
+        Me.tax2.Width = 70
+        '
+        'TaxAmount2
+        '
+        Me.TaxAmount2.DataPropertyName = "TaxAmount2"
+        Me.TaxAmount2.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.TaxAmount2.DefaultCellStyle.Format = "N2"
+        Me.TaxAmount2.HeaderText = "Tax 3"
+        Me.TaxAmount2.Name = "TaxAmount2"
+        Me.TaxAmount2.Width = 70
+        '
+        'tax3
+        '
+        Me.tax3.DataPropertyName = "tax3"
+        Me.tax3.HeaderText = "Tax rate 4"
+        Me.tax3.Name = "tax3"
+        Me.tax3.Width = 70
+        '
+        'TaxAmount3
+        '
+        Me.TaxAmount3.DataPropertyName = "TaxAmount3"
+        Me.TaxAmount3.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        Me.TaxAmount3.DefaultCellStyle.Format = "N2"
+        Me.TaxAmount3.HeaderText = "Tax 4"
+        Me.TaxAmount3.Name = "TaxAmount3"
+        Me.TaxAmount3.Width = 70
         '
         'DueDate
         '
@@ -187,6 +260,7 @@ Partial Class DialogInvoiceList
         Me.PanelBottom.Controls.Add(Me.LabelPaid)
         Me.PanelBottom.Controls.Add(Me.LabelUnpaid)
         Me.PanelBottom.Controls.Add(Me.LabelOverdue)
+        Me.PanelBottom.Controls.Add(Me.ButtonDelete)
         Me.PanelBottom.Controls.Add(Me.ButtonCustomer)
         Me.PanelBottom.Controls.Add(Me.ButtonClose)
         Me.PanelBottom.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -222,6 +296,16 @@ Partial Class DialogInvoiceList
         Me.LabelOverdue.Size = New System.Drawing.Size(90, 20)
         Me.LabelOverdue.Text = "Overdue"
         Me.LabelOverdue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ButtonDelete
+        '
+        Me.ButtonDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ButtonDelete.Location = New System.Drawing.Point(586, 10)
+        Me.ButtonDelete.Name = "ButtonDelete"
+        Me.ButtonDelete.Size = New System.Drawing.Size(100, 25)
+        Me.ButtonDelete.TabIndex = 3
+        Me.ButtonDelete.Text = "Delete"
+        Me.ButtonDelete.UseVisualStyleBackColor = True
         '
         'ButtonCustomer
         '
@@ -274,6 +358,14 @@ Partial Class DialogInvoiceList
     Friend WithEvents CustomerName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustomerNo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents InvoiceReceivableDebit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax0 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxAmount0 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxAmount1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxAmount2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents tax3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxAmount3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DueDate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PaidYN As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents PaymentReceivedDate As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -288,5 +380,6 @@ Partial Class DialogInvoiceList
     Friend WithEvents LabelUnpaid As System.Windows.Forms.Label
     Friend WithEvents LabelOverdue As System.Windows.Forms.Label
     Friend WithEvents ButtonCustomer As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete As System.Windows.Forms.Button
     Friend WithEvents ButtonClose As System.Windows.Forms.Button
 End Class

@@ -33,6 +33,14 @@ Public Class DialogInvoiceList
             MsgBox(ex.Message)
         End Try
         InvoicesBindingSource.Filter = RowFilter()
+        ' The invoice settings' Invoice list tab: the columns shown, and whether a row may be deleted.
+        Dim taxVisible() As Boolean = {My.Settings.Tax0Visible, My.Settings.Tax1Visible, My.Settings.Tax2Visible, My.Settings.Tax3Visible}
+        For i As Integer = 0 To 3
+            InvoicesDataGridView.Columns("tax" & i).Visible = taxVisible(i)
+            InvoicesDataGridView.Columns("TaxAmount" & i).Visible = taxVisible(i)
+        Next
+        IssuedByCompUser.Visible = My.Settings.InvCompUserVisible
+        ButtonDelete.Visible = My.Settings.AllowDeleteInvoice
     End Sub
 
     ''' <summary>
@@ -115,6 +123,19 @@ Public Class DialogInvoiceList
         Try
             DialogCustomers.ShowDialog()
         Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Deletes the selected invoice's row from the period database, once confirmed.</summary>
+    Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
+        If InvoicesBindingSource.Current Is Nothing Then Exit Sub
+        Dim number As String = CType(InvoicesBindingSource.Current, DataRowView)("strInvoiceNo").ToString
+        If MessageBox.Show("Do you really want to delete " & number & "?", "BusinessManager", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        Try
+            InvoicesBindingSource.RemoveCurrent()
+            InvoicesTableAdapter.Update(InvoicesDataSetInvoices)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -175,6 +175,16 @@ Partial Public Class FORM_MAIN
         MenuItemNone.Checked = False
 
         Try
+            UpdateLinkLabelSigner()
+        Catch ex As Exception
+        End Try
+
+        Try
+            SignerSoftwareInstalledCheck()
+        Catch ex As Exception
+        End Try
+
+        Try
             DialogDigiSignerSettings.Dispose()
         Catch ex As Exception
         End Try
@@ -196,6 +206,16 @@ Partial Public Class FORM_MAIN
         MenuItemNone.Checked = False
 
         Try
+            UpdateLinkLabelSigner()
+        Catch ex As Exception
+        End Try
+
+        Try
+            SignerSoftwareInstalledCheck()
+        Catch ex As Exception
+        End Try
+
+        Try
             DialogOtherSignerSettings.Dispose()
         Catch ex As Exception
         End Try
@@ -211,6 +231,16 @@ Partial Public Class FORM_MAIN
         My.Settings.SigningSoftware = "None"
         MenuItemDigiSigner.Checked = False
         MenuItemOther.Checked = False
+
+        Try
+            UpdateLinkLabelSigner()
+        Catch ex As Exception
+        End Try
+
+        Try
+            SignerSoftwareInstalledCheck()
+        Catch ex As Exception
+        End Try
     End Sub
     ''' <summary>
     ''' The check marks are rebuilt from the stored setting each time this menu opens, so they

@@ -453,19 +453,18 @@ Public Class FormReportDeliveryNote
             End Try
         End If
 
-        'change names
+        'change names (local copies: FORM_MAIN's keep the family name that is stored)
+        Dim firstName As String = FORM_MAIN.prmFirstName, lastName As String = FORM_MAIN.prmLastName
         If My.Settings.FirstNameFirst = False Then
-            Dim strFirstnamePrevious As String = FORM_MAIN.prmFirstName
-            Dim strLastNamePrevious As String = FORM_MAIN.prmLastName
-            FORM_MAIN.prmFirstName = strLastNamePrevious
-            FORM_MAIN.prmLastName = strFirstnamePrevious
+            firstName = FORM_MAIN.prmLastName
+            lastName = FORM_MAIN.prmFirstName
         End If
         If FormWriteDeliveryNote.CheckBoxCompany.Checked = False Then
             If My.Settings.TitleAndName = True Then
                 If My.Settings.FirstNameFirst = True Then
-                    FORM_MAIN.prmFirstName = FormWriteDeliveryNote.TextBoxTitle.Text.Trim & " " & FORM_MAIN.prmFirstName
+                    firstName = FormWriteDeliveryNote.TextBoxTitle.Text.Trim & " " & firstName
                 Else
-                    FORM_MAIN.prmFirstName = FormWriteDeliveryNote.TextBoxTitle.Text.Trim & " " & FORM_MAIN.prmFirstName
+                    firstName = FormWriteDeliveryNote.TextBoxTitle.Text.Trim & " " & firstName
                 End If
             End If
         End If
@@ -504,8 +503,8 @@ Public Class FormReportDeliveryNote
             New Microsoft.Reporting.WinForms.ReportParameter("prmLSCustomerNumber", FORM_MAIN.prmLSCustomerNumber.Trim), _
             New Microsoft.Reporting.WinForms.ReportParameter("prmCustomerAnrede", FORM_MAIN.prmCustomerAnrede.Trim), _
             New Microsoft.Reporting.WinForms.ReportParameter("prmCompanyName", FORM_MAIN.prmCompanyName.Trim), _
-            New Microsoft.Reporting.WinForms.ReportParameter("prmFirstName", FORM_MAIN.prmFirstName.Trim), _
-            New Microsoft.Reporting.WinForms.ReportParameter("prmLastName", FORM_MAIN.prmLastName.Trim), _
+            New Microsoft.Reporting.WinForms.ReportParameter("prmFirstName", firstName.Trim), _
+            New Microsoft.Reporting.WinForms.ReportParameter("prmLastName", lastName.Trim), _
             New Microsoft.Reporting.WinForms.ReportParameter("prmCustomerAddress", FORM_MAIN.prmCustomerAddress.Trim), _
             New Microsoft.Reporting.WinForms.ReportParameter("prmCustomerCity", FORM_MAIN.prmCustomerCity.Trim), _
             New Microsoft.Reporting.WinForms.ReportParameter("prmCustomerCountry", FORM_MAIN.prmCustomerCountry.Trim), _

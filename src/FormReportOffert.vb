@@ -348,14 +348,13 @@ Public Class FormReportOffert
             End Try
         End If
 
-        ' This swaps the shared FORM_MAIN fields themselves, not local copies.
+        ' This swaps local copies: the shared FORM_MAIN fields keep the family name that is stored.
+        Dim firstName As String = FORM_MAIN.prmFirstName, lastName As String = FORM_MAIN.prmLastName
         If My.Settings.FirstNameFirst Then
             'do nothing
         Else
-            Dim str1 As String = FORM_MAIN.prmFirstName
-            Dim str2 As String = FORM_MAIN.prmLastName
-            FORM_MAIN.prmFirstName = str2
-            FORM_MAIN.prmLastName = str1
+            firstName = FORM_MAIN.prmLastName
+            lastName = FORM_MAIN.prmFirstName
         End If
 
         ' The title is put in front of the first name only for a person, meaning the company box
@@ -364,9 +363,9 @@ Public Class FormReportOffert
         If Not bTitle Then
             If My.Settings.TitleAndName Then
                 If My.Settings.FirstNameFirst Then
-                    FORM_MAIN.prmFirstName = FormWriteOffert.TextBoxTitle.Text.Trim() + " " + FORM_MAIN.prmFirstName
+                    firstName = FormWriteOffert.TextBoxTitle.Text.Trim() + " " + firstName
                 Else
-                    FORM_MAIN.prmFirstName = FormWriteOffert.TextBoxTitle.Text.Trim() + " " + FORM_MAIN.prmFirstName
+                    firstName = FormWriteOffert.TextBoxTitle.Text.Trim() + " " + firstName
                 End If
             End If
         End If
@@ -400,8 +399,8 @@ Public Class FormReportOffert
             parameters(12) = New ReportParameter("prmCustomerNumber", FORM_MAIN.prmCustomerNumber.Trim())
             parameters(13) = New ReportParameter("prmCustomerAnrede", FORM_MAIN.prmCustomerAnrede.Trim())
             parameters(14) = New ReportParameter("prmCompanyName", FORM_MAIN.prmCompanyName.Trim())
-            parameters(15) = New ReportParameter("prmFirstName", FORM_MAIN.prmFirstName.Trim())
-            parameters(16) = New ReportParameter("prmLastName", FORM_MAIN.prmLastName.Trim())
+            parameters(15) = New ReportParameter("prmFirstName", firstName.Trim())
+            parameters(16) = New ReportParameter("prmLastName", lastName.Trim())
             parameters(17) = New ReportParameter("prmCustomerAddress", FORM_MAIN.prmCustomerAddress.Trim())
             parameters(18) = New ReportParameter("prmCustomerCity", FORM_MAIN.prmCustomerCity.Trim())
             parameters(19) = New ReportParameter("prmCustomerCountry", FORM_MAIN.prmCustomerCountry.Trim())

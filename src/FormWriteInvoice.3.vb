@@ -130,8 +130,8 @@ Partial Public Class FormWriteInvoice
         If My.Settings.GutschriftSchreiben Then
             If InvoiceDetailsDataGridView.CurrentCell.ColumnIndex = 5 Then
                 Dim preis As Decimal = 0
-                preis = Convert.ToDecimal(InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value)
-                ' A price of exactly zero also asks.
+                ' An empty (DBNull) price counts as 0. A price of exactly zero also asks.
+                If Not IsDBNull(InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value) Then preis = Convert.ToDecimal(InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value)
                 If preis >= 0 Then
                     Dim result As DialogResult = MessageBox.Show(FORM_MAIN.rm.GetString("String97"), _
                                                             "BusinessManager", MessageBoxButtons.OKCancel, _
@@ -139,7 +139,7 @@ Partial Public Class FormWriteInvoice
                                                             MessageBoxDefaultButton.Button1)
                     If result = DialogResult.OK Then
                         ' Negates the price. CalculateValues then recalculates the current row.
-                        InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value = -InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value
+                        InvoiceDetailsDataGridView.CurrentRow.Cells("Price").Value = -preis
                         CalculateValues()
                     ElseIf result = DialogResult.Cancel Then
                         Exit Sub
@@ -160,8 +160,8 @@ Partial Public Class FormWriteInvoice
             For Each row As DataGridViewRow In InvoiceDetailsDataGridView.Rows
 
                 Dim preis As Decimal = 0
-                ' A cell holding Nothing converts to 0 and so also asks.
-                preis = Convert.ToDecimal(row.Cells("Price").Value)
+                ' A cell holding Nothing or DBNull counts as 0 and so also asks.
+                If Not IsDBNull(row.Cells("Price").Value) Then preis = Convert.ToDecimal(row.Cells("Price").Value)
 
                 If preis >= 0 Then
                     ' Made current, not only selected: CalculateValues works out the current row,
@@ -172,7 +172,7 @@ Partial Public Class FormWriteInvoice
                                                             MessageBoxIcon.Question, _
                                                             MessageBoxDefaultButton.Button1)
                     If result = DialogResult.OK Then
-                        row.Cells("Price").Value = -row.Cells("Price").Value
+                        row.Cells("Price").Value = -preis
                         CalculateValues()
                     ElseIf result = DialogResult.Cancel Then
                         Continue For

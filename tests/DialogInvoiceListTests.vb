@@ -73,4 +73,32 @@ Public Class DialogInvoiceListTests
         Assert.Equal("IN-1", Listed(main.ShowByInvoiceDateToolStripMenuItem))
     End Sub
 
+    ''' <summary>The invoice settings' list tab: the tax-rate and issued-by columns shown, and Delete only where allowed.</summary>
+    <Fact>
+    Public Sub TheListShowsTheChosenColumnsAndDeletesOnlyWhereAllowed()
+        Invoice("IN-1", "R", "2025-01-10 00:00:00", 0, Today.AddDays(30))
+        Dim settings As Global.MyBusiness.My.MySettings = Global.MyBusiness.My.MySettings.Default
+        settings.Tax1Visible = False
+        Try
+            For Each allowed As Boolean In {False, True}
+                settings.AllowDeleteInvoice = allowed
+                Using list As New DialogInvoiceList()
+                    list.Show()
+                    Assert.True(list.tax0.Visible AndAlso list.TaxAmount0.Visible)
+                    Assert.False(list.tax1.Visible OrElse list.TaxAmount1.Visible OrElse list.IssuedByCompUser.Visible)
+                    Assert.Equal(allowed, list.ButtonDelete.Visible)
+                    If allowed Then
+                        Using Answer(DialogResult.Yes)
+                            list.ButtonDelete.PerformClick()
+                        End Using
+                    End If
+                End Using
+            Next
+        Finally
+            settings.Tax1Visible = True
+            settings.AllowDeleteInvoice = False
+        End Try
+        Assert.Equal(0L, Period("SELECT COUNT(*) FROM Invoices"))
+    End Sub
+
 End Class

@@ -103,6 +103,8 @@ Public Class FormReportInvoiceTests
     <Fact>
     Public Sub ACreditNoteIsStoredWithTheTotalsOfEachLineNegated()
         Sql(folder, "Store", "INSERT INTO InvoiceDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (1, 'Nut', 10, 20, 10, 2, 12)")
+        ' A free text line with no price counts as 0.
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Description, PriceNet) VALUES ('Returned goods', NULL)")
         settings.GutschriftSchreiben = True
         Issue()
         Assert.Equal("G", Period("SELECT strDocType FROM Invoices"))

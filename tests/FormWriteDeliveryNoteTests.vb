@@ -136,7 +136,7 @@ Public Class FormWriteDeliveryNoteTests
     End Sub
 
     <Fact>
-    Public Sub IssuingADeliveryNoteWritesItsPdfItsRowAndItsLinesAndReducesTheStock()
+    Public Sub IssuingADeliveryNoteWritesItsPdfItsRowUnderTheFamilyNameAndItsLinesAndReducesTheStock()
         TestDatabase.NewPeriod(folder)
         settings.PDFLieferscheinPath = folder
         settings.LSReduceStockWhen = "1"
@@ -145,7 +145,11 @@ Public Class FormWriteDeliveryNoteTests
         main.strDNNumber = "0008"
         main.strLieferscheinNumber = "0008"
         main.strLieferscheinTransDate = "#1/2/2025#"
-        main.prmCompanyName = "Miller Ltd"
+        ' A private customer, named family name first (FirstNameFirst off): stored under the family name.
+        settings.FirstNameFirst = False
+        main.prmCompanyName = ""
+        main.prmFirstName = "Anna"
+        main.prmLastName = "Berger"
         main.LSOfferteInvoicedYN = ""
         Show(form)
         Dim report As New FormReportDeliveryNote()
@@ -157,6 +161,7 @@ Public Class FormWriteDeliveryNoteTests
         Dim id As String = settings.SelectedInvoiceDBName & form.DatumPrefix & "_0008"
         Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
         Assert.Equal(18.0, Period("SELECT TotalGross FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
+        Assert.Equal("Berger", Period("SELECT CustomerName FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("Bolt", Period("SELECT Description FROM AllDelNoteDetails WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("1", main.LabelTotalLieferscheine.Text)
         Assert.Equal(7.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))

@@ -55,6 +55,22 @@ Public Class FormWriteInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub APriceTypedIntoACreditNotesEmptyLineIsCommitted()
+        Sql(folder, "Store", "INSERT INTO InvoiceDetails (Description, PriceNet) VALUES ('Returned goods', NULL)")
+        Global.MyBusiness.My.MySettings.Default.GutschriftSchreiben = True
+        Show()
+        Dim grid As DataGridView = form.InvoiceDetailsDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells("Price")
+        grid.BeginEdit(False)
+        grid.EditingControl.Text = "-7"
+        Using Answer()
+            grid.EndEdit()
+        End Using
+        Assert.False(grid.IsCurrentCellInEditMode)
+        Assert.Equal(-7.0, CDbl(grid.Rows(0).Cells("Price").Value))
+    End Sub
+
+    <Fact>
     Public Sub AcceptTakesTheCustomerNamedInTheSearchBox()
         Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 14)")
         Show()

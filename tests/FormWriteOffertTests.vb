@@ -78,7 +78,7 @@ Public Class FormWriteOffertTests
     End Sub
 
     <Fact>
-    Public Sub IssuingAnOfferWritesItsPdfItsRowAndItsLines()
+    Public Sub IssuingAnOfferWritesItsPdfItsRowUnderTheFamilyNameAndItsLines()
         TestDatabase.NewPeriod(folder)
         Global.MyBusiness.My.MySettings.Default.PDFOffertPath = folder
         Sql(folder, "Store", "INSERT INTO OffertDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 'Bolt', 10, 20, 20, 4, 24)")
@@ -86,6 +86,11 @@ Public Class FormWriteOffertTests
         main.strOffertNumber = "0005"
         main.strOffertTransDate = "#3/1/2025#"
         main.prmOffertDate = #3/1/2025#
+        ' A private customer, named family name first (FirstNameFirst off): stored under the family name.
+        Global.MyBusiness.My.MySettings.Default.FirstNameFirst = False
+        main.prmCompanyName = ""
+        main.prmFirstName = "Anna"
+        main.prmLastName = "Berger"
         Show()
         Dim report As New FormReportOffert()
         report.Show()
@@ -97,6 +102,7 @@ Public Class FormWriteOffertTests
         Dim id As String = Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & form.DatumPrefix & "_0005"
         Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
         Assert.Equal(24.0, Period("SELECT OffertTotalGross FROM Offerte WHERE PDFOffertID = '" & id & "'"))
+        Assert.Equal("Berger", Period("SELECT CustomerName FROM Offerte WHERE PDFOffertID = '" & id & "'"))
         Assert.Equal("Bolt", Period("SELECT Description FROM AllOffertDetails WHERE PDFOffertID = '" & id & "'"))
         Assert.Equal("1", main.LabelTotalOfferte.Text)
     End Sub

@@ -185,6 +185,11 @@ Public Class MainWindowJobsTests
         Assert.Equal("asignPDF", MySettings.Default.SigningSoftware)
         Assert.Equal("DialogOtherSignerSettings", Opened(main.OtherSoftwareToolStripMenuItem))
         Assert.Equal("Other", MySettings.Default.SigningSoftware)
+        ' The Invoices menu's choices name their signer in the main window at once too.
+        Assert.Equal("DialogDigiSignerSettings", Opened(main.MenuItemDigiSigner))
+        Assert.Equal("DigiSigner", main.LinkLabelSigner.Text)
+        main.MenuItemNone.PerformClick()
+        Assert.Equal("None", main.LinkLabelSigner.Text)
     End Sub
 
     <Fact>
