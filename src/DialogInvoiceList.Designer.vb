@@ -230,10 +230,10 @@ Partial Class DialogInvoiceList
         '
         'IssuedByCompUser
         '
-        Me.IssuedByCompUser.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.IssuedByCompUser.DataPropertyName = "IssuedByCompUser"
         Me.IssuedByCompUser.HeaderText = "Issued by"
         Me.IssuedByCompUser.Name = "IssuedByCompUser"
+        Me.IssuedByCompUser.Width = 100
         '
         'PanelTop
         '

@@ -134,6 +134,7 @@ Public Class DialogInvoiceList
         Try
             InvoicesBindingSource.RemoveCurrent()
             InvoicesTableAdapter.Update(InvoicesDataSetInvoices)
+            FORM_MAIN.CountInvoices()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

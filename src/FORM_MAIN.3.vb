@@ -14,6 +14,7 @@ Partial Public Class FORM_MAIN
 
         ' Under Mono the labels bound to My.Settings follow a changed setting only through this.
         FollowSettings(Me)
+        Application.AddMessageFilter(New MonoMessageBoxKeys())
 
         FirstInitialization()
 

@@ -88,9 +88,12 @@ Public Class DialogInvoiceListTests
                     Assert.False(list.tax1.Visible OrElse list.TaxAmount1.Visible OrElse list.IssuedByCompUser.Visible)
                     Assert.Equal(allowed, list.ButtonDelete.Visible)
                     If allowed Then
+                        main.CountInvoices()
+                        Assert.Equal("1", main.LabelTotalInvoices.Text)
                         Using Answer(DialogResult.Yes)
                             list.ButtonDelete.PerformClick()
                         End Using
+                        Assert.Equal("0", main.LabelTotalInvoices.Text)
                     End If
                 End Using
             Next
