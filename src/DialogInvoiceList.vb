@@ -135,6 +135,7 @@ Public Class DialogInvoiceList
             InvoicesBindingSource.RemoveCurrent()
             InvoicesTableAdapter.Update(InvoicesDataSetInvoices)
             FORM_MAIN.CountInvoices()
+            FORM_MAIN.GetInvoicesPeriod()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

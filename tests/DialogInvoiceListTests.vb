@@ -89,11 +89,14 @@ Public Class DialogInvoiceListTests
                     Assert.Equal(allowed, list.ButtonDelete.Visible)
                     If allowed Then
                         main.CountInvoices()
+                        main.GetInvoicesPeriod()
                         Assert.Equal("1", main.LabelTotalInvoices.Text)
+                        Assert.DoesNotContain("----", main.LabelPeriod.Text)
                         Using Answer(DialogResult.Yes)
                             list.ButtonDelete.PerformClick()
                         End Using
                         Assert.Equal("0", main.LabelTotalInvoices.Text)
+                        Assert.Equal(main.rm.GetString("String75") & ": ----", main.LabelPeriod.Text)
                     End If
                 End Using
             Next
