@@ -17,13 +17,17 @@ Public Class DialogBackup
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
+        Dim BackupOk As Boolean = True
         Try
 
-            ' Each step has its own Try, so a failure here still lets the invoice list backup and
-            ' the confirmation run. Errors are dropped without notice.
+            ' Each step has its own Try, so a failure here still lets the invoice list backup
+            ' run. A failure is shown, and then no confirmation follows.
             FORM_MAIN.BackUp()
 
         Catch ex As Exception
+
+            BackupOk = False
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -33,8 +37,12 @@ Public Class DialogBackup
 
         Catch ex As Exception
 
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+
         End Try
 
+        If Not BackupOk Then Exit Sub
 
         Try
 
