@@ -82,21 +82,29 @@ Partial Public Class DialogCustomers
 
         ' Validate pushes pending control edits into the binding, EndEdit commits them to the row,
         ' and only then can UpdateAll write them. Each save has its own Try, so one failing save
-        ' does not skip the rest.
+        ' does not skip the rest unless the user chooses to keep the form open.
         Try
             RefreshPayDays()
             Validate()
             CustomersBindingSource.EndEdit()
             CustomersTableAdapterManager.UpdateAll(Me.StoreDataSetCustomers)
         Catch ex As Exception
-
+            If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, _
+                MessageBoxIcon.Error) = Windows.Forms.DialogResult.Cancel Then
+                e.Cancel = True
+                Exit Sub
+            End If
         End Try
 
         Try
             InvoicesBindingSource.EndEdit()
             InvoicesTableAdapterManager.UpdateAll(Me.InvoicesDataSetInvoices)
         Catch ex As Exception
-
+            If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, _
+                MessageBoxIcon.Error) = Windows.Forms.DialogResult.Cancel Then
+                e.Cancel = True
+                Exit Sub
+            End If
         End Try
 
         Try
@@ -241,7 +249,7 @@ Partial Public Class DialogCustomers
                     If OleDbConnectionStore.State = ConnectionState.Closed Then OleDbConnectionStore.Open()
                     Me.CustomersTableAdapter.Adapter.Fill(Me.StoreDataSetCustomers, "Customers")
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 Finally
                     OleDbConnectionStore.Close()
                 End Try
@@ -380,7 +388,8 @@ _Ende:
             Me.CustomersBindingSource.EndEdit()
             Me.CustomersTableAdapterManager.UpdateAll(StoreDataSetCustomers)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
