@@ -198,14 +198,14 @@ Partial Public Class DialogCustomers
             BindingNavigatorMoveLastItem.PerformClick()
         Catch ex As Exception
         End Try
-        'Angebote-Liste aktualisieren
-        Try
-            RefreshAngeboteList()
-        Catch ex As Exception
-        End Try
         'kundenname ermitteln
         Try
             RefreshCustomerName()
+        Catch ex As Exception
+        End Try
+        'Angebote-Liste aktualisieren
+        Try
+            RefreshAngeboteList()
         Catch ex As Exception
         End Try
         'Invoice-Liste aktualisieren
@@ -232,8 +232,7 @@ Partial Public Class DialogCustomers
                     'navigator-löschbefehl anwenden
                     Try
                         ' The deletion is written to the database straight away by UpdateAll
-                        ' below. An exception anywhere in this block is swallowed, and nothing
-                        ' tells the user. Mono's BindingSource lands one row further on than .NET
+                        ' below. An exception anywhere in this block is shown to the user. Mono's BindingSource lands one row further on than .NET
                         ' after the removal (its grid does not): the position is set back to the
                         ' row's place.
                         Dim position As Integer = CustomersBindingSource.Position
@@ -264,7 +263,7 @@ Partial Public Class DialogCustomers
                         End Try
 
                     Catch ex As Exception
-                        'ignorieren
+                        MessageBox.Show(ex.Message, caption, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
 
                 ' Leaves before the position text is updated. Only the Yes path and the error path
@@ -300,11 +299,12 @@ Partial Public Class DialogCustomers
             'payfähigkeit setzen
             RefreshPayDays()
             ' Validate pushes the value of the control being edited into its binding before
-            ' EndEdit and UpdateAll. A failing save is swallowed without a message.
+            ' EndEdit and UpdateAll. A failing save is shown to the user.
             Me.Validate()
             Me.CustomersBindingSource.EndEdit()
             Me.CustomersTableAdapterManager.UpdateAll(Me.StoreDataSetCustomers)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>

@@ -180,6 +180,16 @@ Public Class DialogCustomersTests
     End Sub
 
     <Fact>
+    Public Sub TheLastButtonListsTheLastCustomersOffers()
+        PeriodTable(New DataSet_Business20XX_Offerte().Offerte, "PDFOffertID")
+        Sql(folder, period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName) VALUES ('OF1', 'OF1', 'Zeta Ltd')")
+        Sql(folder, period, "INSERT INTO Offerte (PDFOffertID, strOffertNo, CustomerName) VALUES ('OF2', 'OF2', 'Alpha Ltd')")
+        Show()
+        form.ButtonMoveLast.PerformClick()
+        Assert.Equal("OF2", Assert.Single(form.DataSet_Business20XX_Offerte.Offerte.Rows)("strOffertNo"))
+    End Sub
+
+    <Fact>
     Public Sub AnInvoiceMarkedPaidIsSavedSo()
         PeriodTable(New InvoicesDataSetInvoices().Invoices, "PDFInvoiceID")
         Sql(folder, period, "INSERT INTO Invoices (PDFInvoiceID, strInvoiceNo, CustomerName, PaidYN) VALUES ('IN1', 'IN1', 'Zeta Ltd', 0)")
