@@ -74,7 +74,7 @@ Partial Public Class DialogCustomers
                                 If CurrentCustomerName = "" Then
                                     strCustomerName = TextBoxCompany.Text.Trim
                                 End If
-                                InvoicesTableAdapter.FillByCustomerName(Me.InvoicesDataSetInvoices.Invoices, (CurrentCustomerName))
+                                InvoicesTableAdapter.FillByCustomerName(Me.InvoicesDataSetInvoices.Invoices, (strCustomerName))
 
                                 InvoicesDataGridView.ClearSelection()
 
