@@ -274,9 +274,9 @@ Partial Public Class DialogCustomers
             Me.StoreDataSetCustomers.Clear()
             Dim sortvalue As String = My.Settings.SortCustomersBy
 
-            ' Here "Customer" alone is not listed, so it falls through to customer-number order.
+            ' Any other value falls back to customer-number order.
             Select Case sortvalue
-                Case "Sort by Customer", "Kunde"
+                Case "Sort by Customer", "Customer", "Kunde"
                     Me.CustomersTableAdapter.FillByCompanyName(Me.StoreDataSetCustomers.Customers)
                 Case "Sort by Number", "Nummer"
                     Me.CustomersTableAdapter.FillByCustomerNo(Me.StoreDataSetCustomers.Customers)
@@ -494,7 +494,8 @@ Partial Public Class DialogCustomers
             Me.InvoicesBindingSource.EndEdit()
             Me.InvoicesTableAdapterManager.UpdateAll(Me.InvoicesDataSetInvoices)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MessageBox.Show(rm.GetString("String44"), "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -510,7 +511,7 @@ Partial Public Class DialogCustomers
 
         ' A double-click on an empty memo cell opens a fresh memo dialog, disposing any earlier
         ' one first.
-        If InvoicesDataGridView.CurrentCell.ColumnIndex = 5 And InvoicesDataGridView.CurrentCell.Value.ToString = "" Then
+        If InvoicesDataGridView.CurrentCell.ColumnIndex = 5 AndAlso InvoicesDataGridView.CurrentCell.Value IsNot Nothing AndAlso InvoicesDataGridView.CurrentCell.Value.ToString = "" Then
             Try
                 DialogInvoiceMemo.Dispose()
             Catch ex As Exception
@@ -581,7 +582,8 @@ Partial Public Class DialogCustomers
             Me.InvoicesBindingSource.EndEdit()
             Me.InvoicesTableAdapterManager.UpdateAll(Me.InvoicesDataSetInvoices)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
