@@ -311,12 +311,13 @@ Partial Public Class DialogCustomers
         End Try
 
         Try
-            ' Save errors are swallowed here. The confirmation at the end is shown whether or not
-            ' this save succeeded.
+            ' Save errors are shown here and end the handler. The confirmation at the end is only
+            ' shown when this save succeeded.
             Me.DeliveryNotesBindingSource.EndEdit()
             DeliveryNotesTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_DeliveryNotes)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Try
             Me.DeliveryNotesDataGridView.Invalidate()
@@ -359,7 +360,8 @@ Partial Public Class DialogCustomers
             Me.DeliveryNotesBindingSource.EndEdit()
             DeliveryNotesTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_DeliveryNotes)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -400,7 +402,8 @@ Partial Public Class DialogCustomers
             Me.DeliveryNotesBindingSource.EndEdit()
             DeliveryNotesTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_DeliveryNotes)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
