@@ -263,6 +263,8 @@ Partial Public Class DialogCustomers
             OfferteBindingSource.EndEdit()
             OfferteTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_Offerte)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try
@@ -303,7 +305,7 @@ Partial Public Class DialogCustomers
 
         Try
             If OfferteDataGridView.CurrentCell.OwningColumn.Name = "strMemoM" And OfferteDataGridView.CurrentCell.Value.ToString = "" Then
-                If DialogInvoiceMemo.Visible = True Then
+                If DialogOffertMemo.Visible = True Then
                     DialogOffertMemo.Dispose()
                 End If
             End If
@@ -426,6 +428,8 @@ Partial Public Class DialogCustomers
             OfferteBindingSource.EndEdit()
             OfferteTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_Offerte)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try
@@ -511,6 +515,8 @@ Partial Public Class DialogCustomers
             OfferteBindingSource.EndEdit()
             OfferteTableAdapterManager.UpdateAll(Me.DataSet_Business20XX_Offerte)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try
