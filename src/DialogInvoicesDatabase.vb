@@ -204,7 +204,8 @@ Public Class DialogInvoicesDatabase
             ' are added through OleDbConnectionInvoices.
             cat.ActiveConnection = Nothing
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -235,6 +236,7 @@ Public Class DialogInvoicesDatabase
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             '*************************************************************************************************************
