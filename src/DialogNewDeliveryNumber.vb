@@ -68,7 +68,9 @@ Public Class DialogNewDeliveryNumber
             FormWriteDeliveryNote.Text = FORM_MAIN.prmLieferscheinNumber
             FormWriteDeliveryNote.ShowDialog()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Function getDatStr(ByVal dat As Date) As String
@@ -103,7 +105,9 @@ Public Class DialogNewDeliveryNumber
                     FormWriteDeliveryNote.Text = FORM_MAIN.prmLieferscheinNumber
                     FormWriteDeliveryNote.ShowDialog()
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
+                Me.Cursor = Cursors.Default
             Case Windows.Forms.DialogResult.No
             Case Windows.Forms.DialogResult.Cancel
                 Me.Close()
