@@ -101,8 +101,9 @@ Public Class DialogNewInvoiceNumber
             FormWriteInvoice.Text = FORM_MAIN.prmInvoiceNumber
             FormWriteInvoice.ShowDialog()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        Me.Cursor = Cursors.Default
 
 
     End Sub
@@ -138,7 +139,9 @@ Public Class DialogNewInvoiceNumber
                         FormWriteInvoice.Text = FORM_MAIN.prmInvoiceNumber
                         FormWriteInvoice.ShowDialog()
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
+                    Me.Cursor = Cursors.Default
                 Case Windows.Forms.DialogResult.No
                     ' The dialog stays open so the user can choose again.
                     Exit Sub  'siehe Bezweiflung - Antwort Ende!
@@ -171,7 +174,9 @@ Public Class DialogNewInvoiceNumber
                         FormWriteInvoice.Text = FORM_MAIN.prmInvoiceNumber
                         FormWriteInvoice.ShowDialog()
                     Catch ex As Exception
+                        MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
+                    Me.Cursor = Cursors.Default
                 Case Windows.Forms.DialogResult.No
                     Exit Sub  'siehe Bezweiflung - Antwort Ende!
                 Case Windows.Forms.DialogResult.Cancel
