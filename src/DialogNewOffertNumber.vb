@@ -36,8 +36,8 @@ Public Class DialogNewOffertNumber
 
 
         Try
-            ' Disposing first makes ShowDialog open a fresh editor. Exceptions here and from
-            ' ShowDialog are swallowed.
+            ' Disposing first makes ShowDialog open a fresh editor. Exceptions here are swallowed;
+            ' those from ShowDialog are shown.
             FormWriteOffert.Dispose()
         Catch ex As Exception
 
@@ -47,8 +47,9 @@ Public Class DialogNewOffertNumber
             FormWriteOffert.Text = FORM_MAIN.prmOffertNumber
             FormWriteOffert.ShowDialog()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub DialogNewOffertNumber_FormClosed(ByVal sender As System.Object, _
@@ -136,8 +137,9 @@ Public Class DialogNewOffertNumber
                     FormWriteOffert.Text = FORM_MAIN.prmOffertNumber
                     FormWriteOffert.ShowDialog()
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
+                Me.Cursor = Cursors.Default
             Case Windows.Forms.DialogResult.No
                 Exit Sub
             Case Windows.Forms.DialogResult.Cancel
