@@ -59,14 +59,14 @@ Partial Public Class DialogProducts
 
     Private Sub DialogProducts_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' Pending edits are saved before closing; a failed save is ignored so the form still
+        ' Pending edits are saved before closing; a failed save is reported and the form still
         ' closes.
         Try
             Me.Validate()
             Me.ProductsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Try
@@ -249,6 +249,15 @@ Partial Public Class DialogProducts
 
 #End Region
 
+    ''' <summary>
+    ''' Disposes a picture no longer shown here, unless the zoom window still shows it.
+    ''' </summary>
+    Private Sub DisposeImage(ByVal OldImage As Image)
+        If OldImage IsNot Nothing AndAlso Not (FormZoomPicture.Visible AndAlso FormZoomPicture.PictureBox1.Image Is OldImage) Then
+            OldImage.Dispose()
+        End If
+    End Sub
+
 #Region "Private Sub ShowImage1..."
 
     Private Sub ShowImage1()
@@ -256,7 +265,9 @@ Partial Public Class DialogProducts
         'Mit dem RadioButtonImg1.checked das Bild auch ohne Klick anzeigen.
         RadioButtonImg1.Checked = True
         'Bild löschen
+        Dim oldImage As Image = PictureBoxLarge.Image
         PictureBoxLarge.Image = Nothing
+        DisposeImage(oldImage)
 
         ' A record without a name shows no picture and runs no query.
         If NameTextBox.Text = String.Empty Then Exit Sub
@@ -312,7 +323,9 @@ Partial Public Class DialogProducts
         'Mit dem RadioButtonImg2.checked das Bild auch ohne Klick anzeigen.
         RadioButtonImg2.Checked = True
         'Bild löschen
+        Dim oldImage As Image = PictureBoxLarge.Image
         PictureBoxLarge.Image = Nothing
+        DisposeImage(oldImage)
 
         ' A record without a name shows no picture and runs no query.
         If NameTextBox.Text = String.Empty Then Exit Sub
@@ -428,7 +441,8 @@ Partial Public Class DialogProducts
             Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
@@ -446,7 +460,7 @@ Partial Public Class DialogProducts
 
         Dim strArtNr As String = ""
         ' Cell 1 of the current row becomes the title of the confirmation box.
-        strArtNr = ProductsDataGridView.CurrentRow.Cells(1).Value.ToString
+        If ProductsDataGridView.CurrentRow IsNot Nothing Then strArtNr = ProductsDataGridView.CurrentRow.Cells(1).Value.ToString
 
         Try
             FORM_MAIN.CountArticles()
@@ -592,6 +606,7 @@ Partial Public Class DialogProducts
     Private Sub ButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelete.Click
 
         Dim strArtNr As String = ""
+        If ProductsDataGridView.CurrentRow Is Nothing Then Exit Sub
         strArtNr = ProductsDataGridView.CurrentRow.Cells(1).Value.ToString
 
         Select Case MessageBox.Show(FORM_MAIN.rm.GetString("String53"), strArtNr, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
@@ -606,7 +621,8 @@ Partial Public Class DialogProducts
                     Me.ProductsBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, strArtNr, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End Try
             ' Declining leaves before the position text and article count are refreshed.
             Case System.Windows.Forms.DialogResult.No
