@@ -40,7 +40,11 @@ Partial Public Class DialogProducts
         End Try
         Try
             If OpenFileDialogImage.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PictureBoxLarge.Image = Image.FromFile(OpenFileDialogImage.FileName)
+                Dim OldImage As Image = PictureBoxLarge.Image
+                Using LoadedImage As Image = Image.FromFile(OpenFileDialogImage.FileName)
+                    PictureBoxLarge.Image = New Bitmap(LoadedImage)
+                End Using
+                DisposeImage(OldImage)
                 PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
 
                 Dim ThumbNailFile As String
@@ -79,6 +83,9 @@ Partial Public Class DialogProducts
                     End Using
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ShowImage1()
+                    Exit Sub
                 Finally
                     Me.OleDbConnection1.Close()
                 End Try
@@ -115,7 +122,11 @@ Partial Public Class DialogProducts
         End Try
         Try
             If OpenFileDialogImage.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PictureBoxLarge.Image = Image.FromFile(OpenFileDialogImage.FileName)
+                Dim OldImage As Image = PictureBoxLarge.Image
+                Using LoadedImage As Image = Image.FromFile(OpenFileDialogImage.FileName)
+                    PictureBoxLarge.Image = New Bitmap(LoadedImage)
+                End Using
+                DisposeImage(OldImage)
                 PictureBoxLarge.SizeMode = PictureBoxSizeMode.Zoom
 
                 Dim ThumbNailFile As String
@@ -144,6 +155,9 @@ Partial Public Class DialogProducts
                     End Using
 
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ShowImage2()
+                    Exit Sub
                 Finally
                     Me.OleDbConnection1.Close()
                 End Try
@@ -168,7 +182,7 @@ Partial Public Class DialogProducts
             End If
             Dim SqlString As String
 
-            SqlString = "UPDATE Products SET Image1 = '""'" _
+            SqlString = "UPDATE Products SET Image1 = ''" _
                             & " WHERE [No] = ?"
             Using UpdateCommand As New OleDbCommand(SqlString, Me.OleDbConnection1)
                 ' The statement has a single placeholder, so only the product number is bound.

@@ -92,12 +92,15 @@ Public Class DialogProductsTests
     End Sub
 
     <Fact>
-    Public Sub RemovingTheSecondPictureClearsItInTheStore()
+    Public Sub RemovingAPictureClearsItInTheStore()
         Show()
         form.TabControlItems.SelectedTab = form.TabPageItems
         form.RadioButtonImg2.PerformClick()
         form.RemovePictureToolStripMenuItem1.PerformClick()
         Assert.Equal("", form.ProductsDataGridView.CurrentRow.Cells("Image2").Value)
+        form.RadioButtonImg1.PerformClick()
+        form.RemovePictureToolStripMenuItem1.PerformClick()
+        Assert.Equal("", Sql(folder, "Store", "SELECT Image1 FROM Products WHERE [No] = 1"))
         form.Close()
         Assert.Equal("", Sql(folder, "Store", "SELECT Image2 FROM Products WHERE [No] = 1"))
     End Sub
