@@ -86,9 +86,12 @@ Partial Public Class FORM_MAIN
         Try
             If My.Settings.BackupBMClosed = True Then
 
+                Dim BackupOk As Boolean = True
                 Try
                     BackUp()
                 Catch ex As Exception
+                    BackupOk = False
+                    MessageBox.Show(ex.Message, "Backup", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
                 ' This is a separate Try, so the invoice list is still backed up when BackUp
@@ -96,10 +99,12 @@ Partial Public Class FORM_MAIN
                 Try
                     BackUpInvoiceList()
                 Catch ex As Exception
+                    BackupOk = False
+                    MessageBox.Show(ex.Message, "Backup", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
-                ' The confirmation is shown only when backups on close are enabled.
-                If My.Settings.ConfirmAutobackup = True Then
+                ' The confirmation is shown only when backups on close are enabled and both succeeded.
+                If My.Settings.ConfirmAutobackup = True AndAlso BackupOk Then
                     Try
                         ConfirmBackup()
                     Catch ex As Exception
