@@ -287,6 +287,7 @@ Partial Public Class FORM_MAIN
             Try
                 key = Registry.CurrentUser.OpenSubKey("Software\Pelnorix\SecurityBM", False)
                 ReadPassword = key.GetValue(User)
+                key.Close()
             Catch ex As Exception
 
             End Try
