@@ -127,8 +127,8 @@ Partial Public Class FORM_MAIN
     End Sub
     ''' <summary>
     ''' Builds the next invoice or credit-note number from the Company row for
-    ''' My.Settings.MyCompanyNo without advancing the counter. All errors are swallowed here, so a
-    ''' failed load returns a number built from earlier field values.
+    ''' My.Settings.MyCompanyNo without advancing the counter. A failed table load is passed on to
+    ''' the caller; other errors are swallowed here.
     ''' </summary>
     Public Function getInvoiceNumber() As String
 
@@ -152,7 +152,7 @@ Partial Public Class FORM_MAIN
             Me.CompanyTableAdapter.Fill(Me.StoreDataSetCompanyIN.Company)
 
         Catch ex As Exception
-
+            Throw
         End Try
 
         Dim MytableCompany As DataTable
@@ -572,8 +572,8 @@ Partial Public Class FORM_MAIN
 
             End Try
 
-            ' If INumber is not numeric, CType throws, the outer Catch swallows it, and the
-            ' counter is not written back, so the same number comes out on the next call.
+            ' If INumber is not numeric, CType throws, the outer Catch shows it, and the
+            ' counter is not written back.
             currentInvoiceNumber = CType(strInvoiceNumber, Integer)
             currentInvoiceNumber = currentInvoiceNumber + 1
 
@@ -624,11 +624,11 @@ Partial Public Class FORM_MAIN
                 OleDbCommandStore.ExecuteNonQuery()
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             OleDbCommandStore.Parameters.Clear()
             OleDbConnectionStore.Close()
