@@ -153,7 +153,8 @@ Partial Public Class FORM_MAIN
                 '****************************************************
             Catch ex As Exception
                 MsgBox(ex.Message)
-                Exit Try
+                strLieferscheinNumber = String.Empty
+                Exit Sub
             End Try
             '****************************************************
 
@@ -209,12 +210,14 @@ Partial Public Class FORM_MAIN
             Try
                 ' The padded text is stored, and the next call reads it back through CInt: "0008"
                 ' reads back as 8. If CInt above throws, the outer handler skips this update and
-                ' the counter stays as it was. If only this update fails, strLieferscheinNumber
-                ' still holds the new number although the stored one is unchanged.
+                ' the counter stays as it was. If only this update fails, a message is shown and
+                ' strLieferscheinNumber is left empty.
                 Dim strUpdate As String = "UPDATE DelNoteCompany SET DNNumber = '" & strLieferscheinNumber & "' WHERE CompanyID = " & My.Settings.MyCompanyNo
                 OleDbCommandStore.CommandText = strUpdate
                 OleDbCommandStore.ExecuteNonQuery()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                strLieferscheinNumber = String.Empty
             End Try
 
         Catch ex As Exception
@@ -493,12 +496,14 @@ Partial Public Class FORM_MAIN
             '5 WRITE THE INCREMENTED BACK TO DB
             Try
                 ' The stored value is the padded text, read back through CInt on the next call. If
-                ' CInt above throws, this update is skipped. If only this update fails,
-                ' strOffertNumber holds the new number while OFNumber keeps the old one.
+                ' CInt above throws, this update is skipped. If only this update fails, a message
+                ' is shown and strOffertNumber is left empty.
                 Dim strUpdate As String = "UPDATE OffertCompany SET OFNumber = '" & strOffertNumber & "' WHERE CompanyID = " & My.Settings.MyCompanyNo
                 OleDbCommandStore.CommandText = strUpdate
                 OleDbCommandStore.ExecuteNonQuery()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                strOffertNumber = String.Empty
             End Try
 
         Catch ex As Exception
