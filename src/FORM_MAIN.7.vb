@@ -11,8 +11,8 @@ Partial Public Class FORM_MAIN
     Public Function CurrentLieferscheinWriter() As String
         Try
             ' This uses whatever connection string OleDbConnectionStore already has; the method
-            ' does not assign one. If opening fails, the outer Catch swallows the error and the
-            ' function returns the field's previous value.
+            ' does not assign one. If opening fails, the outer Catch passes the error on to the
+            ' caller.
             If OleDbConnectionStore.State = ConnectionState.Closed Then OleDbConnectionStore.Open()
 
             Try
@@ -26,6 +26,7 @@ Partial Public Class FORM_MAIN
             End Try
 
         Catch ex As Exception
+            Throw
         Finally
             ' The connection is closed even if it was already open on entry, so a caller that held
             ' it open finds it closed afterwards.
@@ -51,6 +52,7 @@ Partial Public Class FORM_MAIN
             End Try
 
         Catch ex As Exception
+            Throw
         Finally
             OleDbConnectionStore.Close()
         End Try
