@@ -60,6 +60,7 @@ Public Class FormReportAngebotsListe
                 Me.Text = Me.Text & " - " & rm.GetString("String96")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Dim DBName As String = String.Empty
         DBName = FORM_MAIN.LinkLabelDB.Text
