@@ -13,14 +13,17 @@ Public Class FormReportCustomers
              Handles Me.FormClosing
         ' Only the size is saved here; the position is saved through its data binding whenever it
         ' changes.
+        If Me.WindowState <> FormWindowState.Normal Then
+            Me.WindowState = FormWindowState.Normal
+        End If
         My.Settings.ReportCustomersHeight = Me.Height
         My.Settings.ReportCustomersWidth = Me.Width
     End Sub
 
     Private Sub FormReportCustomers_Load(ByVal sender As System.Object, _
                     ByVal e As System.EventArgs) Handles Me.Load
-        ' Each step has its own Try with an empty Catch, so one failure does not stop the later
-        ' steps, and errors are not reported.
+        ' Each step has its own Try, so one failure does not stop the later steps; only a failure
+        ' to load the customer data is reported.
         Try
             Dim myLocation As System.Drawing.Point
             myLocation = New Point(0, 0)
@@ -65,7 +68,7 @@ Public Class FormReportCustomers
                 ' The setting may hold the English or German label text, so both spellings are
                 ' matched; "Sort by Customer" fills by company name, and unknown values fall back
                 ' to customer number.
-                Case "Sort by Customer", "Kunde"
+                Case "Sort by Customer", "Customer", "Kunde"
                     Me.CustomersTableAdapter.FillByCompanyName(Me.StoreDataSetCustomers.Customers)
                 Case "Sort by Number", "Nummer"
                     Me.CustomersTableAdapter.FillByCustomerNo(Me.StoreDataSetCustomers.Customers)
@@ -73,6 +76,7 @@ Public Class FormReportCustomers
                     Me.CustomersTableAdapter.FillByCustomerNo(Me.StoreDataSetCustomers.Customers)
             End Select
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         '----------------------------- Report Viewer ------------------------------------
