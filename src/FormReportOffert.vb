@@ -505,13 +505,15 @@ Public Class FormReportOffert
             If OleDbConnection1.State = ConnectionState.Closed Then
                 OleDbConnection1.Open()
             End If
-            ' There is no WHERE clause, so ExecuteScalar returns Logo1 of the first Company row. A
+            ' ExecuteScalar returns Logo1 of the configured company row. A
             ' DBNull value throws on assignment, and strLogoName stays empty.
-            Dim Strsql As String = "SELECT Logo1 FROM Company"
+            Dim Strsql As String = "SELECT Logo1 FROM Company WHERE CompanyID = ?"
             OleDbCommand1.CommandText = Strsql
+            OleDbCommand1.Parameters.AddWithValue("CompanyID", My.Settings.MyCompanyNo)
             strLogoName = OleDbCommand1.ExecuteScalar
         Catch ex As Exception
         Finally
+            OleDbCommand1.Parameters.Clear()
             OleDbConnection1.Close()
         End Try
 
@@ -589,8 +591,9 @@ Public Class FormReportOffert
             "</DeviceInfo>"
 
         Dim warnings() As Warning = Nothing
+        Dim rendered As Boolean = True
         Try
-            ' A failed render is swallowed, and the database save below still runs.
+            ' A failed render is reported, and the database save below is skipped.
             ReportViewerOffert.LocalReport.Render("PDF", _
                                              deviceInfo, _
                                              AddressOf CreateStream, _
@@ -598,6 +601,8 @@ Public Class FormReportOffert
 
 
         Catch ex As Exception
+            rendered = False
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -617,10 +622,14 @@ Public Class FormReportOffert
         Catch ex As Exception
         End Try
 
+        If Not rendered Then
+            Exit Sub
+        End If
+
         Try
             SaveOffertInDatabase()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Try
             FORM_MAIN.CountOfferte()
@@ -770,6 +779,7 @@ Public Class FormReportOffert
                     OleDbCommandInvoices.Parameters.AddWithValue("@WherePDFOffertID", PDFOffertID)
                     OleDbCommandInvoices.ExecuteNonQuery()
                 Catch ex2 As Exception
+                    Throw
                 End Try
             End Try
 
@@ -782,9 +792,8 @@ Public Class FormReportOffert
         Catch ex As Exception
         End Try
 
-        ' This is reached even when both the INSERT and the UPDATE failed, because their
-        ' exceptions are swallowed. FormClosing and ButtonSave treat a visible label as already
-        ' saved.
+        ' This is reached only when the INSERT or the UPDATE succeeded. FormClosing and ButtonSave
+        ' treat a visible label as already saved.
         LabelSaved.Visible = True
     End Sub
 

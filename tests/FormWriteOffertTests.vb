@@ -82,6 +82,9 @@ Public Class FormWriteOffertTests
         TestDatabase.NewPeriod(folder)
         Global.MyBusiness.My.MySettings.Default.PDFOffertPath = folder
         Sql(folder, "Store", "INSERT INTO OffertDetails (Quantity, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (2, 'Bolt', 10, 20, 20, 4, 24)")
+        ' The logo is the own company's, also where another company's row comes first.
+        Sql(folder, "Store", "INSERT INTO Company (AutoID, CompanyID, Logo1) VALUES (0, 9, 'other.png')")
+        Sql(folder, "Store", "UPDATE Company SET Logo1 = 'own.png' WHERE CompanyID = 1")
         main.strOFNumber = "0005"
         main.strOffertNumber = "0005"
         main.strOffertTransDate = "#3/1/2025#"
@@ -101,6 +104,8 @@ Public Class FormWriteOffertTests
         report.Dispose()
         Dim id As String = Global.MyBusiness.My.MySettings.Default.SelectedInvoiceDBName & form.DatumPrefix & "_0005"
         Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
+        ' The logo parameter ends in the file's name after a backslash, which the PDF doubles.
+        Assert.Contains("\\own.png)", File.ReadAllText(Path.Combine(folder, id & ".pdf")))
         Assert.Equal(24.0, Period("SELECT OffertTotalGross FROM Offerte WHERE PDFOffertID = '" & id & "'"))
         Assert.Equal("Berger", Period("SELECT CustomerName FROM Offerte WHERE PDFOffertID = '" & id & "'"))
         Assert.Equal("Bolt", Period("SELECT Description FROM AllOffertDetails WHERE PDFOffertID = '" & id & "'"))
