@@ -34,6 +34,8 @@ Partial Public Class FormWebBrowser
                 uriAddress = New Uri("http://" + ComboBoxURL.Text)
                 WebBrowser1.Url = uriAddress
             Catch ex2 As Exception
+                ProgressBarBrowser.Visible = False
+                MessageBox.Show(ex2.Message)
             End Try
         End Try
 
