@@ -394,6 +394,10 @@ Partial Public Class FormWriteDeliveryNote
             Me.TableAdapterManagerDelNoteIntroduction.UpdateAll(Me.DataSet_Store_DelNoteIntroduction)
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                e.Cancel = True
+                Return
+            End If
         End Try
 
         Try
@@ -416,6 +420,10 @@ Partial Public Class FormWriteDeliveryNote
                 Try
                     Me.DeleteLieferscheinDetailsData()
                 Catch ex As Exception
+                    If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End Try
             Case DialogResult.No
                 Try
@@ -423,7 +431,10 @@ Partial Public Class FormWriteDeliveryNote
                     Me.DelNoteDetailsBindingSource.EndEdit()
                     Me.TableAdapterManagerNotePositions.UpdateAll(Me.DataSet_Store_DelNoteDetails)
                 Catch ex As Exception
-                    MsgBox(ex.Message)
+                    If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End Try
             Case DialogResult.Cancel
                 e.Cancel = True
@@ -475,6 +486,8 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteDetailsBindingSource.EndEdit()
             Me.TableAdapterManagerNotePositions.UpdateAll(Me.DataSet_Store_DelNoteDetails)
         Catch ex As Exception
+            MsgBox(ex.Message & vbLf & "ButtonNewEmptyLine_Click")
+            Exit Sub
         End Try
         Try
             Me.DelNoteDetailsTableAdapter.Fill(Me.DataSet_Store_DelNoteDetails.DelNoteDetails)
@@ -543,11 +556,13 @@ Partial Public Class FormWriteDeliveryNote
         'Save actual data for Preview
         Try
             ' The lines are saved before the modal preview, so it shows what is stored. A failed
-            ' save is ignored and the preview still opens.
+            ' save is reported and the preview is not opened.
             Me.Validate()
             Me.DelNoteDetailsBindingSource.EndEdit()
             Me.TableAdapterManagerNotePositions.UpdateAll(Me.DataSet_Store_DelNoteDetails)
         Catch ex As Exception
+            MsgBox(ex.Message & vbLf & "ShowLieferscheinPreview")
+            Exit Sub
         End Try
 
         Try
