@@ -321,6 +321,9 @@ Partial Public Class FormWriteDeliveryNote
             Dim strDeliveryPhone As String = String.Empty
 
             Dim myCustomerDataRow As DataRow
+            Title = String.Empty
+            Anrede = String.Empty
+            IsCompany = CStr(False)
             Try
                 For Each myCustomerDataRow In Me.StoreDataSetCustomers.Customers.Rows
                     ' The match is on column index 1. The loop never exits early, so when several
@@ -339,9 +342,12 @@ Partial Public Class FormWriteDeliveryNote
                         strZIP = myCustomerDataRow.Item("PostCode").ToString
                         strCity = myCustomerDataRow.Item("City").ToString
                         strCountry = myCustomerDataRow.Item("Country").ToString
-                        ' CBool fails on empty text. That exception aborts the whole loop through
-                        ' the outer handler, so later fields stay empty.
-                        NoReminder = CBool(myCustomerDataRow.Item("NoReminder").ToString)
+                        ' Text that CBool cannot convert, such as an empty field, counts as False.
+                        Try
+                            NoReminder = CBool(myCustomerDataRow.Item("NoReminder").ToString)
+                        Catch ex As Exception
+                            NoReminder = False
+                        End Try
 
                         strDeliveryStreet = myCustomerDataRow.Item("DeliveryStreet").ToString
                         strDeliveryCity = myCustomerDataRow.Item("DeliveryCity").ToString
@@ -496,6 +502,7 @@ Partial Public Class FormWriteDeliveryNote
             TextBoxCity.Text = String.Empty
             TextBoxCountry.Text = String.Empty
             TextBoxTaxID.Text = String.Empty
+            TextBoxUID.Text = String.Empty
 
             TextBoxShippingStreet.Text = String.Empty
             TextBoxShippingCity.Text = String.Empty
@@ -507,6 +514,8 @@ Partial Public Class FormWriteDeliveryNote
             CheckBoxCompany.Checked = False
 
             FORM_MAIN.prmCustomerAnrede = String.Empty
+            FORM_MAIN.prmCompanyName = String.Empty
+            FORM_MAIN.prmCustomerNumber = String.Empty
             FORM_MAIN.prmFirstName = String.Empty
             FORM_MAIN.prmLastName = String.Empty
             FORM_MAIN.prmCustomerAddress = String.Empty

@@ -52,13 +52,17 @@ Public Class FormWriteDeliveryNoteTests
 
     <Fact>
     Public Sub AcceptTakesTheCustomerNamedInTheSearchBoxWithItsShippingAddress()
-        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, DeliveryStreet, PayDays) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 'Dock 4', 14)")
+        Sql(folder, "Store", "INSERT INTO Customers (CustomerNo, IsCompany, CompanyName, Street, PostCode, City, DeliveryStreet, PayDays, UIDMnemo) VALUES (12, 1, 'Miller Ltd', 'Main St 1', '1010', 'Vienna', 'Dock 4', 14, 'ATU123')")
         Show(form)
         form.ComboBoxSearch.Text = "Miller Ltd"
         form.ButtonAccept.PerformClick()
         Assert.Equal("12", form.TextBoxCustomerNo.Text)
         Assert.Equal("Miller Ltd", form.TextBoxCompany.Text)
         Assert.Equal("Dock 4", form.TextBoxShippingStreet.Text)
+        Assert.Equal("ATU123", form.TextBoxUID.Text)
+        ' Clearing the customer leaves nothing of it for the next one typed in.
+        form.ButtonDeleteCustomer.PerformClick()
+        Assert.Equal("", form.TextBoxUID.Text)
     End Sub
 
     <Fact>
