@@ -19,10 +19,11 @@ Partial Public Class FormWriteDeliveryNote
             Me.Validate()
             Me.DelNoteBodytext1BindingSource.EndEdit()
             ' UpdateAll writes every table of the body-text DataSet, so pending changes in the
-            ' other blocks are saved here too; a failing save is ignored and leaves the changes
+            ' other blocks are saved here too; a failing save is reported and leaves the changes
             ' pending.
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
     End Sub
 
@@ -40,6 +41,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext2BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
     End Sub
 
@@ -57,6 +59,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext3BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
     End Sub
 
@@ -74,6 +77,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext4BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
     End Sub
 
@@ -91,6 +95,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext5BindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteBodyText.UpdateAll(Me.DataSet_Store_DelNoteBodyText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
     End Sub
 
