@@ -65,13 +65,14 @@ Partial Public Class FormWriteInvoice
                 DeleteInvoiceDetailsData()
 
             Catch ex As Exception
-
+                MsgBox(ex.Message + vbLf + "DeleteInvoiceDetailsData")
             End Try
             Try
                 'Lieferscheinpositionen kopieren
                 CopyDelNoteDetailsToInvoiceDetails()
 
             Catch ex As Exception
+                MsgBox(ex.Message + vbLf + "CopyDelNoteDetailsToInvoiceDetails")
             End Try
         End If
 
@@ -79,7 +80,7 @@ Partial Public Class FormWriteInvoice
             Try
                 DeleteInvoiceDetailsData()
             Catch ex As Exception
-                ' Only the quote path reports errors. The delivery-note path above fails silently.
+                ' Errors are reported here as in the delivery-note path above.
                 MsgBox(ex.Message + vbLf + "DeleteOffertDetailsData")
             End Try
 
@@ -391,7 +392,8 @@ Partial Public Class FormWriteInvoice
             Me.InvoiceDetailsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.StoreDataSetInvoiceDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message + vbLf + "UpdateAll")
+            Exit Sub
         End Try
         Try
             Me.InvoiceDetailsTableAdapter.Fill(Me.StoreDataSetInvoiceDetails.InvoiceDetails)
@@ -432,6 +434,8 @@ Partial Public Class FormWriteInvoice
             Me.InvoiceDetailsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.StoreDataSetInvoiceDetails)
         Catch ex As Exception
+            MsgBox(ex.Message + vbLf + "UpdateAll")
+            Exit Sub
         End Try
         Try
             Me.InvoiceDetailsTableAdapter.Fill(Me.StoreDataSetInvoiceDetails.InvoiceDetails)
