@@ -32,10 +32,13 @@ Partial Public Class FormWriteOffert
 
             'aktualisiert alle Datenbanksaetze in allen StoreDataSets
             Try
-                ' A failed save of the text blocks is ignored here and closing continues.
+                ' A failed save of the text blocks is shown; Cancel keeps the window open.
                 Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
             Catch ex As Exception
-
+                If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                    e.Cancel = True
+                    Return
+                End If
             End Try
 
         Catch ex As Exception
@@ -79,6 +82,10 @@ Partial Public Class FormWriteOffert
                     ' =============================
                     Me.DeleteOffertDetailsData()
                 Catch ex As Exception
+                    If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End Try
 
             Case DialogResult.No    'Daten aktualieren
@@ -89,9 +96,11 @@ Partial Public Class FormWriteOffert
                     Me.OffertTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertDetails)
 
                 Catch ex2 As Exception
-                    ' The error is shown, but e.Cancel stays False, so the form still closes with
-                    ' the unsaved lines lost.
-                    MsgBox(ex2.Message)
+                    ' The error is shown; Cancel keeps the window open with the unsaved lines.
+                    If MessageBox.Show(ex2.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End Try
 
             Case DialogResult.Cancel    'Wiedereinstieg ins Programm
@@ -114,11 +123,11 @@ Partial Public Class FormWriteOffert
 
             'daten in der TAbelle aktualisieren
             OleDbCommandStore.CommandText = CMD
-            ' Any failure here is ignored, so the form still closes after the Yes answer even if
-            ' no rows were deleted.
+            ' Any failure here is passed on to the caller, which can keep the form open.
             OleDbCommandStore.ExecuteScalar()
 
         Catch ex As Exception
+            Throw
         Finally
             OleDbConnectionStore.Close()
         End Try
