@@ -184,8 +184,10 @@ Partial Public Class FormWriteOffert
             OffertDetailsBindingSource.EndEdit()
             OffertTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertDetails)
         Catch ex As Exception
+            MsgBox(ex.Message & vbLf & "Private Sub ButtonNewEmptyLine_Click()")
+            Exit Sub
         End Try
-        ' Each step has its own Try, so a failed save still runs Fill and MoveLast.
+        ' Each step has its own Try; a failed save shows its message and skips Fill and MoveLast.
         Try
             OffertDetailsTableAdapter.Fill(Me.DataSet_Store_OffertDetails.OffertDetails)
         Catch ex As Exception
