@@ -97,10 +97,13 @@ Partial Public Class FormWriteOffert
       TextBoxCountry.Text = country
       TextBoxUID.Text = uidMnemo
       TextBoxTaxID.Text = uid
-      ' NumericUpDown.Value throws if PayDays is outside Minimum..Maximum. The outer empty Catch
-      ' then skips the company checkbox and SetPrivateOrCompany, so those keep the previous
-      ' customer's state.
-      PayDaysNumericUpDown.Value = PayDays
+      ' NumericUpDown.Value throws if PayDays is outside Minimum..Maximum. The error is shown and
+      ' the company checkbox and SetPrivateOrCompany still run.
+      Try
+        PayDaysNumericUpDown.Value = PayDays
+      Catch ex As Exception
+        MsgBox(ex.Message)
+      End Try
 
       Select Case IsCompany
         Case True 'C_BOOL
@@ -176,6 +179,9 @@ Partial Public Class FormWriteOffert
       TextBoxCity.Text = String.Empty
       TextBoxCountry.Text = String.Empty
       TextBoxTaxID.Text = String.Empty
+      TextBoxUID.Text = String.Empty
+      Title = String.Empty
+      Anrede = String.Empty
       TextBoxTitle.Enabled = True
       ' Setting Checked to False raises CheckedChanged only if it was True. SetPrivateOrCompany
       ' runs then and resets the enabled states.
@@ -366,8 +372,8 @@ Partial Public Class FormWriteOffert
     Dim place As String
     Dim country As String
     Dim prmName As String = String.Empty
-    ' VB names ignore case, so this local hides the class-level NoReminder. This method therefore
-    ' never updates that field, while TakeOverCustomerFromDGV does.
+    ' VB names ignore case, so this local hides the class-level NoReminder. That field is
+    ' therefore set through Me in this method.
     Dim noReminder As Boolean = False
 
     prmName = Trim(ComboBoxSearch.Text)
@@ -398,6 +404,7 @@ Partial Public Class FormWriteOffert
         place = row.Item(16).ToString
         country = row.Item(17).ToString
         noReminder = row.Item("NoReminder").ToString
+        Me.NoReminder = noReminder
         Try
           PayDays = row.Item("PayDays")
         Catch ex As Exception
@@ -417,7 +424,11 @@ Partial Public Class FormWriteOffert
     TextBoxCountry.Text = country
     TextBoxUID.Text = uidMnemo
     TextBoxTaxID.Text = uid
-    PayDaysNumericUpDown.Value = PayDays
+    Try
+      PayDaysNumericUpDown.Value = PayDays
+    Catch ex As Exception
+      MsgBox(ex.Message)
+    End Try
     Select Case IsCompany
       Case True 'C_BOOL
         CheckBoxCompany.Checked = True
@@ -579,6 +590,7 @@ Partial Public Class FormWriteOffert
       Me.OffertIntroductionBindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
 
   End Sub
@@ -610,6 +622,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext1BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
 
   End Sub
@@ -641,6 +654,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext2BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -671,6 +685,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext3BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -722,6 +737,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext4BindingSource.EndEdit()
       Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
 
   End Sub
