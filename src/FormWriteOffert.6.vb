@@ -22,7 +22,7 @@ Partial Public Class FormWriteOffert
             Me.OffertBodytext5BindingSource.EndEdit()
             Me.OffertStandardTextTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertStandardText)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, String.Empty, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class FormWriteOffert
             Me.OffertDetailsBindingSource.EndEdit()
             Me.OffertTableAdapterManager.UpdateAll(Me.DataSet_Store_OffertDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, String.Empty, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' The report dialog is modal, so control returns here only after it is closed.
         Try
