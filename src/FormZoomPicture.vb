@@ -81,6 +81,7 @@ Public Class FormZoomPicture
                 Try
                     PictureBox1.Image.Save(Me.SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             End If
         Catch ex As Exception
@@ -179,17 +180,19 @@ Public Class FormZoomPicture
             aktuellesDatum = Now
 
             Try
+                Using PrintFont As New Font("Arial", 4, FontStyle.Regular, GraphicsUnit.Millimeter)
                 Select Case My.Settings.Language
                     Case "en", "en-EN"
                         ' About thirteen lines of 4 mm text from y = 40 end near y = 245, above
                         ' the picture at 270 or 300.
-                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Sales Price Gross:  " & DialogSalesPriceGross & ControlChars.NewLine & "Tax: " & DialogTax & ControlChars.NewLine & "Sales Price Net: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, New Font("Arial", 4, FontStyle.Regular, GraphicsUnit.Millimeter), Brushes.Black, 55, 40)
+                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Sales Price Gross:  " & DialogSalesPriceGross & ControlChars.NewLine & "Tax: " & DialogTax & ControlChars.NewLine & "Sales Price Net: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, PrintFont, Brushes.Black, 55, 40)
                     Case "de", "de-DE"
-                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Brutto: " & DialogSalesPriceGross & ControlChars.NewLine & "Steuer: " & DialogTax & ControlChars.NewLine & "Netto: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, New Font("Arial", 4, FontStyle.Regular, GraphicsUnit.Millimeter), Brushes.Black, 55, 40)
+                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Brutto: " & DialogSalesPriceGross & ControlChars.NewLine & "Steuer: " & DialogTax & ControlChars.NewLine & "Netto: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, PrintFont, Brushes.Black, 55, 40)
                     ' Any other language prints the English labels.
                     Case Else
-                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Sales Price Gross:  " & DialogSalesPriceGross & ControlChars.NewLine & "Tax: " & DialogTax & ControlChars.NewLine & "Sales Price Net: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, New Font("Arial", 4, FontStyle.Regular, GraphicsUnit.Millimeter), Brushes.Black, 55, 40)
+                        e.Graphics.DrawString("MY BUSINESS MANAGER" & ControlChars.NewLine & ControlChars.NewLine & "# " & DialogNo & " - " & DialogName & ControlChars.NewLine & ControlChars.NewLine & DialogDescription & ControlChars.NewLine & ControlChars.NewLine & "Sales Price Gross:  " & DialogSalesPriceGross & ControlChars.NewLine & "Tax: " & DialogTax & ControlChars.NewLine & "Sales Price Net: " & DialogSalesPriceNet & ControlChars.NewLine & ControlChars.NewLine & aktuellesDatum, PrintFont, Brushes.Black, 55, 40)
                 End Select
+                End Using
 
             Catch ex As Exception
             End Try
@@ -199,19 +202,21 @@ Public Class FormZoomPicture
                 ' Portrait puts the picture at (55,300) and landscape at (60,270), both below the
                 ' text block.
                 Dim landscape As Boolean = Me.PrintDocument1.PrinterSettings.DefaultPageSettings.Landscape
+                Using BorderPen As New System.Drawing.Pen(System.Drawing.Color.LightSteelBlue, 0.1F)
 
                 If landscape = False Then
 
                     e.Graphics.DrawImage(PictureBox1.Image, 55, 300, Width, Height)
                     ' The thin border is drawn on the picture's edge at the same size.
-                    e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.LightSteelBlue, 0.1F), 55, 300, Width, Height)
+                    e.Graphics.DrawRectangle(BorderPen, 55, 300, Width, Height)
 
                 ElseIf landscape = blnIsLandscape Then
 
                     e.Graphics.DrawImage(PictureBox1.Image, 60, 270, Width, Height)
-                    e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.LightSteelBlue, 0.1F), 60, 270, Width, Height)
+                    e.Graphics.DrawRectangle(BorderPen, 60, 270, Width, Height)
 
                 End If
+                End Using
 
             Catch ex As Exception
             End Try
@@ -238,6 +243,7 @@ Public Class FormZoomPicture
             Me.PrintDocument1.DocumentName = FileName
             Me.PrintDocument1.Print()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
