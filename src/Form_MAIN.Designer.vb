@@ -966,9 +966,9 @@ Partial Class FORM_MAIN
         '
         'A4ToolStripMenuItem
         '
+        Me.A4ToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.A4ToolStripMenuItem.Checked = My.MySettings.Default.A4Format
         Me.A4ToolStripMenuItem.CheckOnClick = True
-        Me.A4ToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.A4ToolStripMenuItem.Name = "A4ToolStripMenuItem"
         resources.ApplyResources(Me.A4ToolStripMenuItem, "A4ToolStripMenuItem")
         '
