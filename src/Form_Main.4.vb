@@ -664,8 +664,8 @@ Partial Public Class FORM_MAIN
     StatusLabelWait.Visible = True
     StatusStrip1.Refresh()
 
-    ' The wait cursor and the status text are switched on here, but this handler never resets
-    ' them.
+    ' The wait cursor and the status text are switched on here, but this handler resets them
+    ' only when opening the dialog fails.
     Me.Cursor = Cursors.WaitCursor
 
     'Begin Try Block
@@ -686,6 +686,9 @@ Partial Public Class FORM_MAIN
       DialogCustomers.Show()
       'Catch
     Catch ex As Exception
+      Me.Cursor = Cursors.Default
+      StatusLabelWait.Visible = False
+      MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 #End Region
@@ -717,6 +720,9 @@ Partial Public Class FORM_MAIN
       DialogCustomers.Show()
       'Catch
     Catch ex As Exception
+      Me.Cursor = Cursors.Default
+      StatusLabelWait.Visible = False
+      MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 #End Region
