@@ -521,7 +521,7 @@ Partial Public Class FORM_MAIN
         ' The status strip is repainted at once so the wait text is visible while the next dialog
         ' is loading.
         StatusStrip1.Refresh()
-        ' The wait cursor is not reset in this method.
+        ' The wait cursor is reset in this method only when the dialog fails to open.
         Me.Cursor = Cursors.WaitCursor
 
         Try
@@ -535,6 +535,9 @@ Partial Public Class FORM_MAIN
         Try
             DialogInvoiceList.ShowDialog()
         Catch ex As Exception
+            StatusLabelWait.Visible = False
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message)
 
         End Try
 
