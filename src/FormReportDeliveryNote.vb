@@ -591,7 +591,7 @@ Public Class FormReportDeliveryNote
     End Sub
 
     ''' <summary>
-    ''' Reads Logo1 from the Company table with no WHERE clause and joins it to ImagePath. Returns
+    ''' Reads Logo1 of the company My.Settings.MyCompanyNo and joins it to ImagePath. Returns
     ''' Nothing when the value is empty, DBNull or the query fails.
     ''' </summary>
     Private Function getLogoImagePath()
@@ -601,11 +601,13 @@ Public Class FormReportDeliveryNote
             If OleDbConnection1.State = False Then
                 OleDbConnection1.Open()
             End If
-            Dim strSQLLogo1 As String = "SELECT Logo1 FROM Company"
+            Dim strSQLLogo1 As String = "SELECT Logo1 FROM Company WHERE CompanyID = ?"
             OleDbCommand1.CommandText = strSQLLogo1
+            OleDbCommand1.Parameters.AddWithValue("CompanyID", My.Settings.MyCompanyNo)
             sLogo1Path = OleDbCommand1.ExecuteScalar
         Catch ex As Exception
         Finally
+            OleDbCommand1.Parameters.Clear()
             OleDbConnection1.Close()
         End Try
         If sLogo1Path = String.Empty Then
@@ -671,12 +673,15 @@ Public Class FormReportDeliveryNote
                  "  <MarginBottom>10mm</MarginBottom>" & _
                  "</DeviceInfo>"
         Dim warnings As Microsoft.Reporting.WinForms.Warning() = Nothing
+        Dim rendered As Boolean = True
 
         Try
             ' Render calls CreateStream to get the output stream and writes the PDF into it. A
-            ' failure here is swallowed, and the database save below still runs.
+            ' failure here is reported, and the database save below is skipped.
             ReportViewerLieferschein.LocalReport.Render("PDF", deviceInfo, AddressOf CreateStream, warnings)
         Catch ex As Exception
+            rendered = False
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -696,10 +701,14 @@ Public Class FormReportDeliveryNote
         Catch ex As Exception
         End Try
 
-        ' Runs even when rendering the PDF failed.
+        If Not rendered Then
+            Exit Sub
+        End If
+
         Try
             SaveLieferscheinInDatabase()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Try
             FORM_MAIN.CountLieferscheine()
@@ -733,7 +742,7 @@ Public Class FormReportDeliveryNote
             Dim stream As Stream = New FileStream(strFileName & "." & fileNameExtension, FileMode.Create)
             ' The list is recreated on every callback, so it holds only the stream from the latest
             ' call. On an error Nothing is returned and Render fails, which SavePDFLieferschein
-            ' ignores.
+            ' reports.
             m_streams = New List(Of Stream)
             m_streams.Add(stream)
             Return stream
@@ -788,7 +797,7 @@ Public Class FormReportDeliveryNote
         Dim strLieferscheinTransDate As String = getDatStr(FORM_MAIN.LSOfferteInvoiceDate)
 
         ' Open runs outside any Try here, so a connection failure propagates to
-        ' SavePDFLieferschein, whose Try swallows it. LabelSaved then stays hidden and the note
+        ' SavePDFLieferschein, whose Try shows it. LabelSaved then stays hidden and the note
         ' still counts as unsaved.
         If OleDbConnectionInvoices.State = ConnectionState.Closed Then
             OleDbConnectionInvoices.Open()

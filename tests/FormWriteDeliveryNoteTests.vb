@@ -146,6 +146,9 @@ Public Class FormWriteDeliveryNoteTests
         settings.LSReduceStockWhen = "1"
         Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
         Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, ProductNo, Description, PriceNet, TaxRate, TotalPriceNet, TaxAmount, TotalPriceGross) VALUES (3, 4, 'Bolt', 5, 20, 15, 3, 18)")
+        ' The logo is the own company's, also where another company's row comes first.
+        Sql(folder, "Store", "INSERT INTO Company (AutoID, CompanyID, Logo1) VALUES (0, 9, 'other.png')")
+        Sql(folder, "Store", "UPDATE Company SET Logo1 = 'own.png' WHERE CompanyID = 1")
         main.strDNNumber = "0008"
         main.strLieferscheinNumber = "0008"
         main.strLieferscheinTransDate = "#1/2/2025#"
@@ -164,6 +167,8 @@ Public Class FormWriteDeliveryNoteTests
         report.Dispose()
         Dim id As String = settings.SelectedInvoiceDBName & form.DatumPrefix & "_0008"
         Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
+        ' The logo parameter ends in the file's name after a backslash, which the PDF doubles.
+        Assert.Contains("\\own.png)", File.ReadAllText(Path.Combine(folder, id & ".pdf")))
         Assert.Equal(18.0, Period("SELECT TotalGross FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("Berger", Period("SELECT CustomerName FROM DeliveryNotes WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("Bolt", Period("SELECT Description FROM AllDelNoteDetails WHERE PDFDeliveryNoteID = '" & id & "'"))
