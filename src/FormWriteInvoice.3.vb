@@ -342,6 +342,10 @@ Partial Public Class FormWriteInvoice
             Me.TableAdapterManager3.UpdateAll(Me.StoreDataSetIntroduction)
             Me.TableAdapterManager4.UpdateAll(Me.StoreDataSetExtratext)
         Catch ex As Exception
+            If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                e.Cancel = True
+                Return
+            End If
         End Try
 
         Try
@@ -370,7 +374,10 @@ Partial Public Class FormWriteInvoice
                     Me.InvoiceDetailsBindingSource.EndEdit()
                     Me.TableAdapterManager.UpdateAll(Me.StoreDataSetInvoiceDetails)
                 Catch ex As Exception
-                    MsgBox(ex.Message)
+                    If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, MessageBoxIcon.Error) = DialogResult.Cancel Then
+                        e.Cancel = True
+                        Return
+                    End If
                 End Try
             Case DialogResult.Cancel
                 e.Cancel = True
