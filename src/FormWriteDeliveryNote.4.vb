@@ -537,7 +537,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteIntroductionBindingSource.EndEdit()
             Me.TableAdapterManagerDelNoteIntroduction.UpdateAll(Me.DataSet_Store_DelNoteIntroduction)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BusinessManager")
         End Try
 
     End Sub
