@@ -602,6 +602,7 @@ Partial Public Class FormWriteInvoice
 			Bodytext1BindingSource.EndEdit()
 			Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
 		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 
@@ -634,6 +635,7 @@ Partial Public Class FormWriteInvoice
 			Bodytext2BindingSource.EndEdit()
 			Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
 		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 
