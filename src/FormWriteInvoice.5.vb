@@ -109,6 +109,7 @@ Partial Public Class FormWriteInvoice
             Bodytext3BindingSource.EndEdit()
             Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -123,6 +124,7 @@ Partial Public Class FormWriteInvoice
             Bodytext4BindingSource.EndEdit()
             Me.TableAdapterManager2.UpdateAll(Me.StoreDataSetStandardText)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -155,6 +157,7 @@ Partial Public Class FormWriteInvoice
             IntroductionBindingSource.EndEdit()
             Me.TableAdapterManager3.UpdateAll(Me.StoreDataSetIntroduction)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -187,6 +190,7 @@ Partial Public Class FormWriteInvoice
             Extratext1BindingSource.EndEdit()
             Me.TableAdapterManager4.UpdateAll(Me.StoreDataSetExtratext)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
