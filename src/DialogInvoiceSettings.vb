@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Code part of the invoice settings dialog. InitializeComponent (DialogInvoiceSettings.Designer.vb)
-''' creates the controls; DialogInvoiceSettings.2.Designer.vb declares part of them and this file the
+''' creates the controls; DialogInvoiceSettings.TaxRates.Designer.vb declares part of them and this file the
 ''' rest, with the components container, the constructor and Dispose.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

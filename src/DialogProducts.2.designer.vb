@@ -1,4 +1,0 @@
-Partial Class DialogProducts
-    Inherits System.Windows.Forms.Form
-
-End Class
