@@ -25,8 +25,8 @@ Public Class DialogSupplier
 
     Private Sub DialogSupplier_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        ' Every step has its own Try, so a failed save still lets the product dialog refresh and
-        ' the size be stored.
+        ' Every step has its own Try. A failed save is shown: OK still lets the product dialog
+        ' refresh and the size be stored, Cancel keeps the dialog open.
         Try
             ' Validate commits the grid's open cell edit and EndEdit commits the row to the table;
             ' UpdateAll only writes what both have committed.
@@ -34,7 +34,11 @@ Public Class DialogSupplier
             Me.SupplierBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.StoreDataSetProducts)
         Catch ex As Exception
-            '_Nothing
+            If MessageBox.Show(ex.Message, "BusinessManager", MessageBoxButtons.OKCancel, _
+                MessageBoxIcon.Error) = Windows.Forms.DialogResult.Cancel Then
+                e.Cancel = True
+                Exit Sub
+            End If
         End Try
 
 
@@ -449,10 +453,10 @@ Public Class DialogSupplier
             For Each SupplierDataGridViewRow In SupplierDataGridView.Rows
 
                 Try
-                    ' A cell that cannot convert keeps the previous row's number in NummerAktuell.
+                    ' A row whose number cannot convert, such as an empty one, is not compared.
                     NummerAktuell = SupplierDataGridViewRow.Cells(1).Value
                 Catch ex As Exception
-                    '_Nothing
+                    Continue For
                 End Try
 
 

@@ -709,6 +709,7 @@ Public Class FormReportDeliveryNote
             SaveLieferscheinInDatabase()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Try
             FORM_MAIN.CountLieferscheine()
@@ -797,8 +798,8 @@ Public Class FormReportDeliveryNote
         Dim strLieferscheinTransDate As String = getDatStr(FORM_MAIN.LSOfferteInvoiceDate)
 
         ' Open runs outside any Try here, so a connection failure propagates to
-        ' SavePDFLieferschein, whose Try shows it. LabelSaved then stays hidden and the note
-        ' still counts as unsaved.
+        ' SavePDFLieferschein, whose Try shows it. LabelSaved then stays hidden, the note still
+        ' counts as unsaved, and no stock is reduced.
         If OleDbConnectionInvoices.State = ConnectionState.Closed Then
             OleDbConnectionInvoices.Open()
         End If
@@ -980,10 +981,12 @@ Public Class FormReportDeliveryNote
         Try
             SaveAllDelNoteDetails()
         Catch ex As Exception
+            Throw
         End Try
         ' LabelSaved.Visible serves as the saved flag. FormClosing asks to save while it is
         ' hidden, and ButtonPDF_Click refuses a second save once it is shown. It is shown even
-        ' when an insert failed, because those errors only end in a message box.
+        ' when the note's own insert and update failed, because those errors only end in a
+        ' message box.
         LabelSaved.Visible = True
     End Sub
 
@@ -1195,15 +1198,18 @@ Public Class FormReportDeliveryNote
                         AddTextParameter(strLieferscheinNo)
                         AddTextParameter(PDFLieferscheinID)
                         AddTextParameter(CustomerName)
-                        ' A row whose insert fails is skipped, and the loop goes on with the next
-                        ' one.
+                        ' A row whose insert fails ends the save, which SavePDFLieferschein shows,
+                        ' and the note is not marked as saved.
                         OleDbCommandInvoices.ExecuteNonQuery()
                     Catch ex As Exception
+                        Throw
                     End Try
                 Next rowLieferschein
             Catch exRows As Exception
+                Throw
             End Try
         Catch exOLE As Exception
+            Throw
         Finally
             OleDbConnectionInvoices.Close()
         End Try
@@ -1294,8 +1300,9 @@ Public Class FormReportDeliveryNote
         ReportViewerLieferschein.PrintDialog()
         'save PDF in database if needed
         Try
-            ' Printing is followed by the same save path as the PDF button.
-            SavePDFLieferschein()
+            ' Printing is followed by the same save path as the PDF button, unless the note is
+            ' saved already.
+            If LabelSaved.Visible = False Then SavePDFLieferschein()
         Catch ex As Exception
         End Try
     End Sub

@@ -790,10 +790,11 @@ Public Class FormReportOffert
         Try
             SaveAllOffertDetails()
         Catch ex As Exception
+            Throw
         End Try
 
-        ' This is reached only when the INSERT or the UPDATE succeeded. FormClosing and ButtonSave
-        ' treat a visible label as already saved.
+        ' This is reached only when the INSERT or the UPDATE and the line items succeeded.
+        ' FormClosing and ButtonSave treat a visible label as already saved.
         LabelSaved.Visible = True
     End Sub
 
@@ -919,8 +920,8 @@ Public Class FormReportOffert
                     strTOPG = "0"
                 End Try
 
-                ' Each line item is inserted on its own, so a failing row is skipped and the
-                ' following rows are still written.
+                ' Each line item is inserted on its own. A failing row ends the save, which
+                ' SavePDFOffert shows, and the offer is not marked as saved.
                 Try
                     Dim StrSQL1 As String
                     StrSQL1 = "INSERT INTO AllOffertDetails (Quantity, Units, UnitWeight, " _
@@ -944,9 +945,11 @@ Public Class FormReportOffert
                     OleDbCommandInvoices.Parameters.AddWithValue("@CustomerName", If(CustomerName, String.Empty))
                     OleDbCommandInvoices.ExecuteNonQuery()
                 Catch ex As Exception
+                    Throw
                 End Try
             Next dtrow
         Catch ex As Exception
+            Throw
         Finally
             OleDbConnectionInvoices.Close()
         End Try

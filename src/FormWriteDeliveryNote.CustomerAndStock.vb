@@ -305,7 +305,7 @@ Partial Public Class FormWriteDeliveryNote
                     Try
                         bStockReduced = rDetail("StockReduced")
                     Catch ex As Exception
-
+                        bStockReduced = False
                     End Try
                     Try
                         dateStockReduced = rDetail("StockReducedDate")
@@ -521,7 +521,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteIntroductionTableAdapter.Fill(Me.DataSet_Store_DelNoteIntroduction.DelNoteIntroduction)
             Me.DelNoteIntroductionBindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -589,7 +589,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext1TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext1)
             Me.DelNoteBodytext1BindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -610,7 +610,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext2TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext2)
             Me.DelNoteBodytext2BindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -630,7 +630,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext3TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext3)
             Me.DelNoteBodytext3BindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -650,7 +650,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext4TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext4)
             Me.DelNoteBodytext4BindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -671,7 +671,7 @@ Partial Public Class FormWriteDeliveryNote
             Me.DelNoteBodytext5TableAdapter.Fill(Me.DataSet_Store_DelNoteBodyText.DelNoteBodytext5)
             Me.DelNoteBodytext5BindingSource.MoveLast()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

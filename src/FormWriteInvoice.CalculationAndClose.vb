@@ -217,9 +217,11 @@ Partial Public Class FormWriteInvoice
             TableAdapterManager.UpdateAll(Me.StoreDataSetInvoiceDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message & vbLf & "ShowInvoicePreview")
+            Exit Sub
         End Try
 
-        ' Separate Try, so the preview still opens when saving failed.
+        ' Separate Try; a failed save above is reported and the preview is not opened.
         Try
             FormReportInvoice.ShowDialog()
         Catch ex As Exception

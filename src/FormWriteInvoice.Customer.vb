@@ -584,6 +584,7 @@ Partial Public Class FormWriteInvoice
 			Me.Bodytext1TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext1)
 			Bodytext1BindingSource.MoveLast()
 		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 
@@ -621,6 +622,7 @@ Partial Public Class FormWriteInvoice
 			Me.Bodytext2TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext2)
 			Bodytext2BindingSource.MoveLast()
 		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 

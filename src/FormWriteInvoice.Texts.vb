@@ -75,6 +75,7 @@ Partial Public Class FormWriteInvoice
             Me.Bodytext3TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext3)
             Bodytext3BindingSource.MoveLast()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -93,6 +94,7 @@ Partial Public Class FormWriteInvoice
             Me.Bodytext4TableAdapter.Fill(Me.StoreDataSetStandardText.Bodytext4)
             Bodytext4BindingSource.MoveLast()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -143,6 +145,7 @@ Partial Public Class FormWriteInvoice
             Me.IntroductionTableAdapter.Fill(Me.StoreDataSetIntroduction.Introduction)
             IntroductionBindingSource.MoveLast()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -176,6 +179,7 @@ Partial Public Class FormWriteInvoice
             Me.Extratext1TableAdapter.Fill(Me.StoreDataSetExtratext.Extratext1)
             Extratext1BindingSource.MoveLast()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

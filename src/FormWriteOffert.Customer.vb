@@ -560,7 +560,7 @@ Partial Public Class FormWriteOffert
 
   Private Sub ButtonAdd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd1.Click
     Try
-      ' AddNew then UpdateAll saves the new, still empty row at once. Errors are swallowed, and
+      ' AddNew then UpdateAll saves the new, still empty row at once. A failed save is shown, and
       ' the row then stays pending in the DataSet until a later UpdateAll.
       Me.OffertIntroductionBindingSource.AddNew()
     Catch ex As Exception
@@ -576,6 +576,7 @@ Partial Public Class FormWriteOffert
       Me.OffertIntroductionTableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertIntroduction)
       Me.OffertIntroductionBindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -609,6 +610,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext1TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext1)
       Me.OffertBodytext1BindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -641,6 +643,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext2TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext2)
       Me.OffertBodytext2BindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -672,6 +675,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext3TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext3)
       Me.OffertBodytext3BindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -703,6 +707,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext4TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext4)
       Me.OffertBodytext4BindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -720,6 +725,7 @@ Partial Public Class FormWriteOffert
       Me.OffertBodytext5TableAdapter.Fill(Me.DataSet_Store_OffertStandardText.OffertBodytext5)
       Me.OffertBodytext5BindingSource.MoveLast()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
   End Sub
 

@@ -40,4 +40,34 @@ Public Class DialogSupplierTests
         Assert.Equal("Tool Trade", Sql(folder, "Store", "SELECT group_concat(SupplierName) FROM Supplier"))
     End Sub
 
+    <Fact>
+    Public Sub ANewNumberIsKeptWhereTheNextSupplierHasNone()
+        Global.MyBusiness.My.MySettings.Default.SortSupplierBy = "Supplier"
+        Sql(folder, "Store", "INSERT INTO Supplier (SupplierNo, SupplierName) VALUES (1, 'Paint Co'), (NULL, 'Tool Trade')")
+        form.Show()
+        Application.DoEvents()
+        Dim grid As DataGridView = form.SupplierDataGridView
+        grid.CurrentCell = grid.Rows(0).Cells(1)
+        grid.BeginEdit(False)
+        grid.EditingControl.Text = "7"
+        Using Answer()
+            grid.EndEdit()
+        End Using
+        Assert.Equal(7, CInt(grid.Rows(0).Cells(1).Value))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSaveOnCloseIsShownAndCancelKeepsTheDialogOpen()
+        Sql(folder, "Store", "CREATE TRIGGER Locked BEFORE INSERT ON Supplier BEGIN SELECT RAISE(ABORT, 'locked'); END")
+        form.Show()
+        Application.DoEvents()
+        form.ButtonNewItem.PerformClick()
+        form.SupplierDataGridView.Rows(0).Cells("ColumnSupplierName").Value = "Tool Trade"
+        Using Answer(DialogResult.Cancel)
+            form.ButtonClose.PerformClick()
+        End Using
+        Assert.False(form.IsDisposed)
+        Sql(folder, "Store", "DROP TRIGGER Locked")
+    End Sub
+
 End Class

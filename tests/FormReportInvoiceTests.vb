@@ -54,15 +54,16 @@ Public Class FormReportInvoiceTests
     End Property
 
     ''' <summary>
-    ''' Opens the editor on the customer Miller Ltd, then clicks Preview and, in the report that it
-    ''' opens, the PDF button and Close. Message boxes get OK.
+    ''' Opens the editor on the customer Miller Ltd, runs the given edit, then clicks Preview and, in
+    ''' the report that it opens, the PDF button and Close. Message boxes get OK.
     ''' </summary>
-    Private Sub Issue()
+    Private Sub Issue(Optional ByVal edit As Action = Nothing)
         editor.Show()
         Application.DoEvents()
         editor.ComboBoxSearch.Text = "Miller Ltd"
         editor.ButtonAccept.PerformClick()
         editor.ListBoxPayment.SelectedIndex = 0
+        If edit IsNot Nothing Then edit()
         Dim clicked As Boolean = False
         Using boxes As Timer = Answer(), report As New Timer With {.Interval = 100}
             AddHandler report.Tick, Sub()
@@ -88,6 +89,13 @@ Public Class FormReportInvoiceTests
         Assert.Equal(12.0, Period("SELECT InvoiceReceivableDebit FROM Invoices"))
         Assert.Equal("R", Period("SELECT strDocType FROM Invoices"))
         Assert.Equal(8.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub LinesThatCannotBeSavedOpenNoPreviewToIssue()
+        Sql(folder, "Store", "CREATE TRIGGER Locked BEFORE UPDATE ON InvoiceDetails BEGIN SELECT RAISE(ABORT, 'locked'); END")
+        Issue(Sub() editor.InvoiceDetailsDataGridView.Rows(0).Cells("Quantity").Value = 3)
+        Assert.Equal(0L, Period("SELECT COUNT(*) FROM Invoices"))
     End Sub
 
     <Fact>

@@ -164,6 +164,10 @@ Public Class FormWriteDeliveryNoteTests
         Using Answer(DialogResult.Yes)
             report.ButtonPDF.PerformClick()
         End Using
+        ' Printing the saved note (the print dialog cancelled) saves nothing and reduces nothing again.
+        Using Answer(DialogResult.Cancel, DialogResult.Yes)
+            report.ButtonPrintNote.PerformClick()
+        End Using
         report.Dispose()
         Dim id As String = settings.SelectedInvoiceDBName & form.DatumPrefix & "_0008"
         Assert.True(File.Exists(Path.Combine(folder, id & ".pdf")))
@@ -174,6 +178,44 @@ Public Class FormWriteDeliveryNoteTests
         Assert.Equal("Bolt", Period("SELECT Description FROM AllDelNoteDetails WHERE PDFDeliveryNoteID = '" & id & "'"))
         Assert.Equal("1", main.LabelTotalLieferscheine.Text)
         Assert.Equal(7.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub ANoteWhoseLinesCannotBeStoredIsNotMarkedSavedAndReducesNoStock()
+        TestDatabase.NewPeriod(folder)
+        Period("CREATE TRIGGER Locked BEFORE INSERT ON AllDelNoteDetails BEGIN SELECT RAISE(ABORT, 'locked'); END")
+        settings.PDFLieferscheinPath = folder
+        settings.LSReduceStockWhen = "1"
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, ProductNo, Description) VALUES (3, 4, 'Bolt')")
+        main.strLieferscheinTransDate = "#1/2/2025#"
+        main.LSOfferteInvoicedYN = ""
+        Show(form)
+        Dim report As New FormReportDeliveryNote()
+        Show(report)
+        Using Answer(DialogResult.Yes, DialogResult.Yes)
+            report.ButtonPDF.PerformClick()
+        End Using
+        Assert.False(report.LabelSaved.Visible)
+        report.Dispose()
+        Assert.Equal(10.0, Sql(folder, "Store", "SELECT Stock FROM Products WHERE [No] = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub ALineWithoutAStockFlagAfterAReducedOneIsAskedAboutAsNotYetReduced()
+        Sql(folder, "Store", "INSERT INTO Products ([No], DisplayWarehouse, Stock, StockMin) VALUES (4, 1, 10, 2)")
+        Sql(folder, "Store", "INSERT INTO DelNoteDetails (Quantity, ProductNo, Description, StockReduced) VALUES (3, 4, 'Bolt', 1), (2, 4, 'Nut', NULL)")
+        Show(form)
+        Dim texts As New List(Of String)
+        Dim read As Action = Sub()
+                                 Dim box As Form = Application.OpenForms.Cast(Of Form)().First(Function(open) open.GetType().Name = "MessageBoxForm")
+                                 texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                             End Sub
+        Using Answer(read, DialogResult.No, DialogResult.No)
+            form.LagerstandVerringern()
+        End Using
+        Dim rm As New Resources.ResourceManager("MyBusiness.WinFormStrings", GetType(FormWriteDeliveryNote).Assembly)
+        Assert.Contains(rm.GetString("String115"), texts(1))
     End Sub
 
     <Fact>

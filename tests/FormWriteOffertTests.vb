@@ -112,4 +112,36 @@ Public Class FormWriteOffertTests
         Assert.Equal("1", main.LabelTotalOfferte.Text)
     End Sub
 
+    <Fact>
+    Public Sub AnOfferWhoseLinesCannotBeStoredIsNotMarkedSaved()
+        TestDatabase.NewPeriod(folder)
+        Period("CREATE TRIGGER Locked BEFORE INSERT ON AllOffertDetails BEGIN SELECT RAISE(ABORT, 'locked'); END")
+        Global.MyBusiness.My.MySettings.Default.PDFOffertPath = folder
+        Sql(folder, "Store", "INSERT INTO OffertDetails (Quantity, Description) VALUES (2, 'Bolt')")
+        main.strOffertTransDate = "#3/1/2025#"
+        Show()
+        Dim report As New FormReportOffert()
+        report.Show()
+        Application.DoEvents()
+        Using Answer()
+            report.ButtonSave.PerformClick()
+        End Using
+        Assert.False(report.LabelSaved.Visible)
+        report.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AnIntroductionTextThatCannotBeSavedIsReported()
+        Sql(folder, "Store", "CREATE TRIGGER Locked BEFORE INSERT ON OffertIntroduction BEGIN SELECT RAISE(ABORT, 'locked'); END")
+        Show()
+        form.TabControlOffert.SelectedTab = form.StandardText
+        form.CheckBoxText1.Checked = True
+        Application.DoEvents()
+        Dim reported As Boolean = False
+        Using Answer(Sub() reported = True)
+            form.ButtonAdd1.PerformClick()
+        End Using
+        Assert.True(reported)
+    End Sub
+
 End Class
